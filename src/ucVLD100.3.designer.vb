@@ -1,0 +1,4 @@
+Partial Class ucVLD100
+    Inherits System.Windows.Forms.UserControl
+
+End Class
