@@ -23,7 +23,6 @@ Imports TELTANORSystem.Databases.GLDSYS
 
 Partial Module EntryPoint
 
-    Friend Property _SocketCallBack As MySocketCallBack
 
 #Region "Functions"
 

@@ -245,7 +245,6 @@ Partial Public Class frmACN010
 
 #End Region
 
-    Private Delegate Sub UpdateAcctClassClipText(ByVal clipText As String)
     Private Sub UpdateAccountClass(ByVal clipText As String)
         ' This runs on the worker thread, so BeginInvoke hands the grid update to the UI thread
         ' that owns the controls.

@@ -439,7 +439,7 @@ Partial Public Class frmMain
     Private Sub tlStrpBttnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpBttnClose.Click
         Close()
     End Sub
-    Private Sub AboutQSSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutQSSToolStripMenuItem.Click
+    Private Sub AboutQSSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutTELTANORToolStripMenuItem.Click
         QSSAbout.LaunchAbout()
     End Sub
     Private Sub tsmMainTreeColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmMainTreeColor.Click

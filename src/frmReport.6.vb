@@ -1,18 +1,18 @@
 Partial Public Class frmReport
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents ZAPEPLN As ucZAPEPLN
-    Friend WithEvents PCL100 As ucPCL100
-    Friend WithEvents PCL200 As ucPCL200
-    Friend WithEvents PCL300 As ucPCL300
-    Friend WithEvents PCL400 As ucPCL400
-    Friend WithEvents PCL500 As ucPCL500
-    Friend WithEvents PCL510 As ucPCL510
-    Friend WithEvents FAS070 As ucFAS070
-    Friend WithEvents POR510 As ucPOR510
-    Friend WithEvents POR520 As ucPOR520
-    Friend WithEvents PCL920 As ucPCL920
-    Friend WithEvents PC0100 As ucPC0100
+    Private _ZAPEPLN As ucZAPEPLN
+    Private _PCL100 As ucPCL100
+    Private _PCL200 As ucPCL200
+    Private _PCL300 As ucPCL300
+    Private _PCL400 As ucPCL400
+    Private _PCL500 As ucPCL500
+    Private _PCL510 As ucPCL510
+    Private _FAS070 As ucFAS070
+    Private _POR510 As ucPOR510
+    Private _POR520 As ucPOR520
+    Private _PCL920 As ucPCL920
+    Private _PC0100 As ucPC0100
 
     ''' <summary>
     ''' Returns False and focuses qtxtReq when the Req number is blank, not numeric, or outside 1 to

@@ -3,79 +3,79 @@ Partial Public Class frmReport
   Inherits System.Windows.Forms.Form
 
   ''' <summary>
-  ''' Declared WithEvents so handlers can attach to these panels with Handles clauses.
+  ''' Backing fields of the panel properties in frmReport.2.vb.
   ''' </summary>
-  Friend WithEvents BTR100 As ucBTR100
-  Friend WithEvents PV0100 As ucPV0100
-  Friend WithEvents TN0100 As ucTN0100
-  Friend WithEvents GENERIC As ucGeneric
-  Friend WithEvents POR200 As ucPOR200
-  Friend WithEvents POR210 As ucPOR210
-  Friend WithEvents POX600 As ucPOX600
-  Friend WithEvents POX602 As ucPOX602
-  Friend WithEvents POX700 As ucPOX700
-  Friend WithEvents POX800 As ucPOX800
-  Friend WithEvents POX705 As ucPOX705
-  Friend WithEvents POX805 As ucPOX805
-  Friend WithEvents POX905 As ucPOX905
-  Friend WithEvents POX086 As ucPOX086
-  Friend WithEvents PMTEST As ucPMTEST
-  Friend WithEvents VLDUPD As ucVLDUPD
-  Friend WithEvents GLXPRT As ucGLXPRT
-  Friend WithEvents PYXPRT As ucPYXPRT
-  Friend WithEvents VEXPRT As ucVEXPRT
-  Friend WithEvents APBVCM As ucAPBVCM
-  Friend WithEvents BAXPRT As ucBAXPRT
-  Friend WithEvents APY105 As ucAPY105
-  Friend WithEvents APYUPD As ucAPYUPD
-  Friend WithEvents APY485 As ucAPY485
-  Friend WithEvents OPEUPD As ucOPEUPD
-  Friend WithEvents VLD100 As ucVLD100
-  Friend WithEvents APY250 As ucAPY250
-  Friend WithEvents APY250OU As ucAPY250OU
-  Friend WithEvents APY250LH As ucAPY250LH
-  Friend WithEvents APY900 As ucAPY900
-  Friend WithEvents GLIA00 As ucGLIA00
-  Friend WithEvents GLD330 As ucGLD330
-  Friend WithEvents RFQ300 As ucRFQ300
-  Friend WithEvents FARSBL As ucFARSBL
-  Friend WithEvents VE0900 As ucVE0900
-  Friend WithEvents GLIC55 As ucGLIC55
-  Friend WithEvents GLDSB45 As ucGLDSB45
-  Friend WithEvents APYUDI As ucAPYUDI
-  Friend WithEvents GLIC00 As ucGLIC00
-  Friend WithEvents FD0110 As ucFD0110
-  Friend WithEvents APYBRP As ucAPYPRE
-  Friend WithEvents APYBRPLO As ucAPYBRPLO
-  Friend WithEvents WARBRDSC As ucWARBRDSC
-  Friend WithEvents WARBRDOU As ucWARBRDOU
-  Friend WithEvents E542RS As ucE542RS
-  Friend WithEvents E542KL As ucE542KL
-  Friend WithEvents E542RP As ucE542RP
-  Friend WithEvents APY330 As ucAPY330
-  Friend WithEvents APPV15 As ucAPPV15
-  Friend WithEvents APCL00 As ucAPCL00
-  Friend WithEvents AFTSUBMD As ucAFTSUBMD
-  Friend WithEvents ARRISE As ucARRISE
-  Friend WithEvents TFIMSE As ucTFIMSE
-  Friend WithEvents TGIMSE As ucTGIMSE
-  Friend WithEvents POBORDSC As ucPOBORDSC
-  Friend WithEvents POBORDOU As ucPOBORDOU
-  Friend WithEvents E542SB As ucE542SB
-  Friend WithEvents BO0100 As ucBO0100
-  Friend WithEvents APPV10 As ucAPPV10
-  Friend WithEvents SFT100 As ucSFT100
-  Friend WithEvents CBT100 As ucCBT100
-  Friend WithEvents APFLOAT As ucAPFLOAT
-  Friend WithEvents RQR930 As ucRQR930
-  Friend WithEvents VE0322 As ucVE0322
-  Friend WithEvents PQU010 As ucPQU010
-  Friend WithEvents PQU020 As ucPQU020
-  Friend WithEvents EOMFINLU As ucEOMFINLU
-  Friend WithEvents ACN100 As ucACN100
-  Friend WithEvents ACN200 As ucACN200
-  Friend WithEvents POBORDCS As ucPOBORDCS
-  Friend WithEvents POC100 As ucPOC100
+  Private _BTR100 As ucBTR100
+  Private _PV0100 As ucPV0100
+  Private _TN0100 As ucTN0100
+  Private _GENERIC As ucGeneric
+  Private _POR200 As ucPOR200
+  Private _POR210 As ucPOR210
+  Private _POX600 As ucPOX600
+  Private _POX602 As ucPOX602
+  Private _POX700 As ucPOX700
+  Private _POX800 As ucPOX800
+  Private _POX705 As ucPOX705
+  Private _POX805 As ucPOX805
+  Private _POX905 As ucPOX905
+  Private _POX086 As ucPOX086
+  Private _PMTEST As ucPMTEST
+  Private _VLDUPD As ucVLDUPD
+  Private _GLXPRT As ucGLXPRT
+  Private _PYXPRT As ucPYXPRT
+  Private _VEXPRT As ucVEXPRT
+  Private _APBVCM As ucAPBVCM
+  Private _BAXPRT As ucBAXPRT
+  Private _APY105 As ucAPY105
+  Private _APYUPD As ucAPYUPD
+  Private _APY485 As ucAPY485
+  Private _OPEUPD As ucOPEUPD
+  Private _VLD100 As ucVLD100
+  Private _APY250 As ucAPY250
+  Private _APY250OU As ucAPY250OU
+  Private _APY250LH As ucAPY250LH
+  Private _APY900 As ucAPY900
+  Private _GLIA00 As ucGLIA00
+  Private _GLD330 As ucGLD330
+  Private _RFQ300 As ucRFQ300
+  Private _FARSBL As ucFARSBL
+  Private _VE0900 As ucVE0900
+  Private _GLIC55 As ucGLIC55
+  Private _GLDSB45 As ucGLDSB45
+  Private _APYUDI As ucAPYUDI
+  Private _GLIC00 As ucGLIC00
+  Private _FD0110 As ucFD0110
+  Private _APYBRP As ucAPYPRE
+  Private _APYBRPLO As ucAPYBRPLO
+  Private _WARBRDSC As ucWARBRDSC
+  Private _WARBRDOU As ucWARBRDOU
+  Private _E542RS As ucE542RS
+  Private _E542KL As ucE542KL
+  Private _E542RP As ucE542RP
+  Private _APY330 As ucAPY330
+  Private _APPV15 As ucAPPV15
+  Private _APCL00 As ucAPCL00
+  Private _AFTSUBMD As ucAFTSUBMD
+  Private _ARRISE As ucARRISE
+  Private _TFIMSE As ucTFIMSE
+  Private _TGIMSE As ucTGIMSE
+  Private _POBORDSC As ucPOBORDSC
+  Private _POBORDOU As ucPOBORDOU
+  Private _E542SB As ucE542SB
+  Private _BO0100 As ucBO0100
+  Private _APPV10 As ucAPPV10
+  Private _SFT100 As ucSFT100
+  Private _CBT100 As ucCBT100
+  Private _APFLOAT As ucAPFLOAT
+  Private _RQR930 As ucRQR930
+  Private _VE0322 As ucVE0322
+  Private _PQU010 As ucPQU010
+  Private _PQU020 As ucPQU020
+  Private _EOMFINLU As ucEOMFINLU
+  Private _ACN100 As ucACN100
+  Private _ACN200 As ucACN200
+  Private _POBORDCS As ucPOBORDCS
+  Private _POC100 As ucPOC100
 
   ''' <summary>
   ''' Clears the entry fields of the one panel that matches selTree. A key with no matching Case

@@ -23,19 +23,15 @@ Partial Public Class frmReport
     '************************************************************************
 
 #Region "Form Variables"
-    ''' <summary>
-    ''' Windows message that is sent when the user session ends.
-    ''' </summary>
-    Private Const WM_ENDSESSION = &H16
 
-    Friend WithEvents GLDAFTMN As ucGLDAFTMN
-    Friend WithEvents UTRCOA As ucUTRCOA
-    Friend WithEvents UTRSP As ucUTRSP
-    Friend WithEvents UTRPY As ucUTRPY
-    Friend WithEvents DCRMT As ucDCRMT
-    Friend WithEvents POXEXT As ucPOXEXT
-    Friend WithEvents APVSUB As ucAPVSUB
-    Friend WithEvents APKE00 As ucAPKE00
+    Private _GLDAFTMN As ucGLDAFTMN
+    Private _UTRCOA As ucUTRCOA
+    Private _UTRSP As ucUTRSP
+    Private _UTRPY As ucUTRPY
+    Private _DCRMT As ucDCRMT
+    Private _POXEXT As ucPOXEXT
+    Private _APVSUB As ucAPVSUB
+    Private _APKE00 As ucAPKE00
 #End Region
 
 #Region "Our SharedAssembly REF"

@@ -7,9 +7,9 @@ Public Class ucARRISE
         ClearField()
         GetUsersec()
 
-        With ARRISE
+        With frmReport.ARRISE
             'Fields
-            qtbImportFile.Text = .ImportFile
+            qtbImportFile.Text = ARRISE.ImportFile
             HighlightImportfile()
             qtbReportTitle.Text = ARRISE.ReportTitle
 

@@ -54,8 +54,8 @@ Public Class ucPC0100
 
             ' Only the first character of the combo text is sent, so each item must keep its
             ' leading code (1 to 5, or A, C, H, R, P).
-            .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(Left(frmReport.PC0100.qcboSort.Text, 1), 1, " "c, True))  '  sort
-            .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(Left(frmReport.PC0100.qcboBatch.Text, 1), 1, " "c, True))  '  batch status
+            .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(Strings.Left(frmReport.PC0100.qcboSort.Text, 1), 1, " "c, True))  '  sort
+            .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(Strings.Left(frmReport.PC0100.qcboBatch.Text, 1), 1, " "c, True))  '  batch status
 
             If Trim(qtxtBatchFrom.Text) <> "" Then
                 .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(frmReport.PC0100.qtxtBatchFrom.Text, 4, "0"c, False)) ' From Batch#

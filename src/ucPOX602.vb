@@ -34,9 +34,9 @@ Public Class ucPOX602
             ' Report type is taken from SelectedValue, the "Value" column ("1" to "3") built in
             ' LoadReportTypes. Sort and message take the leading digit of the item text, so their
             ' items must keep starting with that digit.
-            .Append(Left(frmReport.POX602.qcboReportType.SelectedValue.ToString, 1))
-            .Append(Left(frmReport.POX602.qcboSort.Text, 1))
-            .Append(Left(frmReport.POX602.qcboMessage.Text, 1))
+            .Append(Strings.Left(frmReport.POX602.qcboReportType.SelectedValue.ToString, 1))
+            .Append(Strings.Left(frmReport.POX602.qcboSort.Text, 1))
+            .Append(Strings.Left(frmReport.POX602.qcboMessage.Text, 1))
             ' Each of the twenty slots is always 6 wide: a blank box sends six spaces, anything
             ' else is filled with "0" to 6, as the Validating handler shows it.
             If Trim(qtbPO01.Text) <> "" Then
