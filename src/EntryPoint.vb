@@ -46,6 +46,20 @@ Partial Module EntryPoint
   Friend _FieldPositions As New Dictionary(Of String, Integer)
   Friend _FieldSizes As New Dictionary(Of String, Integer)
   Friend _SecuritySettings As New Dictionary(Of String, String)
+  Friend dctFassetSite As Dictionary(Of String, IMasterfileRetriever)
+  Friend dctFassetCategory As Dictionary(Of String, IMasterfileRetriever)
+  Friend dctPerPayLoc As Dictionary(Of String, IMasterfileRetriever)
+
+  ''' <summary>
+  ''' Set by main while it waits for the settings; the settings callback clears it.
+  ''' </summary>
+  Friend booInitializing As Boolean
+  ''' <summary>
+  ''' The last answer of a single-answer GL server command (ProcessGLServerCommands): its text and
+  ''' whether the server reported success.
+  ''' </summary>
+  Friend strRetMsg As String
+  Friend booValidRecord As Boolean
 
   Private _strHeaderYear As String
   'LocalProgOption variables

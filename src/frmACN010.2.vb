@@ -545,7 +545,7 @@ Partial Public Class frmACN010
 
     End Sub
 
-    Private Sub tlStrpBttnPrtScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlStrpBttnPrtScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpBttnPrtScreen.Click, tsmPrintScreen.Click
         TELTANORFormPrinter.PrintForm(Me, True, True)
     End Sub
 

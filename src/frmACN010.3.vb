@@ -61,7 +61,7 @@ Partial Public Class frmACN010
                         Else
                             ' Only the AccountIsFormatError outcome stops the save here. Every
                             ' other result from the validator is accepted.
-                            If Validate_Account = True Then
+                            If ACN010.Validate_Account = True Then
                                 objValInfo = TELTANORSystem.TELTANORNetBase.AccountClassValidator.GetAccountClassValidationInfo(_MySocketProxy, objDistrict, strCurrentYear, internalAcctControl.ClipText, True)
 
                                 If objValInfo.Info = TELTANORSystem.TELTANORNetBase.AccountClassValidator.AcctClassValidationInfo.eAcctClassValidationInfo.AccountIsFormatError Then
@@ -148,7 +148,7 @@ Partial Public Class frmACN010
                                     grdAccountTo.GotoCell(intCount2 - 1, 1, True)
                                     Return False
                                 Else
-                                    If Validate_Account = True Then
+                                    If ACN010.Validate_Account = True Then
                                         objValInfo = TELTANORSystem.TELTANORNetBase.AccountClassValidator.GetAccountClassValidationInfo(_MySocketProxy, objDistrict, strCurrentYear, internalAcctControl.ClipText, True)
 
                                         If objValInfo.Info = TELTANORSystem.TELTANORNetBase.AccountClassValidator.AcctClassValidationInfo.eAcctClassValidationInfo.AccountIsFormatError Then

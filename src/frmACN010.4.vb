@@ -26,11 +26,11 @@ Partial Public Class frmACN010
         tsmGetRules.Enabled = True
         tlStrpBttnGetRules.Enabled = True
         qtbTabControl.TabPages(1).Enabled = True
-        If Not Allow_Access_Report Then tlsbReport.Enabled = False
+        If Not ACN010.Allow_Access_Report Then tlsbReport.Enabled = False
         Select Case qtbTabControl.SelectedTab.Name
             Case "tbHeaders"
                 tsmGetRules.Enabled = False
-                Select Case Allow_Access_Header
+                Select Case ACN010.Allow_Access_Header
                     ' Level "1" is read-only. Levels "2" and "3" only block deleting. Any other
                     ' value leaves every action enabled.
                     Case "1"
@@ -50,7 +50,7 @@ Partial Public Class frmACN010
                 End Select
             Case "tbDetails"
                 tlStrpBttnGetRules.Enabled = False
-                Select Case Allow_Access_Detail
+                Select Case ACN010.Allow_Access_Detail
                     Case "1"
                         tlStrpBttnSave.Enabled = False
                         tsmSave.Enabled = False

@@ -354,7 +354,7 @@ Partial Public Class frmACN010
     End Sub
 
     'Get Rules button event
-    Private Sub tlStrpBttnGetRules_Click(sender As System.Object, e As System.EventArgs) Handles tlStrpBttnGetRules.Click
+    Private Sub tlStrpBttnGetRules_Click(sender As System.Object, e As System.EventArgs) Handles tlStrpBttnGetRules.Click, tsmGetRules.Click
         Dim result As DialogResult
 
         If qtxtBxYr.Text.PadLeft(2, "0"c) <> strCurrentYear Then

@@ -771,7 +771,7 @@ Public Class frmMFSelect
         Call SortByAlpha()
     End Sub
 
-    Private Sub tsbSortbyDesc_Click(sender As Object, e As EventArgs) Handles tsbSortbyDesc.Click
+    Private Sub tsbSortbyDesc_Click(sender As Object, e As EventArgs) Handles tsbSortbyDesc.Click, ToolStripMenuItem1.Click
         SortByDesc()
     End Sub
 

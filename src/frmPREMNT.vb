@@ -25,7 +25,7 @@ Partial Public Class frmPREMNT
     ''' <remarks></remarks>
     Private Sub frmPREMNT_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         '*  Exit if user not allowed based on permission settings
-        If Allow_Access = False Then
+        If PREMNT.Allow_Access = False Then
             MessageBox.Show("You are not authorized to use this program!", "Preset Category Maintenance",
                             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' Close runs during Load, so Exit Sub is needed to skip the remaining setup.

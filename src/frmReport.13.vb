@@ -10,7 +10,7 @@ Partial Public Class frmReport
     ''' Loads the saved parameter presets for the report chosen in selTree by handing off to that
     ''' report's own routine.
     ''' </summary>
-    Private Sub RetrievePresetsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RetrievePresetsToolStripMenuItem.Click
+    Private Sub RetrievePresetsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RetrievePresetsToolStripMenuItem.Click, tlStrpBttnRetrieve.Click
 
         ' Clears any earlier message first, so it does not stay on screen beside the newly loaded
         ' presets.
@@ -214,7 +214,7 @@ Partial Public Class frmReport
         End Try
     End Sub
 
-    Private Sub ClearScreenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearScreenToolStripMenuItem.Click
+    Private Sub ClearScreenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearScreenToolStripMenuItem.Click, tlStrpBttnClear.Click
         CallClearField()
     End Sub
 

@@ -508,7 +508,7 @@ Partial Public Class frmReport
                 ' ClientSocket is read only after SetupComms has run with the task fields set
                 ' above. TaskInfo is then copied onto the proxy, and the command below is built
                 ' from that copy.
-                _MySocketProxy = ClientSocket
+                _MySocketProxy = TELTANORStartup.ClientSocket
                 _MySocketProxy.TaskInfo = _TaskInformation
 
                 Try

@@ -305,6 +305,15 @@ Partial Class frmReport
     ''' to all instances.
     ''' </summary>
     Public Shared holdJobScript(1) As String
+    ''' <summary>
+    ''' True while Submit runs, so a Submit reached through its own DoEvents wait does nothing.
+    ''' </summary>
+    Private j As Boolean
+    ''' <summary>
+    ''' The preset store that the Save and Retrieve routines write and read under PresetSystem.
+    ''' </summary>
+    Friend Preset As New TELTANORPreset
+    Friend PresetSystem As String = "QFINANCE"
     '----------------------------------------------
     '----------------------------------------------
 #End Region

@@ -288,6 +288,31 @@ Partial Public Class frmReport
     End Function
 
 
+    ''' <summary>
+    ''' Asks the GL server (command 39/01) whether a transaction of this type and number is on file
+    ''' for the district and year (blank: the signed-in ones). True when the server answers "not
+    ''' found" (status 4); otherwise False with the reason in strError.
+    ''' </summary>
+    Private Function CheckTNXDoesNotExist(ByVal socket As TELTANORSocketProxy, ByVal strType As String, ByVal strNumber As String, ByRef strError As String, ByVal strDistrict As String, ByVal strYear As String) As Boolean
+        If Trim(strDistrict) = "" Then strDistrict = UserDiNo
+        If Trim(strYear) = "" Then strYear = UserYear
+        socket.TaskInfo = New TELTANORSystem.ConstantsAndStructures.TELTANORDataStructures.ServerTaskInfo("GLD", "GLD", "GENERAL")
+        AddHandler EntryPoint._SocketCallBack.NotifyProcessCommand, AddressOf ProcessGLServerCommands
+        EntryPoint._SocketCallBack.Caching = MySocketCallBack.CACHING_MODE.NO_CACHING
+        booServerResponse = False
+        socket.SendCommand(New TELTANORSystem.ConstantsAndStructures.TELTANORDataStructures.ServerCommandInfo(socket.TaskInfo, "39", "01", "00", "N",
+                           strDistrict.PadLeft(2, "0"c) & strYear.PadLeft(2, "0"c) & GetFixedLengthString(strType, 2, " "c, True) & strNumber))
+        If ServerResponse(booServerResponse) Then
+            RemoveHandler EntryPoint._SocketCallBack.NotifyProcessCommand, AddressOf ProcessGLServerCommands
+            If Not booValidRecord Then Return True
+            strError = strType & " number " & strNumber & " already exists.  "
+        Else
+            strError = "No answer from the server for " & strType & " number " & strNumber & ".  "
+        End If
+        Return False
+    End Function
+
+
     Private Function CheckGLDAFTMN() As Boolean
         ' ValidateChildren raises validation on the child controls first, so values still being
         ' edited are applied before they are read.
@@ -699,6 +724,32 @@ Partial Public Class frmReport
         ' start.
         _IsSearching = False
         _IsProcessing = False
+    End Sub
+
+    ''' <summary>
+    ''' Handles the job server's replies to Submit. Each reply's text is added to the job script
+    ''' (View Job Script). Statuses 1 and 2 mean the server is still working: searching is over and
+    ''' Submit keeps waiting on _IsProcessing. Status 3 (submitted) or 4 (refused) is the answer: it
+    ''' is shown on the status line, both handlers are detached and both flags cleared, which ends
+    ''' Submit's wait.
+    ''' </summary>
+    Private Sub ProcessReport(ByVal sender As Object, ByRef MH As TELTANORSocketProxy.MessageHeaderNET, ByVal strInfo As String, ByVal ServerReqStatus As TELTANORSocketProxy.ServerRequestStatus)
+        ' The array keeps one unused slot at the end, as View Job Script reads up to UBound - 1.
+        ReDim Preserve holdJobScript(intJobScriptEntries + 1)
+        holdJobScript(intJobScriptEntries) = strInfo
+        intJobScriptEntries += 1
+
+        Select Case CInt(MH.strStatus)
+            Case 1, 2
+                _IsSearching = False
+                _IsProcessing = True
+            Case Else
+                RemoveHandler EntryPoint._SocketCallBack.NotifyProcessCommand, AddressOf ProcessReport
+                RemoveHandler EntryPoint._SocketCallBack.NotifyServerTimeout, AddressOf HandleTimeout
+                DisplayMsg(strInfo)
+                _IsSearching = False
+                _IsProcessing = False
+        End Select
     End Sub
 #End Region
 

@@ -15,6 +15,7 @@ Module modGlobal
     Friend SettingsTreeBold As Boolean
     Friend frmReportLocSize As String
     Friend frmMainLocSize As String
+    Friend booValidFile As Boolean
 
 
     ''' <summary>

@@ -55,7 +55,7 @@ Public Class ucBO0100
 
 #Region "Input Control Object events"
     Private Sub NumericKeyPressCheck(ByVal sender As System.Object, _
-                ByVal e As System.Windows.Forms.KeyPressEventArgs)
+                ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles qtbFY.KeyPress
         ' Allow only the 0-9 numbers and the backspace key (for correct input)
         If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
             ' Ignore the key press, allow only the 0-9 keys and the backspace key
@@ -87,7 +87,7 @@ Public Class ucBO0100
             ChoiceTable.Rows.Add(NewRow)  'add the row to master file table
             ' The second row and an editable combo exist only when the user may report on all
             ' districts.
-            If Allow_All_Districts Then
+            If BO0100.Allow_All_Districts Then
                 NewRow = ChoiceTable.NewRow()
                 NewRow.Item("Value") = "1"
                 NewRow.Item("Description") = "All Districts"
@@ -114,7 +114,7 @@ Public Class ucBO0100
             Else
                 qcbReportType.Focus()
             End If
-            frmReport.DisplayUserSec(UsersecString())
+            frmReport.DisplayUserSec(BO0100.UsersecString())
 
         Catch ex As Exception
             ' Errors are shown on the status line and not rethrown, so the panel still opens.

@@ -383,7 +383,7 @@ Public Class ucMFBankCodes
         Try
             ' Boxes are formatted before the selector reads them through SetupData.
             FormatNumericTextBoxes(sender, e)
-            Dim selectorForm As New frmMFSelect("user control", "bank codes", "")
+            Dim selectorForm As New frmMFSelect("user control", "bank code", "")
             selectorForm._frmReport = frmReport
             selectorForm._UCBankCodes = Me
             selectorForm.CurrDataTable = Me._currDataTable

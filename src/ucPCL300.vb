@@ -117,7 +117,7 @@ Public Class ucPCL300
         End With
         Return sb.ToString
     End Function
-    Private Sub NumericKeyPressCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles qtxtPayFrom.KeyPress, qtxtPayTo.KeyPress
         ' Anything outside '0' (48) to '9' (57) is rejected. The backspace check must come after
         ' this one so it can undo the rejection for code 8.
         If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then

@@ -110,7 +110,7 @@ Public Class ucPOBORDCS
 
         Return SBData.ToString
     End Function
-    Private Sub NumericKeyPressCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles qtbPORangeFrom.KeyPress, qtbPORangeTo.KeyPress, qtbVendorRangeFrom.KeyPress, qtbVendorRangeTo.KeyPress
         ' Lets through only the digits 0-9 (codes 48-57) and backspace (8).
         If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
             e.Handled = True

@@ -118,7 +118,7 @@ Public Class ucPOBORDOU
         Return sb.ToString
     End Function
 
-    Private Sub NumericKeyPressCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles qtbPORangeFrom.KeyPress, qtbPORangeTo.KeyPress, qtbVendorRangeFrom.KeyPress, qtbVendorRangeTo.KeyPress
         'this is a routine that handles the keypress event so that the user may only enter numbers in a text field
         'that has its KeyPress event set to this routine, to actually catch the entry, first
         'set the form's KeyPreview property to True.

@@ -189,7 +189,7 @@ Public Class ucPOR210
 
 #Region "Miscellaneous GUI routines..."
 
-    Private Sub NumericKeyPressCheck(sender As Object, e As KeyPressEventArgs)
+    Private Sub NumericKeyPressCheck(sender As Object, e As KeyPressEventArgs) Handles qmbDollarFrom1.KeyPress, qmbDollarTo1.KeyPress, qmbDollarFrom2.KeyPress, qmbDollarTo2.KeyPress, qmbDollarFrom3.KeyPress, qmbDollarTo3.KeyPress, qmbDollarFrom4.KeyPress, qmbDollarTo4.KeyPress
 
         Dim nKeyAsc As Integer
 
