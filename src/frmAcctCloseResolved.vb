@@ -134,10 +134,17 @@ Public Class frmAcctCloseResolved
         SaveCustomSettings.SaveFormSettings(Me, "")
     End Sub
 
+    Private Sub frmPDI_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        UnregisterEventDelegates()
+    End Sub
+
     Private Sub frmPDI_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The size values are used when no saved settings exist for this form.
         SaveCustomSettings.LoadFormSettings(Me, 999, 583, "")
         setUpStatusStrips()
+        ' After the status strips, which give the progress bar these handlers show.
+        RegisterEventDelegates()
+        SetupInternalAcct()
         SetupMenuIcons()
         SetupToolbar()
         FormatMainGrid()
@@ -532,6 +539,25 @@ Public Class frmAcctCloseResolved
         Return ""
     End Function
 
+    ''' <summary>
+    ''' Gives _InternalAcctControl the layout of the login district's accounts, so that it can take
+    ''' the delimiters out of the formatted accounts in the grid.
+    ''' </summary>
+    Private Sub SetupInternalAcct()
+        Dim intLoop1 As Integer
+        With _InternalAcctControl
+            .ClearAcctInfo()
+            .FldCount = objDistrict.AcNoFields
+            For intLoop1 = 0 To objDistrict.AcNoFields - 1
+                .FldLen(intLoop1) = objDistrict.AcFieldLen(intLoop1)
+                .FldDelimiter(intLoop1) = CChar(objDistrict.AcFieldDelim(intLoop1))
+                ' Only field type "A" is alphanumeric; every other type is numeric.
+                .FldNumeric(intLoop1) = UCase(objDistrict.AcFieldType(intLoop1)) <> "A"
+            Next
+            .Setup()
+        End With
+    End Sub
+
     Private Sub EnableDisableMenu()
 
     End Sub
@@ -548,6 +574,22 @@ Public Class frmAcctCloseResolved
 
     Friend Sub DisplayMsg(msg As String)
         _SSManager.setStatusMessage(msg)
+    End Sub
+
+    Private Sub RegisterEventDelegates()
+        ' StartProgress stays attached until a run starts; StartProgressInStatusBar then swaps in
+        ' the Progress and CloseProgress handlers.
+        AddHandler EntryPoint._ServerStatusCallBack.StartProgress, AddressOf StartProgressInStatusBar
+    End Sub
+
+    ''' <summary>
+    ''' A new instance of this form is shown for each verified list, so its handlers are taken off
+    ''' the program-wide callback when it closes.
+    ''' </summary>
+    Private Sub UnregisterEventDelegates()
+        RemoveHandler EntryPoint._ServerStatusCallBack.StartProgress, AddressOf StartProgressInStatusBar
+        RemoveHandler EntryPoint._ServerStatusCallBack.Progress, AddressOf UpdateProgressinStatusBar
+        RemoveHandler EntryPoint._ServerStatusCallBack.CloseProgress, AddressOf CloseProgressInStatusBar
     End Sub
 
     Private Sub UpdateProgressinStatusBar(sender As Object, progress As Integer, msg As String)

@@ -1,4 +1,4 @@
-Imports QSSSystem.Databases.GLDSYS
+Imports TELTANORSystem.Databases.GLDSYS
 Imports QSSSystem.QSSNetBase
 Public Class ucGLIC55
     Private _CurrentTextBox As Integer = 1
@@ -16,7 +16,7 @@ Public Class ucGLIC55
         If Not _GotRules Then
             If Declarations.dctGLDICRules IsNot Nothing Then
                 Dim tmpRules As M_IC_RULE = Nothing
-                For Each masterfileEntry As KeyValuePair(Of String, QSSSystem.QSSNetBase.IMasterfileRetriever) In Declarations.dctGLDICRules
+                For Each masterfileEntry As KeyValuePair(Of String, TELTANORSystem.TELTANORNetBase.IMasterfileRetriever) In Declarations.dctGLDICRules
                     Try
                         tmpRules = CType(masterfileEntry.Value, M_IC_RULE)
                         ' Add throws on a repeated ID, and the catch skips it, so the first entry
