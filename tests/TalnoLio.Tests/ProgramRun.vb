@@ -1,0 +1,118 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports TalnoLio
+
+''' <summary>
+''' Starts the program through EntryPoint.main, as its exe does, and runs a test's steps inside the
+''' program's message loop once the expected first screen shows; then ends that loop.
+''' </summary>
+Friend Module ProgramRun
+    ''' <summary>The stand-ins' work folder (job queue, presets, settings) for this test run.</summary>
+    Friend ReadOnly WorkFolder As String = NewWorkFolder()
+
+    Private Function NewWorkFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "talnolio-tests-" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(folder)
+        Environment.SetEnvironmentVariable("TALNOLIO_STUB_DIR", folder)
+        Environment.SetEnvironmentVariable("MONO_IOMAP", "all")
+        Return folder
+    End Function
+
+    ''' <summary>
+    ''' Runs main with the command line in a new application domain (each start of the program gets a
+    ''' fresh process state, as the exe does), then steps(screen) on the first visible form of type T.
+    ''' steps must be a Shared method.
+    ''' </summary>
+    Friend Sub Run(Of T As Form)(ByVal commandLine As String, ByVal steps As Action(Of T))
+        Dim domain As AppDomain = AppDomain.CreateDomain("program", Nothing, AppDomain.CurrentDomain.SetupInformation)
+        Try
+            Dim runner As DomainRunner = CType(domain.CreateInstanceAndUnwrap(GetType(DomainRunner).Assembly.FullName, GetType(DomainRunner).FullName), DomainRunner)
+            Dim failure As String = runner.Start(Of T)(commandLine, steps)
+            If failure IsNot Nothing Then Throw New Exception(failure)
+        Finally
+            AppDomain.Unload(domain)
+        End Try
+    End Sub
+
+    Friend Class DomainRunner
+        Inherits MarshalByRefObject
+        Public Function Start(Of T As Form)(ByVal commandLine As String, ByVal steps As Action(Of T)) As String
+            Try
+                RunHere(commandLine, steps)
+                Return Nothing
+            Catch ex As Exception
+                Return ex.ToString()
+            End Try
+        End Function
+    End Class
+
+    Private Sub RunHere(Of T As Form)(ByVal commandLine As String, ByVal steps As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim ran As Boolean = False
+        Dim started As Date = Now
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim screen As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If screen Is Nothing AndAlso (Now - started).TotalSeconds < 60 Then Return
+                timer.Stop()
+                Try
+                    If screen Is Nothing Then Throw New TimeoutException(GetType(T).Name & " did not show")
+                    ran = True
+                    steps(screen)
+                Catch ex As Exception
+                    failure = ex
+                End Try
+                Application.ExitThread()
+            End Sub
+        timer.Start()
+        Dim args As String() = If(commandLine = "", New String() {}, commandLine.Split(" "c))
+        EntryPoint.main(args)
+        timer.Dispose()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        If Not ran Then Throw New Exception("the program ended before its screen showed")
+    End Sub
+
+    ''' <summary>Pumps messages for the given time.</summary>
+    Friend Sub Pump(ByVal milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>The text of the message label in the form's lower status strip.</summary>
+    Friend Function StatusMessage(ByVal screen As Form) As String
+        For Each strip As StatusStrip In screen.Controls.OfType(Of StatusStrip)()
+            Dim found As ToolStripItem() = strip.Items.Find("tslStatusMessage", False)
+            If found.Length > 0 Then Return found(0).Text
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The requests the stand-in job server has queued so far.</summary>
+    Friend Function JobQueue() As String()
+        Dim queueFile As String = Path.Combine(WorkFolder, "jobqueue.txt")
+        If Not File.Exists(queueFile) Then Return New String() {}
+        Return File.ReadAllLines(queueFile)
+    End Function
+
+    ''' <summary>Answers the next modal message box with its default button; returns a list that gets its text.</summary>
+    Friend Function AnswerNextMessageBox() As List(Of String)
+        Dim texts As New List(Of String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If f.Modal AndAlso f.AcceptButton IsNot Nothing Then
+                        texts.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                        timer.Stop()
+                        f.AcceptButton.PerformClick()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Return texts
+    End Function
+End Module
