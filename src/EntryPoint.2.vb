@@ -57,7 +57,7 @@ Partial Module EntryPoint
             TELTANORGlobal.CmdLineDictionary.Add("launchtype", "")
             TELTANORGlobal.CmdLineDictionary.Add("modopt", "")
             TELTANORGlobal.CmdLineDictionary.Add("target", "")
-            TELTANORGlobal.CmdLineDictionary.Add("input-File-orig", "")
+            TELTANORGlobal.CmdLineDictionary.Add("input-file-orig", "")
             TELTANORGlobal.CmdLineDictionary.Add("desc", "")
 
         End If

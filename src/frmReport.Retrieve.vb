@@ -6,7 +6,8 @@ Partial Public Class frmReport
     ' stores, under the same report id, into the same fields. When GetBulkTags returns False no
     ' preset exists and every field keeps its current value. Dates are put back through
     ' DateOnScreen, which also ticks the check box of a picker that shows one; a blank date
-    ' clears the picker.
+    ' clears the picker. A district combo, and the fields that security locks, are only restored
+    ' while enabled, so a preset never moves a user off the district or options the panel allows.
 
     ''' <summary>
     ''' Reads back what SaveBTR100 (frmReport.8.vb) stores. The three combos were stored as the
@@ -62,6 +63,8 @@ Partial Public Class frmReport
     End Sub
 
     Private Sub RetrievePCL500()
+        ' The print option goes back before the extract dates, so its change handler has enabled
+        ' or disabled the dates before they are set.
         If Preset.GetBulkTags(PresetSystem, "PCL500", "00", "0001") Then
             Dim str As String
             With PCL500
@@ -630,6 +633,8 @@ Partial Public Class frmReport
     End Sub
 
     Private Sub RetrieveGLIA00()
+        ' The district combo is only restored while it is enabled: a user limited to the log-on
+        ' district keeps it.
         If Preset.GetBulkTags(PresetSystem, "GLIA00", "00", "0001") Then
             Dim str As String
             With GLIA00
@@ -683,6 +688,8 @@ Partial Public Class frmReport
     End Sub
 
     Private Sub RetrieveRFQ300()
+        ' The main keys go back first: their change handlers copy them into the request fields,
+        ' which are then set to their stored values.
         If Preset.GetBulkTags(PresetSystem, "RFQ300", "00", "0001") Then
             With RFQ300
                 .qtxtReqMain.Text = Preset.BulkTagsValue("ReqMain", "")
@@ -903,6 +910,7 @@ Partial Public Class frmReport
     End Sub
 
     Private Sub RetrieveACN100()
+        ' The year is only restored while its box is enabled, as in RetrieveUTRCOA.
         If Preset.GetBulkTags(PresetSystem, "ACN100", "00", "0001") Then
             Dim str As String
             With ACN100
@@ -928,6 +936,8 @@ Partial Public Class frmReport
     End Sub
 
     Private Sub RetrieveACN200()
+        ' The year and the area boxes that security locks are only restored while enabled, so a
+        ' preset never ticks an area the user may not convert.
         If Preset.GetBulkTags(PresetSystem, "ACN200", "00", "0001") Then
             With ACN200
                 .qtxtReportTitle.Text = Preset.BulkTagsValue("RepTitle", "")
@@ -1038,6 +1048,7 @@ Partial Public Class frmReport
     End Sub
 
     Private Sub RetrieveAPFLOAT()
+        ' The transfer box goes back before the transfer fields that its change handler enables.
         If Preset.GetBulkTags(PresetSystem, "APFLOAT", "00", "0001") Then
             Dim str As String
             With APFLOAT
@@ -1059,6 +1070,8 @@ Partial Public Class frmReport
     End Sub
 
     Private Sub RetrieveRQR930()
+        ' The reset option is only restored while enabled, so a preset never switches on a reset
+        ' the user may not run.
         If Preset.GetBulkTags(PresetSystem, "RQR930", "00", "0001") Then
             With RQR930
                 .qtxtBxRpTitle.Text = Preset.BulkTagsValue("RepTitle", "")

@@ -702,8 +702,6 @@ Partial Public Class frmReport
     End Sub
 
     Sub SavePCL500()
-        ' The print option comes before the extract dates, so on the way back its change handler
-        ' has enabled or disabled the dates before they are set.
         With PCL500
             Call Preset.AddBulkTagValue("ReptName", .qtxtReportName.Text)
             Call Preset.AddBulkTagValue("SelAccts", .qcboSelAccts.SelectedIndex.ToString)
@@ -1196,8 +1194,6 @@ Partial Public Class frmReport
     End Sub
 
     Sub SaveGLIA00()
-        ' The district combo is only restored while it is enabled: a user limited to the log-on
-        ' district keeps it.
         With GLIA00
             Call Preset.AddBulkTagValue("District", .qcboDistrict.Text)
             Call Preset.AddBulkTagValue("DateFrom", getCCYYMMDDStringFromDate(.qdatFromDate.DateOnScreen, True))
@@ -1238,9 +1234,7 @@ Partial Public Class frmReport
     End Sub
 
     Sub SaveRFQ300()
-        ' The main keys go first: their change handlers copy them into the request fields, which
-        ' are then stored as they stand. The vendor list combo only fills the vendor fields, which
-        ' are stored themselves.
+        ' The vendor list combo only fills the vendor fields, which are stored themselves.
         With RFQ300
             Call Preset.AddBulkTagValue("ReqMain", .qtxtReqMain.Text)
             Call Preset.AddBulkTagValue("POMain", .qtxtPOMain.Text)
@@ -1442,8 +1436,7 @@ Partial Public Class frmReport
     End Sub
 
     Sub SaveACN100()
-        ' The year is only restored while its box is enabled, as in RetrieveUTRCOA. The conversion
-        ' ids go in box by box.
+        ' The conversion ids go in box by box.
         With ACN100
             Call Preset.AddBulkTagValue("RepTitle", .qtxtReportTitle.Text)
             Call Preset.AddBulkTagValue("FY", .qtxtBxYr.Text)
@@ -1466,8 +1459,6 @@ Partial Public Class frmReport
     End Sub
 
     Sub SaveACN200()
-        ' The year and the area boxes that security locks are only restored while enabled, so a
-        ' preset never ticks an area the user may not convert.
         With ACN200
             Call Preset.AddBulkTagValue("RepTitle", .qtxtReportTitle.Text)
             Call Preset.AddBulkTagValue("FY", .qtxtBxYr.Text)
@@ -1560,7 +1551,6 @@ Partial Public Class frmReport
     End Sub
 
     Sub SaveAPFLOAT()
-        ' The transfer box comes before the transfer fields that its change handler enables.
         With APFLOAT
             Call Preset.AddBulkTagValue("RepTitle", .qtxtBxRpTitle.Text)
             Call Preset.AddBulkTagValue("DateFrom", getCCYYMMDDStringFromDate(.qdateDateFrom.DateOnScreen, True))
@@ -1575,8 +1565,6 @@ Partial Public Class frmReport
     End Sub
 
     Sub SaveRQR930()
-        ' The reset option is only restored while enabled, so a preset never switches on a reset
-        ' the user may not run.
         With RQR930
             Call Preset.AddBulkTagValue("RepTitle", .qtxtBxRpTitle.Text)
             Call Preset.AddBulkTagValue("District", .qcboDistrict.Text)

@@ -90,7 +90,7 @@ Public Class ucDistricts
 
             'Now, use the collection to load the selected lstbx...
             For Each itmX In colDistricts
-                intIndex = Me.qlstBxFrom.FindString(itmX.ToString & " - ")
+                intIndex = Me.qlstBxFrom.FindString(ZeroPad(CInt(itmX), 2) & " - ")
                 If intIndex <> ListBox.NoMatches Then
                     Me.qlstBxTo.Items.Add(Me.qlstBxFrom.Items.Item(intIndex))
                 End If

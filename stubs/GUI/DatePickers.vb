@@ -94,6 +94,21 @@ Namespace TELTANORSystem.GUI.Controls
             ShowDate()
         End Sub
 
+        ''' <summary>The date as shown, empty while cleared; blank text clears, date text sets that date.</summary>
+        Public Overrides Property Text As String
+            Get
+                If IsBlank Then Return ""
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                If value Is Nothing OrElse value.Trim = "" Then
+                    ClearDate()
+                Else
+                    SetDate(Date.Parse(value))
+                End If
+            End Set
+        End Property
+
         ''' <summary>True while the picker shows no date.</summary>
         Protected ReadOnly Property IsBlank As Boolean
             Get
