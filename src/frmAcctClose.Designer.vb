@@ -182,7 +182,7 @@ Partial Class frmAcctClose
                     Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.grdAccounts.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.grdAccounts.Editable = True
-        Me.grdAccounts.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
+        Me.grdAccounts.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnKeystrokeOrF2
         Me.grdAccounts.Location = New System.Drawing.Point(615, 134)
         Me.grdAccounts.Name = "grdAccounts"
         Me.grdAccounts.RowHeadersWidth = 25
