@@ -21,13 +21,22 @@ Friend Module ProgramRun
     ''' <summary>
     ''' Runs main with the command line in a new application domain (each start of the program gets a
     ''' fresh process state, as the exe does), then steps(screen) on the first visible form of type T.
-    ''' steps must be a Shared method.
+    ''' steps must be a Shared method (a delegate that crosses application domains).
     ''' </summary>
     Friend Sub Run(Of T As Form)(ByVal commandLine As String, ByVal steps As Action(Of T))
+        RunInNewDomain(Of T)(commandLine, steps, Nothing)
+    End Sub
+
+    ''' <summary>As Run, with values handed to the Shared method steps(screen, values).</summary>
+    Friend Sub Run(Of T As Form)(ByVal commandLine As String, ByVal steps As Action(Of T, String()), ByVal ParamArray values As String())
+        RunInNewDomain(Of T)(commandLine, steps, values)
+    End Sub
+
+    Private Sub RunInNewDomain(Of T As Form)(ByVal commandLine As String, ByVal steps As [Delegate], ByVal values As String())
         Dim domain As AppDomain = AppDomain.CreateDomain("program", Nothing, AppDomain.CurrentDomain.SetupInformation)
         Try
             Dim runner As DomainRunner = CType(domain.CreateInstanceAndUnwrap(GetType(DomainRunner).Assembly.FullName, GetType(DomainRunner).FullName), DomainRunner)
-            Dim failure As String = runner.Start(Of T)(commandLine, steps)
+            Dim failure As String = runner.Start(Of T)(commandLine, steps, values)
             If failure IsNot Nothing Then Throw New Exception(failure)
         Finally
             AppDomain.Unload(domain)
@@ -36,10 +45,12 @@ Friend Module ProgramRun
 
     Friend Class DomainRunner
         Inherits MarshalByRefObject
-        Public Function Start(Of T As Form)(ByVal commandLine As String, ByVal steps As Action(Of T)) As String
+        Public Function Start(Of T As Form)(ByVal commandLine As String, ByVal steps As [Delegate], ByVal values As String()) As String
             Try
-                RunHere(commandLine, steps)
+                RunHere(Of T)(commandLine, Sub(screen) If values Is Nothing Then steps.DynamicInvoke(screen) Else steps.DynamicInvoke(screen, values))
                 Return Nothing
+            Catch ex As Reflection.TargetInvocationException
+                Return ex.InnerException.ToString()
             Catch ex As Exception
                 Return ex.ToString()
             End Try
@@ -60,6 +71,8 @@ Friend Module ProgramRun
                     If screen Is Nothing Then Throw New TimeoutException(GetType(T).Name & " did not show")
                     ran = True
                     steps(screen)
+                Catch ex As Reflection.TargetInvocationException
+                    failure = ex.InnerException
                 Catch ex As Exception
                     failure = ex
                 End Try
