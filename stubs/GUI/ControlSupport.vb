@@ -7,7 +7,7 @@ Namespace TELTANORSystem.GUI.Controls
 
     Friend Module ControlSupport
         ''' <summary>The date a cleared date picker holds: DateOnScreen gives it back for "no date".</summary>
-        Friend ReadOnly ZeroDate As Date = #12/31/1999#
+        Friend ReadOnly ZeroDate As Date = #12/31/1899#
     End Module
 
     ''' <summary>

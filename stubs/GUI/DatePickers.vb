@@ -1,5 +1,5 @@
 ' Stand-in for the maker's control library: the framework's date pickers. A picker can be cleared
-' (ClearDate): it then shows no date, and DateOnScreen gives ZERO_DATE (12/31/1999), the value the
+' (ClearDate): it then shows no date, and DateOnScreen gives ZERO_DATE (12/31/1899), the value the
 ' program's checks and request builders test for "no date entered".
 Imports TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations
 
@@ -187,7 +187,7 @@ Namespace TELTANORSystem.GUI.Controls
             _look = New EditLook(Me)
         End Sub
 
-        ''' <summary>The date a cleared picker gives: 12/31/1999.</summary>
+        ''' <summary>The date a cleared picker gives: 12/31/1899.</summary>
         Public Shared ReadOnly Property ZERO_DATE As Date
             Get
                 Return ZeroDate
