@@ -67,16 +67,26 @@ Friend Module ProgramRun
                 Dim screen As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                 If screen Is Nothing AndAlso (Now - started).TotalSeconds < 60 Then Return
                 timer.Stop()
-                Try
-                    If screen Is Nothing Then Throw New TimeoutException(GetType(T).Name & " did not show")
-                    ran = True
-                    steps(screen)
-                Catch ex As Reflection.TargetInvocationException
-                    failure = ex.InnerException
-                Catch ex As Exception
-                    failure = ex
-                End Try
-                Application.ExitThread()
+                ' The screen is visible while its panel may still be loading inside a wait loop of
+                ' its own (Application.DoEvents until a server reply); a tick runs in that loop too.
+                ' The steps start when the program's own message loop is idle (Mono raises Idle
+                ' there, never in DoEvents), else the loading ends after them and its DoEvents
+                ' takes away the quit message that ExitThread posts, and main never returns.
+                Dim whenIdle As EventHandler = Nothing
+                whenIdle = Sub()
+                               RemoveHandler Application.Idle, whenIdle
+                               Try
+                                   If screen Is Nothing Then Throw New TimeoutException(GetType(T).Name & " did not show")
+                                   ran = True
+                                   steps(screen)
+                               Catch ex As Reflection.TargetInvocationException
+                                   failure = ex.InnerException
+                               Catch ex As Exception
+                                   failure = ex
+                               End Try
+                               Application.ExitThread()
+                           End Sub
+                AddHandler Application.Idle, whenIdle
             End Sub
         timer.Start()
         Dim args As String() = If(commandLine = "", New String() {}, commandLine.Split(" "c))
@@ -119,7 +129,9 @@ Friend Module ProgramRun
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If f.Modal AndAlso f.AcceptButton IsNot Nothing Then
-                        texts.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                        ' Mono's MessageBox draws its message itself (field msgbox_text); no control holds it.
+                        Dim drawn As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                        texts.Add(If(drawn Is Nothing, "", CStr(drawn.GetValue(f)) & " ") & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
                         timer.Stop()
                         f.AcceptButton.PerformClick()
                     End If

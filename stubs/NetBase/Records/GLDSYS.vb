@@ -114,7 +114,7 @@ Namespace TELTANORSystem.Databases.GLDSYS
         End Sub
     End Class
 
-    ''' <summary>Account field master, 52 characters: FieldId 1-4, FieldMnemonic 5-8, FieldName 9-38, FieldNameShort 39-50, FieldSize 51-52.</summary>
+    ''' <summary>Account field master, 50 characters: FieldId 1-4, FieldMnemonic 5-6, FieldName 7-36, FieldNameShort 37-48, FieldSize 49-50.</summary>
     Public Class M_FIELD_MASTER
         Inherits FixedWidthRecord(Of M_FIELD_MASTER)
 
@@ -126,7 +126,7 @@ Namespace TELTANORSystem.Databases.GLDSYS
 
         Friend Overrides Sub Read(ByVal reader As RecordReader)
             FieldId = reader.Text(4)
-            FieldMnemonic = reader.Text(4)
+            FieldMnemonic = reader.Text(2)
             FieldName = reader.Text(30)
             FieldNameShort = reader.Text(12)
             FieldSize = reader.Number(2)
@@ -134,7 +134,7 @@ Namespace TELTANORSystem.Databases.GLDSYS
 
         Friend Overrides Sub Write(ByVal writer As RecordWriter)
             writer.Text(FieldId, 4)
-            writer.Text(FieldMnemonic, 4)
+            writer.Text(FieldMnemonic, 2)
             writer.Text(FieldName, 30)
             writer.Text(FieldNameShort, 12)
             writer.Number(FieldSize, 2)
@@ -194,7 +194,7 @@ Namespace TELTANORSystem.Databases.GLDSYS
         Friend Overrides Sub Read(ByVal reader As RecordReader)
             MsgDist = reader.Text(2)
             MsgType = reader.Text(2)
-            MsgId = reader.Text(8)
+            MsgId = reader.Text(8).TrimEnd()
             For i As Integer = 0 To LINES - 1
                 _MsgTxt(i) = reader.Text(LINE_LENGTH)
             Next
