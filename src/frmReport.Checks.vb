@@ -240,8 +240,9 @@ Partial Public Class frmReport
                 .qtbImportFile.Focus()
                 CheckAPPV10 = False
             ElseIf .rdoReportAndUpdate.Checked AndAlso Not TalnoLio.APPV10.Allow_Update Then
-                DisplayMsg("You are not allowed to update.")
+                ' Focus first: leaving the import file box checks the file again and clears the message.
                 .rdoReportOnly.Focus()
+                DisplayMsg("You are not allowed to update.")
                 CheckAPPV10 = False
             End If
         End With
@@ -275,24 +276,45 @@ Partial Public Class frmReport
     End Function
 
     ''' <summary>
-    ''' Serves APY250RA. The panel has no fields to check.
+    ''' Serves APY250RA. As WARBRDSC: dates in order, then the warrant range (GetData zero-fills it).
     ''' </summary>
     Private Function CheckAPY250() As Boolean
         CheckAPY250 = True
+        With APY250
+            If Not CheckGenericRange(.qdatFrom, .qdatTo) Then
+                CheckAPY250 = False
+            ElseIf Not CheckNumberRange(.qtxtFrom, .qtxtTo, "Warrant") Then
+                CheckAPY250 = False
+            End If
+        End With
     End Function
 
     ''' <summary>
-    ''' The panel has no fields to check.
+    ''' As WARBRDOU: the warrant range (GetData zero-fills it), then dates in order.
     ''' </summary>
     Private Function CheckAPY250LH() As Boolean
         CheckAPY250LH = True
+        With APY250LH
+            If Not CheckNumberRange(.qtxtFrom, .qtxtTo, "Warrant") Then
+                CheckAPY250LH = False
+            ElseIf Not CheckGenericRange(.qdatFrom, .qdatTo) Then
+                CheckAPY250LH = False
+            End If
+        End With
     End Function
 
     ''' <summary>
-    ''' The panel has no fields to check.
+    ''' As WARBRDOU: the warrant range (GetData zero-fills it), then dates in order.
     ''' </summary>
     Private Function CheckAPY250OU() As Boolean
         CheckAPY250OU = True
+        With APY250OU
+            If Not CheckNumberRange(.qtxtFrom, .qtxtTo, "Warrant") Then
+                CheckAPY250OU = False
+            ElseIf Not CheckGenericRange(.qdatFrom, .qdatTo) Then
+                CheckAPY250OU = False
+            End If
+        End With
     End Function
 
     ''' <summary>
@@ -330,10 +352,17 @@ Partial Public Class frmReport
     End Function
 
     ''' <summary>
-    ''' The panel has no fields to check.
+    ''' As WARBRDSC: dates in order, then the warrant range (GetData zero-fills it).
     ''' </summary>
     Private Function CheckAPY900() As Boolean
         CheckAPY900 = True
+        With APY900
+            If Not CheckGenericRange(.qdatFrom, .qdatTo) Then
+                CheckAPY900 = False
+            ElseIf Not CheckNumberRange(.qtxtFrom, .qtxtTo, "Warrant") Then
+                CheckAPY900 = False
+            End If
+        End With
     End Function
 
     ''' <summary>
@@ -578,20 +607,22 @@ Partial Public Class frmReport
     Private Function CheckEOMFINLU() As Boolean
         CheckEOMFINLU = True
         With EOMFINLU
+            ' Focus moves before the message: leaving the year or month box clears the message
+            ' (the panel's Validating handlers).
             If Trim(.qtxtYear.Text) = "" Then
-                DisplayMsg("Fiscal Year can't be blank")
                 .qtxtYear.Focus()
+                DisplayMsg("Fiscal Year can't be blank")
                 CheckEOMFINLU = False
             ElseIf Not CheckDigitsField(.qtxtYear, "Fiscal Year") Then
                 CheckEOMFINLU = False
             ElseIf Trim(.qtxtMonth.Text) = "" Then
-                DisplayMsg("Calendar Month can't be blank")
                 .qtxtMonth.Focus()
+                DisplayMsg("Calendar Month can't be blank")
                 CheckEOMFINLU = False
             ElseIf Not IsAllDigits(Trim(.qtxtMonth.Text)) OrElse CInt(Trim(.qtxtMonth.Text)) < 1 _
                     OrElse CInt(Trim(.qtxtMonth.Text)) > 12 Then
-                DisplayMsg("Calendar Month must be between 1 and 12")
                 .qtxtMonth.Focus()
+                DisplayMsg("Calendar Month must be between 1 and 12")
                 CheckEOMFINLU = False
             ElseIf Not CheckGenericRange(.qdateDateFrom, .qdateDateTo) Then
                 CheckEOMFINLU = False

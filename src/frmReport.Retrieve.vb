@@ -405,7 +405,6 @@ Partial Public Class frmReport
         If Preset.GetBulkTags(PresetSystem, "APY485", "00", "0001") Then
             With APY485
                 .qtxtFileName.Text = Preset.BulkTagsValue("FileName", "")
-                .qtxtPrefix.Text = Preset.BulkTagsValue("Prefix", "")
             End With
         End If
     End Sub

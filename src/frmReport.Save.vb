@@ -980,10 +980,10 @@ Partial Public Class frmReport
     End Sub
 
     Sub SaveAPY485()
-        ' APY485, APY255 and APYOPC share this saver, and so the one APY485 preset.
+        ' APY485, APY255 and APYOPC share this saver, and so the one APY485 preset. The prefix is
+        ' each code's own (set on load), so it is not stored.
         With APY485
             Call Preset.AddBulkTagValue("FileName", .qtxtFileName.Text)
-            Call Preset.AddBulkTagValue("Prefix", .qtxtPrefix.Text)
         End With
 
         Call Preset.SaveBulkTags(PresetSystem, "APY485", "00", "0001")
