@@ -243,7 +243,8 @@ Partial Public Class frmReport
             ' An existing batch must be picked from the list. A missing selection stops the checks
             ' before the PV step.
             If APKE00.rbBatch_Existing.Checked Then
-                If APKE00.qcbBatches.SelectedValue Is Nothing Then
+                ' The list's blank first row has a null value (DBNull), which is no batch either.
+                If APKE00.qcbBatches.SelectedValue Is Nothing OrElse IsDBNull(APKE00.qcbBatches.SelectedValue) Then
                     strMessage += "Batch number required if '3 - Existing' is selected.  "
                     CheckAPKE00 = False
                     APKE00.qcbBatches.Focus()

@@ -47,7 +47,7 @@ Public Class ucEOMFINLU
         Else
             STB.Append((CInt(qtxtMonth.Text) + 6).ToString.PadLeft(2, "0"c))
         End If
-        STB.Append(AbbrFromMonth(qtxtMonth.Text))
+        STB.Append(AbbrFromMonth(qtxtMonth.Text.PadLeft(2, "0"c)))
         STB.Append(qtxtMonth.Text.PadLeft(2, "0"c))
         STB.Append(getCCYYMMDDStringFromDate(ctrl.qdateDateFrom.DateOnScreen, False))
         STB.Append(getCCYYMMDDStringFromDate(ctrl.qdateDateTo.DateOnScreen, False))
