@@ -67,6 +67,15 @@ Friend Module ProgramRun
                 Dim screen As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                 If screen Is Nothing AndAlso (Now - started).TotalSeconds < 60 Then Return
                 timer.Stop()
+                If screen Is Nothing Then
+                    ' A box the start left open holds its own loop, where Idle never comes: close it.
+                    failure = New TimeoutException(GetType(T).Name & " did not show")
+                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                        box.Close()
+                    Next
+                    Application.ExitThread()
+                    Return
+                End If
                 ' The screen is visible while its panel may still be loading inside a wait loop of
                 ' its own (Application.DoEvents until a server reply); a tick runs in that loop too.
                 ' The steps start when the program's own message loop is idle (Mono raises Idle
@@ -76,7 +85,6 @@ Friend Module ProgramRun
                 whenIdle = Sub()
                                RemoveHandler Application.Idle, whenIdle
                                Try
-                                   If screen Is Nothing Then Throw New TimeoutException(GetType(T).Name & " did not show")
                                    ran = True
                                    steps(screen)
                                Catch ex As Reflection.TargetInvocationException
