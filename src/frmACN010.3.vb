@@ -607,7 +607,13 @@ Partial Public Class frmACN010
                         ' record for them.
                         .Item("Record Changed", intCtr).Value = "Delete"
 
-                        .Rows(intCtr).Visible = False
+                        ' Mono hides no row at the currency manager's position, suspended or not, so the current
+                        ' cell moves to another shown row first; the only row left stays shown until the save.
+                        Dim otherRow As DataGridViewRow = .Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) r.Visible AndAlso r.Index <> intCtr)
+                        If otherRow IsNot Nothing Then
+                            .CurrentCell = otherRow.Cells(1)
+                            .Rows(intCtr).Visible = False
+                        End If
 
                         cm.ResumeBinding()
 
@@ -645,7 +651,13 @@ Partial Public Class frmACN010
 
                         .Item("Record Changed", intCtr).Value = "Delete"
 
-                        .Rows(intCtr).Visible = False
+                        ' Mono hides no row at the currency manager's position, suspended or not, so the current
+                        ' cell moves to another shown row first; the only row left stays shown until the save.
+                        Dim otherRow As DataGridViewRow = .Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) r.Visible AndAlso r.Index <> intCtr)
+                        If otherRow IsNot Nothing Then
+                            .CurrentCell = otherRow.Cells(1)
+                            .Rows(intCtr).Visible = False
+                        End If
 
                         cm.ResumeBinding()
 
@@ -657,7 +669,8 @@ Partial Public Class frmACN010
                         ' The detail lines are reloaded for whichever row becomes current. The
                         ' whole grid is reloaded when no row is current.
                         If .RowCount > 0 Then
-                            .CurrentCell = .FirstDisplayedCell
+                            ' Mono's FirstDisplayedCell is never set (Nothing): the row made current above stays current.
+                            If .FirstDisplayedCell IsNot Nothing Then .CurrentCell = .FirstDisplayedCell
 
                             If .RowIndex <> -1 Then
                                 LoadDetailLines(.RowIndex)

@@ -345,7 +345,9 @@ Partial Public Class frmACN010
     Private Sub grdHeader_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdHeader.CellValidated
         If e.ColumnIndex = 0 Then
             Try
-                If grdHeader.Item(0, e.RowIndex).Value IsNot Nothing Then
+                ' Written back only when the case changes: under Mono each write re-sorts the bound rows
+                ' while the grid is still in the cell, which leaves the grid pointing at another row.
+                If grdHeader.Item(0, e.RowIndex).Value IsNot Nothing AndAlso grdHeader.Item(0, e.RowIndex).Value.ToString <> grdHeader.Item(0, e.RowIndex).Value.ToString.ToUpper Then
                     grdHeader.Item(0, e.RowIndex).Value = grdHeader.Item(0, e.RowIndex).Value.ToString.ToUpper
                 End If
             Catch ex As Exception

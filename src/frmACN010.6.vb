@@ -123,6 +123,9 @@ Partial Public Class frmACN010
 
         ' The old rows are cleared and intRowIndex is reset to -1 (no row selected) before the
         ' request, so replies are added to an empty table.
+        ' Under Mono a grid whose current cell is being edited loses rows when its table is cleared and
+        ' filled again, so the grid lets go of its current cell first.
+        grdAccountFrom.CurrentCell = Nothing
         dtDetails.Rows.Clear()
         LoadGrid()
         intRowIndex = -1

@@ -343,7 +343,7 @@ Partial Class frmACN010
         DataGridViewCellStyle11.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.grdHeader.DefaultCellStyle = DataGridViewCellStyle11
         Me.grdHeader.Editable = True
-        Me.grdHeader.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
+        Me.grdHeader.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnKeystrokeOrF2
         Me.grdHeader.FileSaveLocation = ""
         Me.grdHeader.GlobalGLDSYSDistrict = Nothing
         Me.grdHeader.GridBold = False

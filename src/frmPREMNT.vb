@@ -306,6 +306,9 @@ Partial Public Class frmPREMNT
         ' The grid is reloaded and rebuilt after saving. This drops the A/U/D flags and makes
         ' the codes of newly saved rows read-only.
         GetPresetRecords()
+        ' Under Mono a grid whose columns are cleared while it has a current cell looks for that cell in
+        ' rows it no longer has, so the grid lets go of its current cell first.
+        qgrdPreset.CurrentCell = Nothing
         SetupGridSettings()
 
         _IsDirty = False
@@ -518,6 +521,10 @@ Partial Public Class frmPREMNT
                 ' DataGridView will not hide the row that holds the current cell, so the
                 ' current cell is cleared first.
                 qgrdPreset.CurrentCell = Nothing
+                ' Mono also refuses the row at the currency manager's position, so another shown row is made
+                ' current first.
+                Dim otherRow As DataGridViewRow = qgrdPreset.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) r.Visible AndAlso r.Index <> rowIndex)
+                If otherRow IsNot Nothing Then qgrdPreset.CurrentCell = otherRow.Cells(0)
                 qgrdPreset.Rows(rowIndex).Visible = False
                 qgrdPreset.CurrentCell = qgrdPreset.FirstDisplayedCell
             End If
