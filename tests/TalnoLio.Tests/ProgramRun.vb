@@ -135,13 +135,15 @@ Friend Module ProgramRun
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                ' The newest modal form first: a box raised from within another dialog (a file dialog's OK) is the one waiting.
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
                     If f.Modal AndAlso f.AcceptButton IsNot Nothing Then
                         ' Mono's MessageBox draws its message itself (field msgbox_text); no control holds it.
                         Dim drawn As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                         texts.Add(If(drawn Is Nothing, "", CStr(drawn.GetValue(f)) & " ") & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
                         timer.Stop()
                         f.AcceptButton.PerformClick()
+                        Exit For
                     End If
                 Next
             End Sub
