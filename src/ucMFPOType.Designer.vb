@@ -37,7 +37,7 @@ Partial Class ucMFPOType
         '
         'qtbCode1
         '
-        Me.qtbCode1.Location = New System.Drawing.Point(3, 3)
+        Me.qtbCode1.Location = New System.Drawing.Point(32, 3)
         Me.qtbCode1.MaxLength = 2
         Me.qtbCode1.Name = "qtbCode1"
         Me.qtbCode1.Size = New System.Drawing.Size(32, 20)
@@ -45,7 +45,7 @@ Partial Class ucMFPOType
         '
         'qtbCode2
         '
-        Me.qtbCode2.Location = New System.Drawing.Point(39, 3)
+        Me.qtbCode2.Location = New System.Drawing.Point(68, 3)
         Me.qtbCode2.MaxLength = 2
         Me.qtbCode2.Name = "qtbCode2"
         Me.qtbCode2.Size = New System.Drawing.Size(32, 20)
@@ -53,7 +53,7 @@ Partial Class ucMFPOType
         '
         'qtbCode3
         '
-        Me.qtbCode3.Location = New System.Drawing.Point(75, 3)
+        Me.qtbCode3.Location = New System.Drawing.Point(104, 3)
         Me.qtbCode3.MaxLength = 2
         Me.qtbCode3.Name = "qtbCode3"
         Me.qtbCode3.Size = New System.Drawing.Size(32, 20)
@@ -61,7 +61,7 @@ Partial Class ucMFPOType
         '
         'qtbCode4
         '
-        Me.qtbCode4.Location = New System.Drawing.Point(111, 3)
+        Me.qtbCode4.Location = New System.Drawing.Point(140, 3)
         Me.qtbCode4.MaxLength = 2
         Me.qtbCode4.Name = "qtbCode4"
         Me.qtbCode4.Size = New System.Drawing.Size(32, 20)
@@ -69,7 +69,7 @@ Partial Class ucMFPOType
         '
         'qtbCode5
         '
-        Me.qtbCode5.Location = New System.Drawing.Point(147, 3)
+        Me.qtbCode5.Location = New System.Drawing.Point(176, 3)
         Me.qtbCode5.MaxLength = 2
         Me.qtbCode5.Name = "qtbCode5"
         Me.qtbCode5.Size = New System.Drawing.Size(32, 20)
@@ -77,7 +77,7 @@ Partial Class ucMFPOType
         '
         'qtbCode6
         '
-        Me.qtbCode6.Location = New System.Drawing.Point(183, 3)
+        Me.qtbCode6.Location = New System.Drawing.Point(212, 3)
         Me.qtbCode6.MaxLength = 2
         Me.qtbCode6.Name = "qtbCode6"
         Me.qtbCode6.Size = New System.Drawing.Size(32, 20)
@@ -85,7 +85,7 @@ Partial Class ucMFPOType
         '
         'qtbCode7
         '
-        Me.qtbCode7.Location = New System.Drawing.Point(219, 3)
+        Me.qtbCode7.Location = New System.Drawing.Point(248, 3)
         Me.qtbCode7.MaxLength = 2
         Me.qtbCode7.Name = "qtbCode7"
         Me.qtbCode7.Size = New System.Drawing.Size(32, 20)
@@ -93,7 +93,7 @@ Partial Class ucMFPOType
         '
         'qtbCode8
         '
-        Me.qtbCode8.Location = New System.Drawing.Point(255, 3)
+        Me.qtbCode8.Location = New System.Drawing.Point(284, 3)
         Me.qtbCode8.MaxLength = 2
         Me.qtbCode8.Name = "qtbCode8"
         Me.qtbCode8.Size = New System.Drawing.Size(32, 20)
@@ -101,7 +101,7 @@ Partial Class ucMFPOType
         '
         'qtbCode9
         '
-        Me.qtbCode9.Location = New System.Drawing.Point(291, 3)
+        Me.qtbCode9.Location = New System.Drawing.Point(320, 3)
         Me.qtbCode9.MaxLength = 2
         Me.qtbCode9.Name = "qtbCode9"
         Me.qtbCode9.Size = New System.Drawing.Size(32, 20)
@@ -109,7 +109,7 @@ Partial Class ucMFPOType
         '
         'qtbCode10
         '
-        Me.qtbCode10.Location = New System.Drawing.Point(327, 3)
+        Me.qtbCode10.Location = New System.Drawing.Point(356, 3)
         Me.qtbCode10.MaxLength = 2
         Me.qtbCode10.Name = "qtbCode10"
         Me.qtbCode10.Size = New System.Drawing.Size(32, 20)
@@ -117,9 +117,9 @@ Partial Class ucMFPOType
         '
         'btnPOTypeSelections
         '
-        Me.btnPOTypeSelections.Location = New System.Drawing.Point(365, 1)
+        Me.btnPOTypeSelections.Location = New System.Drawing.Point(2, 0)
         Me.btnPOTypeSelections.Name = "btnPOTypeSelections"
-        Me.btnPOTypeSelections.Size = New System.Drawing.Size(30, 24)
+        Me.btnPOTypeSelections.Size = New System.Drawing.Size(26, 26)
         Me.btnPOTypeSelections.TabIndex = 10
         Me.btnPOTypeSelections.Text = "..."
         Me.btnPOTypeSelections.UseVisualStyleBackColor = True
@@ -127,7 +127,7 @@ Partial Class ucMFPOType
         'ucMFPOType
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.btnPOTypeSelections)
         Me.Controls.Add(Me.qtbCode10)
         Me.Controls.Add(Me.qtbCode9)

@@ -147,9 +147,12 @@ Namespace TELTANORSystem.GUI.Controls
             End If
         End Sub
 
-        ''' <summary>A date the user picks ends the cleared state.</summary>
+        ''' <summary>A date the user picks, or the code sets, ends the cleared state and (as in the Windows control) ticks the check box.</summary>
         Protected Overrides Sub OnValueChanged(ByVal eventargs As EventArgs)
-            If Not _settingValue Then _cleared = False
+            If Not _settingValue Then
+                _cleared = False
+                If ShowCheckBox Then Checked = True
+            End If
             ShowDate()
             MyBase.OnValueChanged(eventargs)
         End Sub

@@ -250,6 +250,18 @@ Public Class ExportAndPayablesJobTests
                      SubmitAndGetData(screen, "FD0110ST.!PJSCH.!PACT"))
     End Sub
 
+    ''' <summary>GLIA00 opens on the logon fiscal year and posts on the application date.</summary>
+    <Fact>
+    Public Sub Glia00DefaultsToTheFiscalYearAndTheApplicationDate()
+        ProgramRun.Run(Of frmReport)("input-file=glia00", AddressOf SubmitGlia00Defaults)
+    End Sub
+
+    Private Shared Sub SubmitGlia00Defaults(ByVal screen As frmReport)
+        Dim data As String = SubmitAndGetData(screen, "GLIA10ST.!PJSCH.!PACT")
+        Assert.Equal("2025070120260630", data.Substring(129, 16))
+        Assert.Equal("20260115", data.Substring(874, 8))
+    End Sub
+
     <Fact>
     Public Sub Glia00SubmitsDistrictDatesPostingAndAmount()
         ProgramRun.Run(Of frmReport)("input-file=glia00", AddressOf SubmitGlia00)
