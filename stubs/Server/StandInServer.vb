@@ -396,14 +396,22 @@ Namespace TELTANORSystem.StandIn
             Return Nothing
         End Function
 
+        ''' <summary>The server stamps each record it adds or changes with the user and the time (HHMMSSCC).</summary>
+        Private Sub StampAudit(ByRef auditId As String, ByRef auditDate As Date, ByRef auditTime As Integer)
+            auditId = UserName
+            auditDate = Date.Today
+            auditTime = CInt(Date.Now.ToString("HHmmssff"))
+        End Sub
+
         Private Function SaveConversionHeaders(ByVal dataType As String, ByVal commandInfo As ServerCommandInfo) As ServerReply
             Dim records As New List(Of String)
             Dim reason As String = SplitSaveData(commandInfo, D_CONVERSION_HDR.GetSize(dataType) + 1, records)
             If reason IsNot Nothing Then Return New ServerReply(STATUS_FAILED, reason)
             Dim changes As New List(Of KeyValuePair(Of Char, D_CONVERSION_HDR))
             For Each record As String In records
-                Dim rec As New D_CONVERSION_HDR
-                changes.Add(New KeyValuePair(Of Char, D_CONVERSION_HDR)(record(0), rec.FromString(record.Substring(1), dataType)))
+                Dim rec As D_CONVERSION_HDR = (New D_CONVERSION_HDR).FromString(record.Substring(1), dataType)
+                If record(0) <> "D"c Then StampAudit(rec.DchAuditId, rec.DchAuditDate, rec.DchAuditTime)
+                changes.Add(New KeyValuePair(Of Char, D_CONVERSION_HDR)(record(0), rec))
             Next
             Dim table As List(Of D_CONVERSION_HDR) = LoadHeaders()
             reason = ApplyChanges(table, changes, AddressOf HeaderKey)
@@ -418,8 +426,9 @@ Namespace TELTANORSystem.StandIn
             If reason IsNot Nothing Then Return New ServerReply(STATUS_FAILED, reason)
             Dim changes As New List(Of KeyValuePair(Of Char, D_CONVERSION_DET))
             For Each record As String In records
-                Dim rec As New D_CONVERSION_DET
-                changes.Add(New KeyValuePair(Of Char, D_CONVERSION_DET)(record(0), rec.FromString(record.Substring(1), dataType)))
+                Dim rec As D_CONVERSION_DET = (New D_CONVERSION_DET).FromString(record.Substring(1), dataType)
+                If record(0) <> "D"c Then StampAudit(rec.DcdAuditId, rec.DcdAuditDate, rec.DcdAuditTime)
+                changes.Add(New KeyValuePair(Of Char, D_CONVERSION_DET)(record(0), rec))
             Next
             Dim table As List(Of D_CONVERSION_DET) = LoadDetails()
             reason = ApplyChanges(table, changes, AddressOf DetailKey)
