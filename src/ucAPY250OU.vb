@@ -2,7 +2,7 @@ Imports System.Text
 
 ''' <summary>
 ''' APY detailed warrant registers (OU). Like the other OU panels it sends its own layout to the
-''' base program, here APY250.
+''' base program, here APY250. ucAPY250LH is this panel under its own code.
 ''' </summary>
 Public Class ucAPY250OU
 
@@ -59,7 +59,7 @@ Public Class ucAPY250OU
     ''' </summary>
     Private Function GetData() As String
         Dim sbData As New StringBuilder(2000)
-        With frmReport.APY250OU
+        With Me
             sbData.Append(CoreRoutines.GetFixedLengthString(.qtxtReptTitle.Text, 30, " "c, True))
 
             If .qtxtFrom.Text.Trim = "" Then
@@ -94,17 +94,22 @@ Public Class ucAPY250OU
     End Function
 
     Public Shared Sub Send(ByRef msgSend As String)
+        msgSend = Request(frmReport.APY250OU)
+    End Sub
+
+    ''' <summary>The job server request for the given panel's fields.</summary>
+    Protected Shared Function Request(ByVal panel As ucAPY250OU) As String
         Dim TransCode As String = "APY250ST.!PJSCH.!PACT         "
         Dim DiNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim Site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim Year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim UserName As String = "USERNAMEPASSWORDACCOUNT1PP"
 
-        Dim Data As String = frmReport.APY250OU.GetData
+        Dim Data As String = panel.GetData
         ' Body length as 4 zero-filled digits: 68 gives "0068".
         Dim DataLength As String = CoreRoutines.GetFixedLengthString(Data.Length, 4, "0"c, False)
-        msgSend = TransCode & Space(8) & DiNo & Site & Year & UserName & DataLength & Data
-    End Sub
+        Return TransCode & Space(8) & DiNo & Site & Year & UserName & DataLength & Data
+    End Function
 
     Public Sub ClearField()
         qtxtReptTitle.Clear()
