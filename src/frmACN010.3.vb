@@ -514,6 +514,17 @@ Partial Public Class frmACN010
 
 #Region "Header Buttons"
 
+    ''' <summary>
+    ''' Hides a flagged row. Mono hides no row at the currency manager's position, suspended or not, so
+    ''' the current cell moves to another shown row first; the only row left stays shown until the save.
+    ''' </summary>
+    Private Sub HideRow(ByVal grid As DataGridView, ByVal rowIndex As Integer)
+        Dim otherRow As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) r.Visible AndAlso r.Index <> rowIndex)
+        If otherRow Is Nothing Then Return
+        grid.CurrentCell = otherRow.Cells(1)
+        grid.Rows(rowIndex).Visible = False
+    End Sub
+
     Private Sub tlStrpBttnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmAddRow.Click, tlStrpBttnAdd.Click
 
         Dim objRow As DataRow
@@ -607,13 +618,7 @@ Partial Public Class frmACN010
                         ' record for them.
                         .Item("Record Changed", intCtr).Value = "Delete"
 
-                        ' Mono hides no row at the currency manager's position, suspended or not, so the current
-                        ' cell moves to another shown row first; the only row left stays shown until the save.
-                        Dim otherRow As DataGridViewRow = .Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) r.Visible AndAlso r.Index <> intCtr)
-                        If otherRow IsNot Nothing Then
-                            .CurrentCell = otherRow.Cells(1)
-                            .Rows(intCtr).Visible = False
-                        End If
+                        HideRow(grdHeader, intCtr)
 
                         cm.ResumeBinding()
 
@@ -651,13 +656,7 @@ Partial Public Class frmACN010
 
                         .Item("Record Changed", intCtr).Value = "Delete"
 
-                        ' Mono hides no row at the currency manager's position, suspended or not, so the current
-                        ' cell moves to another shown row first; the only row left stays shown until the save.
-                        Dim otherRow As DataGridViewRow = .Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) r.Visible AndAlso r.Index <> intCtr)
-                        If otherRow IsNot Nothing Then
-                            .CurrentCell = otherRow.Cells(1)
-                            .Rows(intCtr).Visible = False
-                        End If
+                        HideRow(grdAccountFrom, intCtr)
 
                         cm.ResumeBinding()
 

@@ -289,30 +289,25 @@ Partial Public Class frmReport
         End With
     End Function
 
-    ''' <summary>
-    ''' As WARBRDOU: the warrant range (GetData zero-fills it), then dates in order.
-    ''' </summary>
     Private Function CheckAPY250LH() As Boolean
-        CheckAPY250LH = True
-        With APY250LH
-            If Not CheckNumberRange(.qtxtFrom, .qtxtTo, "Warrant") Then
-                CheckAPY250LH = False
-            ElseIf Not CheckGenericRange(.qdatFrom, .qdatTo) Then
-                CheckAPY250LH = False
-            End If
-        End With
+        CheckAPY250LH = CheckWarrantRegister(APY250LH)
+    End Function
+
+    Private Function CheckAPY250OU() As Boolean
+        CheckAPY250OU = CheckWarrantRegister(APY250OU)
     End Function
 
     ''' <summary>
-    ''' As WARBRDOU: the warrant range (GetData zero-fills it), then dates in order.
+    ''' APY250OU and APY250LH (one panel). As WARBRDOU: the warrant range (GetData zero-fills it),
+    ''' then dates in order.
     ''' </summary>
-    Private Function CheckAPY250OU() As Boolean
-        CheckAPY250OU = True
-        With APY250OU
+    Private Function CheckWarrantRegister(ByVal panel As ucAPY250OU) As Boolean
+        CheckWarrantRegister = True
+        With panel
             If Not CheckNumberRange(.qtxtFrom, .qtxtTo, "Warrant") Then
-                CheckAPY250OU = False
+                CheckWarrantRegister = False
             ElseIf Not CheckGenericRange(.qdatFrom, .qdatTo) Then
-                CheckAPY250OU = False
+                CheckWarrantRegister = False
             End If
         End With
     End Function

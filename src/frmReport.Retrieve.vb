@@ -536,28 +536,18 @@ Partial Public Class frmReport
     End Sub
 
     Private Sub RetrieveAPY250OU()
-        If Preset.GetBulkTags(PresetSystem, "APY250OU", "00", "0001") Then
-            Dim str As String
-            With APY250OU
-                .qtxtReptTitle.Text = Preset.BulkTagsValue("RepTitle", "")
-                str = Preset.BulkTagsValue("DateFrom", "")
-                If IsNumeric(str) AndAlso str.Length = 8 Then .qdatFrom.DateOnScreen = getDateFromCCYYMMDDString(str) _
-                Else .qdatFrom.ClearDate()
-                str = Preset.BulkTagsValue("DateTo", "")
-                If IsNumeric(str) AndAlso str.Length = 8 Then .qdatTo.DateOnScreen = getDateFromCCYYMMDDString(str) _
-                Else .qdatTo.ClearDate()
-                .qtxtFrom.Text = Preset.BulkTagsValue("From", "")
-                .qtxtTo.Text = Preset.BulkTagsValue("To", "")
-                .qcboSort.SelectedValue = Preset.BulkTagsValue("Sort", "")
-                .qchkIncVoided.Checked = (Preset.BulkTagsValue("VoidDtl", "") = Boolean.TrueString)
-            End With
-        End If
+        Call RetrieveWarrantRegister(APY250OU, "APY250OU")
     End Sub
 
     Private Sub RetrieveAPY250LH()
-        If Preset.GetBulkTags(PresetSystem, "APY250LH", "00", "0001") Then
+        Call RetrieveWarrantRegister(APY250LH, "APY250LH")
+    End Sub
+
+    ''' <summary>APY250OU and APY250LH (one panel), each under its own code.</summary>
+    Private Sub RetrieveWarrantRegister(ByVal panel As ucAPY250OU, ByVal code As String)
+        If Preset.GetBulkTags(PresetSystem, code, "00", "0001") Then
             Dim str As String
-            With APY250LH
+            With panel
                 .qtxtReptTitle.Text = Preset.BulkTagsValue("RepTitle", "")
                 str = Preset.BulkTagsValue("DateFrom", "")
                 If IsNumeric(str) AndAlso str.Length = 8 Then .qdatFrom.DateOnScreen = getDateFromCCYYMMDDString(str) _

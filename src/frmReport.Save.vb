@@ -1112,21 +1112,16 @@ Partial Public Class frmReport
     End Sub
 
     Sub SaveAPY250OU()
-        With APY250OU
-            Call Preset.AddBulkTagValue("RepTitle", .qtxtReptTitle.Text)
-            Call Preset.AddBulkTagValue("DateFrom", getCCYYMMDDStringFromDate(.qdatFrom.DateOnScreen, True))
-            Call Preset.AddBulkTagValue("DateTo", getCCYYMMDDStringFromDate(.qdatTo.DateOnScreen, True))
-            Call Preset.AddBulkTagValue("From", .qtxtFrom.Text)
-            Call Preset.AddBulkTagValue("To", .qtxtTo.Text)
-            Call Preset.AddBulkTagValue("Sort", Convert.ToString(.qcboSort.SelectedValue))
-            Call Preset.AddBulkTagValue("VoidDtl", .qchkIncVoided.Checked.ToString)
-        End With
-
-        Call Preset.SaveBulkTags(PresetSystem, "APY250OU", "00", "0001")
+        Call SaveWarrantRegister(APY250OU, "APY250OU")
     End Sub
 
     Sub SaveAPY250LH()
-        With APY250LH
+        Call SaveWarrantRegister(APY250LH, "APY250LH")
+    End Sub
+
+    ''' <summary>APY250OU and APY250LH (one panel), each under its own code.</summary>
+    Private Sub SaveWarrantRegister(ByVal panel As ucAPY250OU, ByVal code As String)
+        With panel
             Call Preset.AddBulkTagValue("RepTitle", .qtxtReptTitle.Text)
             Call Preset.AddBulkTagValue("DateFrom", getCCYYMMDDStringFromDate(.qdatFrom.DateOnScreen, True))
             Call Preset.AddBulkTagValue("DateTo", getCCYYMMDDStringFromDate(.qdatTo.DateOnScreen, True))
@@ -1136,7 +1131,7 @@ Partial Public Class frmReport
             Call Preset.AddBulkTagValue("VoidDtl", .qchkIncVoided.Checked.ToString)
         End With
 
-        Call Preset.SaveBulkTags(PresetSystem, "APY250LH", "00", "0001")
+        Call Preset.SaveBulkTags(PresetSystem, code, "00", "0001")
     End Sub
 
     Sub SaveAPY900()
