@@ -899,10 +899,15 @@ Partial Public Class frmReport
     End Function
 
     ''' <summary>
-    ''' The panel offers no field to check.
+    ''' Dates entered in order.
     ''' </summary>
     Private Function CheckPOC100() As Boolean
         CheckPOC100 = True
+        With POC100
+            If Not CheckGenericRange(.dtpFrom, .dtpTo) Then
+                CheckPOC100 = False
+            End If
+        End With
     End Function
 
     ''' <summary>
@@ -1066,10 +1071,15 @@ Partial Public Class frmReport
     End Function
 
     ''' <summary>
-    ''' The panel offers no field to check.
+    ''' The line-up count is zero-filled into one position, so it must be a digit.
     ''' </summary>
     Private Function CheckPOX800() As Boolean
         CheckPOX800 = True
+        With POX800
+            If Not CheckDigitsField(.qtxtLineUp, "Line Up") Then
+                CheckPOX800 = False
+            End If
+        End With
     End Function
 
     ''' <summary>

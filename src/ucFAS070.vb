@@ -118,7 +118,7 @@ Public Class ucFAS070
             ' The amount is at most seven whole-dollar digits, set by MaxLength and MaxAmount on
             ' qmtbAcq.
             If Trim(qmtbAcq.Text) <> "" Then
-                .Append(GetFixedLengthString(qmtbAcq.Text, 7, "0"c, False))
+                .Append(GetFixedLengthString(qmtbAcq.UnformattedValue, 7, "0"c, False))
             Else
                 .Append(Space(7))
             End If

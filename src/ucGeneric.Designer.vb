@@ -348,7 +348,7 @@ Partial Class ucGeneric
         Me.qtbData04.Font = New System.Drawing.Font("Courier New", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.qtbData04.HasAssociateLabel = false
         Me.qtbData04.Location = New System.Drawing.Point(133, 163)
-        Me.qtbData04.MaxLength = 30
+        Me.qtbData04.MaxLength = 50
         Me.qtbData04.MoneyPrecision = 2
         Me.qtbData04.Name = "qtbData04"
         Me.qtbData04.Size = New System.Drawing.Size(367, 21)

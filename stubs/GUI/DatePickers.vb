@@ -81,6 +81,21 @@ Namespace TELTANORSystem.GUI.Controls
             End Set
         End Property
 
+        ''' <summary>The picker's date; one set from code shows and ticks the check box, even when a cleared picker already holds it.</summary>
+        Public Shadows Property Value As Date
+            Get
+                Return MyBase.Value
+            End Get
+            Set(ByVal value As Date)
+                MyBase.Value = value
+                If Not _settingValue Then
+                    _cleared = False
+                    If ShowCheckBox Then Checked = True
+                    ShowDate()
+                End If
+            End Set
+        End Property
+
         ''' <summary>Empties the picker: no date shows, the check box (if shown) is cleared and the value becomes ZERO_DATE where the picker's range allows it.</summary>
         Public Sub ClearDate()
             _settingValue = True

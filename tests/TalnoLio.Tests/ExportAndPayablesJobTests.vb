@@ -274,7 +274,10 @@ Public Class ExportAndPayablesJobTests
             .qdatPosting.DateOnScreen = #10/1/2025#
             .qtxtPostDesc.Text = "INTEREST Q1"
             .qtxtMaxLines.Text = "100"
+            ' Typed and left: the box then shows the amount as currency.
+            .qtxtAmount.Focus()
             .qtxtAmount.Text = "1500.25"
+            .qtxtMaxLines.Focus()
         End With
         Dim data As String = SubmitAndGetData(screen, "GLIA10ST.!PJSCH.!PACT")
         Assert.Equal(941, data.Length)

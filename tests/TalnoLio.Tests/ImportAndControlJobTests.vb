@@ -454,6 +454,7 @@ Public Class ImportAndControlRuleJobTests
     <InlineData("pobordcs", "po range reversed", "'From' PO must be before 'To' PO")>
     <InlineData("pobordcs", "letter in vendor number", "'From Vendor' must be numeric")>
     <InlineData("pobordcs", "vendor name to without from", "From is required when To is entered")>
+    <InlineData("poc100", "from date after to date", "From date may not be greater than To date")>
     <InlineData("sft100", "to date without from date", "From date is required when To date is entered")>
     <InlineData("cbt100", "no run option", "You must select Run Option.")>
     <InlineData("apfloat", "blank interest amount", "Interest Amount is required.")>
@@ -517,6 +518,7 @@ Public Class ImportAndControlRuleJobTests
             Case "pobordcs: po range reversed" : screen.POBORDCS.qtbPORangeFrom.Text = "300"
             Case "pobordcs: letter in vendor number" : screen.POBORDCS.qtbVendorRangeFrom.Text = "1A"
             Case "pobordcs: vendor name to without from" : screen.POBORDCS.qtbVendorNameRangeFrom.Text = ""
+            Case "poc100: from date after to date" : screen.POC100.dtpFrom.DateOnScreen = #3/10/2026#
             Case "sft100: to date without from date" : screen.SFT100.qdateDateFrom.ClearDate()
             Case "cbt100: no run option" : Unselect(screen.CBT100.qcmbMode)
             Case "apfloat: blank interest amount" : screen.APFLOAT.qtxtAmount.Text = ""

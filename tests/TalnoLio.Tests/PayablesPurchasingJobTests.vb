@@ -22,7 +22,7 @@ Public Class PayablesPurchasingJobTests
     <InlineData("pcl500", "PCL500ST.!PJSCH.!PACT", "^ {12}PAYABLES FINANCIAL {12}YY103125")>
     <InlineData("pcl510", "PCL510ST.!PJSCH.!PACT", "^000001000099RECONCILIATION {16} 070125093025")>
     <InlineData("pcl920", "PCL920ST.!PJSCH.!PACT", "^CLOSE OUT FY25 POS {12}070124063025")>
-    <InlineData("fas070", "FAS070.!PJFAS.!PACT", "^FIXED ASSETS {18}00100950010407012025  06302026  ")>
+    <InlineData("fas070", "FAS070.!PJFAS.!PACT", "^FIXED ASSETS {18}00100950010407012025  06302026  0002500")>
     <InlineData("por510", "POR510ST.!PJSCH.!PACT", "^PO ROLLOVER {19}CLK1NN")>
     <InlineData("por520", "POR520ST.!PJSCH.!PACT", "^PO TO LIABILITIES {13}CLK2NN")>
     <InlineData("pc0100", "PC0100ST.!PJSCH.!PACT", "^PCARD SEPTEMBER {15} {12}0000030000301A")>
@@ -103,6 +103,10 @@ Public Class PayablesPurchasingJobTests
                 screen.FAS070.cboSiteTo.SelectedIndex = 4
                 screen.FAS070.cboCategoryFrom.SelectedIndex = 1
                 screen.FAS070.cboCategoryTo.SelectedIndex = 4
+                ' Typed and left: the box then shows "2,500".
+                screen.FAS070.qmtbAcq.Focus()
+                screen.FAS070.qmtbAcq.Text = "2500"
+                screen.FAS070.qtxtReportName.Focus()
             Case "por510"
                 screen.POR510.qtxtReportTitle.Text = "PO ROLLOVER"
                 screen.POR510.qtxtUser.Text = "CLK1"
@@ -314,6 +318,7 @@ Public Class PayablesPurchasingJobTests
     <InlineData("pox600", "excluded PO not numeric", "'PO Number' must be numeric")>
     <InlineData("pox602", "no report type", "You must select Report Type.")>
     <InlineData("pox700", "line-up count not a digit", "'Line Up' must be numeric")>
+    <InlineData("pox800", "line-up count not a digit", "'Line Up' must be numeric")>
     <InlineData("pox086", "fiscal year not numeric", "'Fiscal Year' must be numeric")>
     <InlineData("pox086", "cancel without a post date", "Cancellation Post Date is required to cancel.")>
     Public Sub WrongInputIsStoppedWithAMessageAndNothingIsQueued(ByVal code As String, ByVal rule As String, ByVal message As String)
@@ -406,6 +411,8 @@ Public Class PayablesPurchasingJobTests
                 screen.POX602.qcboReportType.SelectedIndex = -1
             Case "pox700: line-up count not a digit"
                 screen.POX700.qtxtLineUp.Text = "X"
+            Case "pox800: line-up count not a digit"
+                screen.POX800.qtxtLineUp.Text = "Q"
             Case "pox086: fiscal year not numeric"
                 screen.POX086.qtxtFY.Text = "2X"
             Case "pox086: cancel without a post date"
