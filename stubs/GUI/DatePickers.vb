@@ -172,13 +172,10 @@ Namespace TELTANORSystem.GUI.Controls
             MyBase.OnValueChanged(eventargs)
         End Sub
 
-        ''' <summary>A cleared picker opens its calendar on today.</summary>
-        Protected Overrides Sub OnDropDown(ByVal eventargs As EventArgs)
-            If IsBlank AndAlso Date.Today >= MinDate AndAlso Date.Today <= MaxDate Then
-                If ShowCheckBox Then Checked = True
-                SetValueQuietly(Date.Today)
-            End If
-            MyBase.OnDropDown(eventargs)
+        ''' <summary>A cleared picker opens its calendar on today (Mono sets up the calendar before it raises DropDown, so this is done on the click).</summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If IsBlank AndAlso Date.Today >= MinDate AndAlso Date.Today <= MaxDate Then SetValueQuietly(Date.Today)
+            MyBase.OnMouseDown(e)
         End Sub
 
         ''' <summary>Closing the calendar takes the date it shows.</summary>
