@@ -88,11 +88,7 @@ Namespace TELTANORSystem.GUI.Controls
             End Get
             Set(ByVal value As Date)
                 MyBase.Value = value
-                If Not _settingValue Then
-                    _cleared = False
-                    If ShowCheckBox Then Checked = True
-                    ShowDate()
-                End If
+                If Not _settingValue Then EndCleared()
             End Set
         End Property
 
@@ -136,10 +132,8 @@ Namespace TELTANORSystem.GUI.Controls
             If d.Date = ZeroDate OrElse d.Date <= #1/1/1900# Then
                 ClearDate()
             Else
-                If ShowCheckBox Then Checked = True
                 SetValueQuietly(d)
-                _cleared = False
-                ShowDate()
+                EndCleared()
             End If
         End Sub
 
@@ -150,6 +144,13 @@ Namespace TELTANORSystem.GUI.Controls
             Finally
                 _settingValue = False
             End Try
+        End Sub
+
+        ''' <summary>Ends the cleared state: the date shows and the check box (if shown) is ticked.</summary>
+        Private Sub EndCleared()
+            _cleared = False
+            If ShowCheckBox Then Checked = True
+            ShowDate()
         End Sub
 
         Private Sub ShowDate()
@@ -164,11 +165,7 @@ Namespace TELTANORSystem.GUI.Controls
 
         ''' <summary>A date the user picks, or the code sets, ends the cleared state and (as in the Windows control) ticks the check box.</summary>
         Protected Overrides Sub OnValueChanged(ByVal eventargs As EventArgs)
-            If Not _settingValue Then
-                _cleared = False
-                If ShowCheckBox Then Checked = True
-            End If
-            ShowDate()
+            If _settingValue Then ShowDate() Else EndCleared()
             MyBase.OnValueChanged(eventargs)
         End Sub
 
@@ -180,9 +177,7 @@ Namespace TELTANORSystem.GUI.Controls
 
         ''' <summary>Closing the calendar takes the date it shows.</summary>
         Protected Overrides Sub OnCloseUp(ByVal eventargs As EventArgs)
-            _cleared = False
-            If ShowCheckBox Then Checked = True
-            ShowDate()
+            EndCleared()
             MyBase.OnCloseUp(eventargs)
         End Sub
     End Class

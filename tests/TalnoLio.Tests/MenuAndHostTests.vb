@@ -12,25 +12,6 @@ Public Class MenuAndHostTests
 
 #Region "Helpers"
 
-    ''' <summary>Answers every modal box with its default button from now on; the list gets each box's text.</summary>
-    Private Shared Function AnswerModalBoxes() As List(Of String)
-        Dim texts As New List(Of String)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f.Modal AndAlso f.AcceptButton IsNot Nothing AndAlso f.Visible Then
-                        ' Mono's MessageBox draws its message itself (field msgbox_text); no control holds it.
-                        Dim drawn As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                        texts.Add(If(drawn Is Nothing, "", CStr(drawn.GetValue(f)) & " ") & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
-                        f.AcceptButton.PerformClick()
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        Return texts
-    End Function
-
     Private Shared Function ShownReport() As frmReport
         Return Application.OpenForms.OfType(Of frmReport)().FirstOrDefault(Function(f) f.Visible)
     End Function
@@ -50,7 +31,7 @@ Public Class MenuAndHostTests
 
     Private Shared Sub OpenEveryNode(ByVal menu As frmMain)
         Dim failures As New List(Of String)
-        Dim boxes As List(Of String) = AnswerModalBoxes()
+        Dim boxes As List(Of String) = ProgramRun.AnswerEveryMessageBox()
         For Each node As TreeNode In menu.tvFinance.Nodes(0).Nodes
             Dim boxesBefore As Integer = boxes.Count
             menu.tvFinance.SelectedNode = node

@@ -131,17 +131,26 @@ Friend Module ProgramRun
 
     ''' <summary>Answers the next modal message box with its default button; returns a list that gets its text.</summary>
     Friend Function AnswerNextMessageBox() As List(Of String)
+        Return AnswerMessageBoxes(False)
+    End Function
+
+    ''' <summary>Answers every modal box with its default button from now on; the list gets each box's text.</summary>
+    Friend Function AnswerEveryMessageBox() As List(Of String)
+        Return AnswerMessageBoxes(True)
+    End Function
+
+    Private Function AnswerMessageBoxes(ByVal everyBox As Boolean) As List(Of String)
         Dim texts As New List(Of String)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
                 ' The newest modal form first: a box raised from within another dialog (a file dialog's OK) is the one waiting.
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
-                    If f.Modal AndAlso f.AcceptButton IsNot Nothing Then
+                    If f.Modal AndAlso f.AcceptButton IsNot Nothing AndAlso f.Visible Then
                         ' Mono's MessageBox draws its message itself (field msgbox_text); no control holds it.
                         Dim drawn As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                         texts.Add(If(drawn Is Nothing, "", CStr(drawn.GetValue(f)) & " ") & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
-                        timer.Stop()
+                        If Not everyBox Then timer.Stop()
                         f.AcceptButton.PerformClick()
                         Exit For
                     End If
