@@ -175,10 +175,9 @@ Namespace TELTANORSystem.GUI.Controls
             MyBase.OnMouseDown(e)
         End Sub
 
-        ''' <summary>Closing the calendar takes the date it shows.</summary>
-        Protected Overrides Sub OnCloseUp(ByVal eventargs As EventArgs)
+        ''' <summary>Opening the calendar shows the date it opens on and, as the base picker does, ticks the check box (Mono raises DropDown without calling OnDropDown).</summary>
+        Private Sub ShowCalendarDate(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.DropDown
             EndCleared()
-            MyBase.OnCloseUp(eventargs)
         End Sub
     End Class
 
