@@ -44,25 +44,26 @@ Public Class APY330
 
             If BlankStringValue(strValues) = False Then
 
+                Dim strPadded As String = strValues.PadRight(59)
                 _all_data = strValues
                 ' Fixed layout: title 0-19, run mode 20, CCYYMMDD date 21-28, file name 29-58.
-                _Report_Title = strValues.Substring(0, 20)
-                _Run_Mode = strValues.Substring(20, 1)
+                _Report_Title = strPadded.Substring(0, 20)
+                _Run_Mode = strPadded.Substring(20, 1)
                 ' Convert CCYMMDD to date.
                 ' IE 20050203 to 2/3/2005
 
                 Try
-                    ' A separate Try means a bad date only leaves _Posting_Date at its previous
-                    ' value, and the file name is still read.
-                    _Posting_Date = getDateFromCCYYMMDDString(strValues.Substring(21, 8))
+                    ' A separate Try means a bad date only resets _Posting_Date to ZERO_DATE,
+                    ' and the file name is still read.
+                    _Posting_Date = getDateFromCCYYMMDDString(strPadded.Substring(21, 8))
 
                 Catch ex As Exception
                     Dim ex1 As Exception = ex
+                    _Posting_Date = TELTANORDateTimePicker2.ZERO_DATE
                 End Try
-                ' The record must be at least 59 characters. A shorter one throws here, and the
-                ' outer Catch swallows it, so the title, run mode and date already read keep their
-                ' new values.
-                _File_Name = strValues.Substring(29, 30)
+                ' A record shorter than 59 characters is padded with spaces, so every field is
+                ' read from it.
+                _File_Name = strPadded.Substring(29, 30)
             End If
 
         Catch ex As Exception
