@@ -38,8 +38,12 @@ Partial Module EntryPoint
                             TELTANORGlobal.CmdLineDictionary.Remove("desc")
                             ' Takes the text after "desc=" up to the next comma, e.g.
                             ' "launchtype=g desc=Month end,x=1" gives "Month end". If no comma
-                            ' follows, Substring throws, and the catch leaves desc removed.
-                            TELTANORGlobal.CmdLineDictionary.Add("desc", String.Join(" ", cmdArgs).ToString.Substring(String.Join(" ", cmdArgs).ToString.IndexOf("desc=") + 5, String.Join(" ", cmdArgs).ToString.IndexOf(",", String.Join(" ", cmdArgs).ToString.IndexOf("desc=")) - String.Join(" ", cmdArgs).ToString.IndexOf("desc=") - 5))
+                            ' follows, the text runs to the end of the arguments.
+                            Dim joinedArgs As String = String.Join(" ", cmdArgs)
+                            Dim descStart As Integer = joinedArgs.IndexOf("desc=") + 5
+                            Dim descEnd As Integer = joinedArgs.IndexOf(",", joinedArgs.IndexOf("desc="))
+                            If descEnd < 0 Then descEnd = joinedArgs.Length
+                            TELTANORGlobal.CmdLineDictionary.Add("desc", joinedArgs.Substring(descStart, descEnd - descStart))
                         Catch ex As Exception
                         End Try
                     End If
@@ -128,9 +132,9 @@ Partial Module EntryPoint
         If Debugger.IsAttached() = False Then
             If TELTANORClass.UserName.Trim = "USER01" Or TELTANORClass.UserName.Trim = "USER02" Then
                 If _MySocketProxy.Server = "server1.example" Or _MySocketProxy.Server = "server2.example" Or _MySocketProxy.Server = "server3.example" Or _MySocketProxy.Server = "server4.example" Then
-                    ' This input is not lower-cased, so it must be typed in lower case to match a
-                    ' case below. Anything else opens the main menu.
-                    programToSim = InputBox("What report would you like?" & vbCrLf & "(Cancel out to run the selected program)", "", "")
+                    ' This input is lower-cased to match a case below. Anything else opens the
+                    ' main menu.
+                    programToSim = InputBox("What report would you like?" & vbCrLf & "(Cancel out to run the selected program)", "", "").ToLower
                     booSimulateProgram = programToSim.Trim <> ""
 
                 End If
