@@ -532,7 +532,7 @@ Partial Module EntryPoint
                 ' This second pass fills the sort, position and size maps, which the grid block
                 ' above does not touch. It sits outside any Try, so an exception raised here
                 ' leaves the handler before _ReadyToShowForm is set.
-                If Not dctMFieldMaster Is Nothing Then
+                If Not dctMFieldMaster Is Nothing AndAlso Not objDistrict Is Nothing Then
                     Dim objMField As GLDSYS.M_FIELD_MASTER
                     Dim i As Integer = 0
                     For i = 0 To 15
@@ -641,7 +641,7 @@ Partial Module EntryPoint
 
                 ' The same map pass as in fas070. It sits outside any Try, so an exception here
                 ' skips _ReadyToShowForm.
-                If Not dctMFieldMaster Is Nothing Then
+                If Not dctMFieldMaster Is Nothing AndAlso Not objDistrict Is Nothing Then
                     Dim objMField As GLDSYS.M_FIELD_MASTER
                     Dim i As Integer = 0
                     For i = 0 To 15
@@ -754,7 +754,7 @@ Partial Module EntryPoint
 
                 ' Exit For keeps one map entry per slot, in step with the single grid row that the
                 ' block above adds for that slot.
-                If Not dctMFieldMaster Is Nothing Then
+                If Not dctMFieldMaster Is Nothing AndAlso Not objDistrict Is Nothing Then
                     Dim objMField As GLDSYS.M_FIELD_MASTER
                     Dim i As Integer = 0
                     For i = 0 To 15
@@ -906,7 +906,7 @@ Partial Module EntryPoint
                 Catch ex As Exception
                 End Try
 
-                If Not dctMFieldMaster Is Nothing Then
+                If Not dctMFieldMaster Is Nothing AndAlso Not objDistrict Is Nothing Then
                     Dim objMField As GLDSYS.M_FIELD_MASTER
                     Dim i As Integer = 0
                     For i = 0 To 15
