@@ -79,8 +79,9 @@ Partial Module EntryPoint
         AddHandler _SocketCallBack.NotifyProcessCommand, AddressOf ProcessGLServerCommands
         booServerResponse = False
         _MySocketProxy.SendCommand(New ServerCommandInfo(_MySocketProxy.TaskInfo, "36", "01", "00", "N", UserYear))
-        If ServerResponse(booServerResponse) Then
-            RemoveHandler _SocketCallBack.NotifyProcessCommand, AddressOf ProcessGLServerCommands
+        Dim booResponded As Boolean = ServerResponse(booServerResponse)
+        RemoveHandler _SocketCallBack.NotifyProcessCommand, AddressOf ProcessGLServerCommands
+        If booResponded Then
             If booValidRecord = True Then
                 If IsNumeric(strRetMsg.Substring(0, 2)) Then APPDateCurFY.fy_no = CInt(strRetMsg.Substring(0, 2))
                 If IsDate(strRetMsg.Substring(6, 2) & "/" & strRetMsg.Substring(8, 2) & "/" & strRetMsg.Substring(2, 4)) Then APPDateCurFY.App_date = CDate(strRetMsg.Substring(6, 2) & "/" & strRetMsg.Substring(8, 2) & "/" & strRetMsg.Substring(2, 4))
@@ -218,7 +219,11 @@ Partial Module EntryPoint
                                 _IsProcessing = True
                             Case 3
                                 records = SplitRecords(_SocketCallBack.Records, intCount)
-                                If records Is Nothing Then GoTo STN
+                                If records Is Nothing Then
+                                    _IsProcessing = False
+                                    remDatabaseEventHandles()
+                                    GoTo STN
+                                End If
                                 For i = 0 To records.Length - 1
                                     Dim RecX As New D_CONVERSION_HDR
                                     RecX = RecX.FromString(records(i), _MySocketProxy.ServerDataType)
