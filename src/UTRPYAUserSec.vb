@@ -85,7 +85,7 @@ Public Class UTRPYAUserSec
         On Error Resume Next
 
         ' Fixed layout: access code at 0, start FY at 1-4, end FY at 5-8.
-        Buffer = TELTANORClass.ProcessRequestForUSERSEC("UTRPYA", 1, 70).PadRight(8, " "c) '' 1-70
+        Buffer = TELTANORClass.ProcessRequestForUSERSEC("UTRPYA", 1, 70).PadRight(9, " "c) '' 1-70
 
         Dim access As Integer = 0
         Integer.TryParse(Buffer.Substring(0, 1), access)
