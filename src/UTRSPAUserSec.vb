@@ -37,7 +37,7 @@ Public Class UTRSPAUserSec
             If FiscalYearAccess = FYAccessOptions.LogonOnly Then
                 ' compare posted FY against logon FY.  We know that we can change to the logon, or
                 ' current, fiscal year from USERSEC but not any other fiscal year.
-                If TELTANORClass.UserYear <> fy Then
+                If CInt(getFullYear(TELTANORClass.UserYear)) <> fiscYear Then
                     errMsg = "The date must be in the current fiscal year."
                     result = False
                 End If
@@ -54,7 +54,8 @@ Public Class UTRSPAUserSec
                 End If
             End If
         Catch ex As Exception
-
+            errMsg = "The fiscal year is not valid."
+            result = False
         End Try
 
         Return result
