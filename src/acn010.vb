@@ -140,9 +140,18 @@ Public Class ACN010
     Protected Friend Sub LoadUserSecACN010(ByVal strValues As String)
 
         Try
-            ' Only _Allow_Access is reset on each call. The other Boolean flags are assigned only
-            ' True in this routine.
+            ' Every Boolean flag is reset on each call, then set True from the string below.
             _Allow_Access = False
+            _Allow_Fiscal_Year = False
+            _Allow_Access_Report = False
+            _Allow_Access_Conversion = False
+            _Allow_Access_Accounts = False
+            _Allow_Access_Budget_Development = False
+            _Allow_Access_Budget_FTE = False
+            _Allow_Access_Pos_Ctl = False
+            _Allow_Access_Payroll = False
+            _Allow_Access_Req = False
+            _Validate_Account = False
 
             If Not BlankStringValue(strValues) Then
                 ' The raw string is stored first. A shorter string sets every flag up to the
