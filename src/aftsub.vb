@@ -18,7 +18,7 @@ Public Class AFTSUB
     ''' </summary>
     Private Shared _all_data As String = "Y0N"
     ''' <summary>
-    ''' Cleared on the first non-blank load and never set back.
+    ''' Cleared on a non-blank load and set back on a blank one.
     ''' </summary>
     Private Shared IsDefault As Boolean = True
 
@@ -95,7 +95,7 @@ Public Class AFTSUB
     Protected Friend Sub LoadUserSecAFTSUB(ByVal strValues As String)
 
         ' All five flags are reset first, so a blank string yields the defaults. _all_data and
-        ' IsDefault are left unchanged in that case.
+        ' IsDefault are reset to their defaults in that case too.
         Try
             'If blank, then use defaults
             _Allow_Access = True
@@ -103,6 +103,8 @@ Public Class AFTSUB
             _LogonDistrictOnly = True
             _MultiDistrict = False
             _Allow_CustomStreamfile = False
+            _all_data = "Y0N"
+            IsDefault = True
             If Not BlankStringValue(strValues) Then
 
                 IsDefault = False
