@@ -23,7 +23,7 @@ Public Class ARRISE
         _RunMode = Trim(_all_data.Substring(0, 1))
         _ReportTitle = Trim(_all_data.Substring(1, 30))
         ' The default file name is read to the end of the string. The load routine takes exactly
-        ' 28 characters at position 31, so it needs at least 59 characters.
+        ' 28 characters at position 31, so it pads shorter strings to 59 characters.
         _ImportFile = Trim(_all_data.Substring(31))
         IsDefault = True
     End Sub
@@ -62,14 +62,14 @@ Public Class ARRISE
             _ukey = ukey
 
             If BlankStringValue(strValues) = False Then
-                ' IsDefault and _all_data change before parsing. A short string is therefore
-                ' stored and labelled non-default even if Substring throws, and fields assigned
-                ' before the throw keep their new values.
+                ' IsDefault and _all_data change before parsing. A short string is padded
+                ' with spaces to the full layout, so every field is parsed from it.
+                Dim strPadded As String = strValues.PadRight(59)
                 IsDefault = False
                 _all_data = strValues
-                _RunMode = Trim(strValues.Substring(0, 1))
-                _ReportTitle = Trim(strValues.Substring(1, 30))
-                _ImportFile = Trim(strValues.Substring(31, 28))
+                _RunMode = Trim(strPadded.Substring(0, 1))
+                _ReportTitle = Trim(strPadded.Substring(1, 30))
+                _ImportFile = Trim(strPadded.Substring(31, 28))
 
             End If
 
