@@ -422,7 +422,11 @@ Partial Public Class frmACN010
                                     ' The record buffer is cut into fixed-size pieces using the
                                     ' record size from the message header.
                                     strArrayRec = SplitRecords(_SocketCallBack.Records, CInt(MH.strRec_Size))
-                                    If strArrayRec Is Nothing Then Return
+                                    If strArrayRec Is Nothing Then
+                                        _IsProcessing = False
+                                        remDatabaseEventHandles()
+                                        Return
+                                    End If
 
                                     Dim DBComplete As D_CONVERSION_DET
                                     For intCnt = 0 To strArrayRec.Length - 1
