@@ -20,14 +20,14 @@ Partial Public Class frmACN010
         Dim intCount3 As Integer
         Dim strAccount As String
         Dim strAccount2 As String
-        Dim dblPercent As Double
+        Dim decPercent As Decimal
         Dim booEntered As Boolean
 
         Dim objValInfo As TELTANORSystem.TELTANORNetBase.AccountClassValidator.AcctClassValidationInfo
 
-        ' The number of distinct Account values is compared with the total row count. Any
-        ' difference means at least two rows share an account.
-        If dtDetails.DefaultView.ToTable(True, "Account").Rows.Count <> dtDetails.Rows.Count Then
+        ' Rows flagged for deletion and rows with no account are skipped. Any repeated account
+        ' among the remaining rows means at least two rows share an account.
+        If HasDuplicateValues(dtDetails, "Account", True) Then
             DisplayMsg("Duplicate Accounts are not allowed")
             grdAccountFrom.Focus()
             Return False
@@ -96,7 +96,7 @@ Partial Public Class frmACN010
 
                     ' The total is reset for each From row, so percents never carry over from one
                     ' row to the next.
-                    dblPercent = 0.0
+                    decPercent = 0D
                     For intCount2 = 1 To 6
 
                         If CType(grdAccountFrom.Item("Percent" & intCount2, intCount).Value.ToString, String) <> "" Then
@@ -115,7 +115,7 @@ Partial Public Class frmACN010
                             ' example, 50 and "abc" total 50, which then fails the total-of-100
                             ' check for rule P.
                             Try
-                                dblPercent += CDbl(grdAccountFrom.Item("Percent" & intCount2, intCount).Value.ToString)
+                                decPercent += CDec(grdAccountFrom.Item("Percent" & intCount2, intCount).Value.ToString)
                             Catch ex As Exception
                                 ' Ignore the error
                             End Try
@@ -202,7 +202,7 @@ Partial Public Class frmACN010
 
                     ' This is an exact comparison against 100. For example, 60 and 40 pass, but 60
                     ' and 30 fail.
-                    If CType(grdAccountFrom.Item("Rule", intCount).Value.ToString, String) = "P" AndAlso dblPercent <> 100 Then
+                    If CType(grdAccountFrom.Item("Rule", intCount).Value.ToString, String) = "P" AndAlso decPercent <> 100 Then
                         DisplayMsg("Total percent must equal 100.")
                         .GotoCell(intCount, 1, True)
                         grdAccountTo.Focus()
@@ -232,7 +232,7 @@ Partial Public Class frmACN010
         ' pending control validation.
         Me.ValidateChildren()
 
-        If dtHeader.DefaultView.ToTable(True, "Header").Rows.Count <> dtHeader.Rows.Count Then
+        If HasDuplicateValues(dtHeader, "Header", False) Then
             DisplayMsg("Duplicate Conversion IDs are not allowed")
             grdHeader.Focus()
             Return False
@@ -257,6 +257,25 @@ Partial Public Class frmACN010
         End With
 
         Return True
+
+    End Function
+
+    Private Function HasDuplicateValues(ByVal dt As DataTable, ByVal strColumn As String, ByVal booAccount As Boolean) As Boolean
+        Dim colSeen As New System.Collections.Generic.HashSet(Of String)
+        Dim strValue As String
+
+        For Each objRow As DataRow In dt.Rows
+            If objRow.RowState = DataRowState.Deleted OrElse objRow("Record Changed").ToString = "Delete" Then Continue For
+            strValue = objRow(strColumn).ToString
+            If booAccount Then
+                internalAcctControl.Text = strValue
+                strValue = internalAcctControl.ClipText
+                If strValue = _strDefaultAcctSpaces Then strValue = ""
+            End If
+            If strValue.Trim <> "" AndAlso Not colSeen.Add(strValue) Then Return True
+        Next
+
+        Return False
 
     End Function
 
@@ -717,8 +736,9 @@ Partial Public Class frmACN010
                 Select Case strCurrentTab
                     Case "tbHeaders"
                         ' A failed check returns before strCurrentTab and _IsDirty are updated.
-                        ' e.Cancel is not set on this path.
+                        ' e.Cancel is set so the current tab stays selected.
                         If ValidateHeaders() = False Then
+                            e.Cancel = True
                             Return
                         Else
                             Me.SaveDataHeaders()
@@ -730,6 +750,7 @@ Partial Public Class frmACN010
                         UpdateDetailLines(intRowIndex)
 
                         If ValidateDetails() = False Then
+                            e.Cancel = True
                             Return
                         Else
                             ' booSaveDetails is True only for the length of the detail save.
