@@ -135,15 +135,15 @@ Partial Public Class frmACN010
     End Sub
 
     Private Function DisableEnableRuleButtons(ByVal value As Boolean) As String
-        tsmAddRow.Enabled = value
-        tlStrpBttnAdd.Enabled = value
-        tsbDeleteRow.Enabled = value
-        tsmDeleteRow.Enabled = value
-        tlStrpBttnSave.Enabled = value
-        tsmSave.Enabled = False
-        ' CheckButtonSecurity runs last and sets every button again, so its rules decide the final
-        ' state.
+        ' CheckButtonSecurity runs first and sets every button, then value can only turn buttons
+        ' off, so its rules still limit the final state.
         CheckButtonSecurity()
+        tsmAddRow.Enabled = tsmAddRow.Enabled AndAlso value
+        tlStrpBttnAdd.Enabled = tlStrpBttnAdd.Enabled AndAlso value
+        tsbDeleteRow.Enabled = tsbDeleteRow.Enabled AndAlso value
+        tsmDeleteRow.Enabled = tsmDeleteRow.Enabled AndAlso value
+        tlStrpBttnSave.Enabled = tlStrpBttnSave.Enabled AndAlso value
+        tsmSave.Enabled = tsmSave.Enabled AndAlso value
         Return ""
     End Function
 
