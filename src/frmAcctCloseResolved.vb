@@ -48,6 +48,7 @@ Public Class frmAcctCloseResolved
     Private _strDefaultAcctSpaces As String
 
     Private _HoldFrmAcctClose As frmAcctClose
+    Private _selTree As String
     ''' <summary>
     ''' Shared, so every instance of this form sees the same value. Only "clsacct" and "openacct"
     ''' are acted on; any other value makes SaveData send nothing and leaves the Load status unset.
@@ -141,6 +142,7 @@ Public Class frmAcctCloseResolved
     Private Sub frmPDI_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The size values are used when no saved settings exist for this form.
         SaveCustomSettings.LoadFormSettings(Me, 999, 583, "")
+        _selTree = selTree
         setUpStatusStrips()
         ' After the status strips, which give the progress bar these handlers show.
         RegisterEventDelegates()
@@ -218,7 +220,7 @@ Public Class frmAcctCloseResolved
         Me.Enabled = False
         DisplayStatus("Saving data...")
 
-        Select Case selTree
+        Select Case _selTree
             Case "clsacct"
                 VerifyAccounts("U", "C")
             Case "openacct"
@@ -245,11 +247,12 @@ Public Class frmAcctCloseResolved
             .Action = strAction
             .UpdateType = strUpdateType
             Try
-                ' If GetYear throws, YrNo is left at its default and the request is still sent.
+                ' If GetYear throws, the request is not sent.
                 .YrNo = HoldFrmAcctClose.GetYear
             Catch ex As Exception
-                'Do nothing , we are in resolve form 
-                'Just get yrno from list
+                'Without a fiscal year nothing is sent
+                DisplayStatus(ex.Message)
+                Return ""
             End Try
 
             .Accounts = New List(Of String)
@@ -287,7 +290,7 @@ Public Class frmAcctCloseResolved
             'Build the list here as we show the results immediately
             If resultList.Count > 0 Then
                 AccountList = resultList
-                Select Case selTree
+                Select Case _selTree
                     Case "clsacct"
                         DisplayStatus("Close complete. Updated accounts: " & resultList.Count.ToString)
                     Case "openacct"
