@@ -325,12 +325,13 @@ Public Class frmMFSelect
                         aKeyLong = arrayEntryValue(L).ToString.PadRight(2, " "c)
                     End If
                     AddTo(aKeyLong)
+                    arrayEntryFound(L) = True
                 End If
             End If
         Next
 
         '-----Not On File List-----
-        FillTo()
+        If Not booUseOnlyExistingCodes Then FillTo()
         Return ""
     End Function
 
