@@ -196,6 +196,7 @@ Partial Public Class frmMain
     Private Sub UpdateProgressinStatusBar(ByVal sender As Object, ByVal progress As Integer, ByVal MSG As String)
         ' CloseProgress is attached here rather than at start, so it is hooked only once a
         ' progress value has arrived.
+        RemoveHandler _ServerStatusCallBack.CloseProgress, AddressOf CloseProgressInStatusBar
         AddHandler _ServerStatusCallBack.CloseProgress, AddressOf CloseProgressInStatusBar
         ' The Value must lie between the bar's Minimum and Maximum, or the ProgressBar throws
         ' ArgumentOutOfRangeException.
@@ -213,6 +214,7 @@ Partial Public Class frmMain
     Private Sub CloseProgressInStatusBar(ByVal sender As Object)
         ' Progress is swapped back for Start so the next server run shows the bar again.
         RemoveHandler _ServerStatusCallBack.Progress, AddressOf UpdateProgressinStatusBar
+        RemoveHandler _ServerStatusCallBack.CloseProgress, AddressOf CloseProgressInStatusBar
         AddHandler _ServerStatusCallBack.StartProgress, AddressOf StartProgressInStatusBar
         tspStatus.Visible = False
     End Sub
