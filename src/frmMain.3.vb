@@ -406,8 +406,8 @@ Partial Public Class frmMain
             ' Size is clamped before position so that the position can be pulled back to fit. For
             ' example, with saved left 900, width 818 and a working area 1600 wide, 900 + 818 =
             ' 1718 > 1600, so left becomes 782.
-            If iWidth + fWidth > cntrL Then iWidth = cntrL - fWidth
-            If iHeight + fHeight > cntrT Then iHeight = cntrT - fHeight
+            If iWidth + fWidth > disWidth + cntrL Then iWidth = disWidth + cntrL - fWidth
+            If iHeight + fHeight > disHeight + cntrT Then iHeight = disHeight + cntrT - fHeight
 
             Location = New Point(iWidth, iHeight)
             Size = New Size(fWidth, fHeight)
