@@ -135,7 +135,7 @@ Partial Public Class frmPREMNT
             Select Case MessageBox.Show("You have unsaved changes in this form. Do you want to save them before closing?", _
                                              "Save Dialog", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Case DialogResult.Yes
-                    UpdatePreset(_MySocketProxy)
+                    If UpdatePreset(_MySocketProxy) Is Nothing Then Exit Sub
                     DisplayMsg("Record update complete")
                     ' Clearing the flag before Close stops FormClosing from asking the same
                     ' question a second time.
@@ -154,22 +154,16 @@ Partial Public Class frmPREMNT
         ' This validates any cell still being edited before the rows are checked.
         ValidateChildren()
 
-        Dim dvTest As DataView
-        Dim dtTest As DataTable
-
-        dvTest = New DataView(dtPresetCategory)
-        dtTest = New DataTable("dvTest")
-        dvTest.Sort = "Preset Category, Name, Record Changed asc"
-
-        dtTest = dvTest.ToTable(True, "Preset Category")
-        dtTest.AcceptChanges()
-
-        ' Duplicates are found by comparing the distinct-code count with the row count. Rows
-        ' flagged "D" and hidden still count, and so do two added rows both left blank.
-        If dtTest.Rows.Count <> dtPresetCategory.Rows.Count Then
-            DisplayMsg("Duplicate Preset Categories are not allowed")
-            Return False
-        End If
+        ' Rows flagged "D" and rows with a blank code are skipped. Any code repeated among the
+        ' remaining rows is a duplicate.
+        Dim colSeen As New System.Collections.Generic.HashSet(Of String)
+        For Each drDetail In dtPresetCategory.Rows
+            If drDetail("Record Changed").ToString = "D" OrElse drDetail("Preset Category").ToString.Trim = "" Then Continue For
+            If Not colSeen.Add(drDetail("Preset Category").ToString.Trim) Then
+                DisplayMsg("Duplicate Preset Categories are not allowed")
+                Return False
+            End If
+        Next
 
         For Each drDetail In dtPresetCategory.Rows
             ' Rows with a blank code skip the name check. UpdatePreset also skips them, so
@@ -192,7 +186,7 @@ Partial Public Class frmPREMNT
 
         If Not ValidatePresets() Then
             Me.Cursor = Cursors.Default
-            Return ""
+            Return Nothing
         End If
 
         Dim drPresetCategory As DataRow
@@ -239,6 +233,7 @@ Partial Public Class frmPREMNT
         CurrentServerCommand = New TELTANORDataStructures.ServerCommandInfo(_MySocketProxy.TaskInfo, "63", "02", "01", "N", "")
         CurrentServerCommand.NumberOfRecords = CurrentRecordCount.ToString
         CurrentServerCommand.RecordSize = "35"
+        _UpdateFailed = False
         _IsProcessing = True
         With _MySocketProxy
             .CommandInfo = CurrentServerCommand
@@ -246,9 +241,9 @@ Partial Public Class frmPREMNT
         End With
 
         intMaxRecPerBlock = 100
-        ' Blocks hold at most 100 records. The count is Floor(n / 100) + 1, so 250 changed
+        ' Blocks hold at most 100 records. The count is Ceiling(n / 100), so 250 changed
         ' rows give 3 blocks of 100, 100 and 50.
-        intLoopCount = CInt(Math.Floor(CurrentRecordCount / intMaxRecPerBlock)) + 1
+        intLoopCount = CInt(Math.Ceiling(CurrentRecordCount / intMaxRecPerBlock))
 
         For intCounter As Integer = 1 To intLoopCount
 
@@ -303,6 +298,10 @@ Partial Public Class frmPREMNT
         While _IsProcessing = True
             System.Windows.Forms.Application.DoEvents()
         End While
+        If _UpdateFailed Then
+            Me.Cursor = Cursors.Default
+            Return Nothing
+        End If
         ' The grid is reloaded and rebuilt after saving. This drops the A/U/D flags and makes
         ' the codes of newly saved rows read-only.
         GetPresetRecords()
@@ -327,12 +326,16 @@ Partial Public Class frmPREMNT
             Select Case MessageBox.Show("You have unsaved changes in this form. Do you want to save them before closing?",
                                              "Save Dialog", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Case DialogResult.Yes
-                    UpdatePreset(_MySocketProxy)
+                    If UpdatePreset(_MySocketProxy) Is Nothing Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                     DisplayMsg("Record update complete")
                     _IsDirty = False
                 Case DialogResult.No
                     _IsDirty = False
                 Case DialogResult.Cancel
+                    e.Cancel = True
                     Exit Sub
             End Select
         End If
@@ -409,6 +412,7 @@ Partial Public Class frmPREMNT
             RemoveHandler _SocketCallBack.NotifyServerTimeout, AddressOf HandleTimeout
         Catch ex As Exception
         End Try
+        _UpdateFailed = True
         _IsProcessing = False
         DisplayMsg("Server timed out")
     End Sub

@@ -226,6 +226,22 @@ Public Class MaintenanceFormTests
         Assert.Equal(before, ServerTable("presetcategories.txt"))
     End Sub
 
+    ''' <summary>Close answered Yes (save first) while a row fails the checks keeps the form open with the message.</summary>
+    <Fact>
+    Public Sub CloseSavingAPresetCategoryWithoutNameKeepsTheFormOpen()
+        ProgramRun.Run(Of frmPREMNT)("input-file=premnt", AddressOf CloseWithPresetCategoryWithoutName)
+    End Sub
+
+    Private Shared Sub CloseWithPresetCategoryWithoutName(ByVal screen As frmPREMNT)
+        screen.tlStrpBttnAdd.PerformClick()
+        EnterCell(screen.qgrdPreset, "Preset Category", RowWith(screen.qgrdPreset, "Record Changed", "A"), "NN")
+        Dim prompts As List(Of String) = ProgramRun.AnswerNextMessageBox()
+        screen.tlStrpBttnClose.PerformClick()
+        Assert.Single(prompts)
+        Assert.True(screen.Visible)
+        Assert.Equal("Name is required when Preset Category is entered.", ProgramRun.StatusMessage(screen))
+    End Sub
+
 #End Region
 
 #Region "clsacct / openacct - mass account close and open"
