@@ -8,6 +8,7 @@ Public Class frmPreferences
 
     Private _TreeBackColor As Color
     Private _TreeForeColor As Color
+    Private _PreviewFont As Font
 
     Private Sub frmPreferences_Load(sender As Object, e As EventArgs) Handles Me.Load
 
@@ -75,13 +76,16 @@ Public Class frmPreferences
             Me.treeMain.ForeColor = Me._TreeForeColor
             Me.btnMainTreeBackColor.BackColor = Me._TreeBackColor
             Me.btnMainTreeForeColor.BackColor = Me._TreeForeColor
+            Dim oldFont As Font = Me._PreviewFont
             If Me.chkMainTreeBold.Checked = True Then
                 ' Building from the current font keeps its family and size and changes only the
                 ' style.
-                Me.treeMain.Font = New Font(Me.treeMain.Font, FontStyle.Bold)
+                Me._PreviewFont = New Font(Me.treeMain.Font, FontStyle.Bold)
             Else
-                Me.treeMain.Font = New Font(Me.treeMain.Font, FontStyle.Regular)
+                Me._PreviewFont = New Font(Me.treeMain.Font, FontStyle.Regular)
             End If
+            Me.treeMain.Font = Me._PreviewFont
+            If oldFont IsNot Nothing Then oldFont.Dispose()
         Catch ex As Exception
 
         End Try
