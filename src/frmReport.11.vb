@@ -25,10 +25,8 @@ Partial Public Class frmReport
                 .qtxtReptTitle.Text = Preset.BulkTagsValue("RepTitle", "")
                 .qchkIncAccountDetail.Checked = CBool(Preset.BulkTagsValue("AcctDtl", ""))
                 .qcboSort.SelectedValue = Preset.BulkTagsValue("Sort", "").Trim
-                ' CDate raises an exception for a missing or unparseable value, and the
-                ' assignments after it are then not reached.
-                .qdatFrom.Value = CDate(Preset.BulkTagsValue("DateFrom", ""))
-                .qdatTo.Value = CDate(Preset.BulkTagsValue("DateTo", ""))
+                If IsDate(Preset.BulkTagsValue("DateFrom", "")) Then .qdatFrom.Value = CDate(Preset.BulkTagsValue("DateFrom", ""))
+                If IsDate(Preset.BulkTagsValue("DateTo", "")) Then .qdatTo.Value = CDate(Preset.BulkTagsValue("DateTo", ""))
                 .qtxtFrom.Text = Preset.BulkTagsValue("From", "")
                 .qtxtTo.Text = Preset.BulkTagsValue("To", "")
             End With
@@ -46,8 +44,8 @@ Partial Public Class frmReport
                 .qchkIncRefDetail.Checked = CBool(Preset.BulkTagsValue("RefDtl", ""))
                 .qchkIncVoided.Checked = CBool(Preset.BulkTagsValue("VoidDtl", ""))
                 .qcboSort.SelectedValue = Preset.BulkTagsValue("Sort", "").Trim
-                .qdatFrom.Value = CDate(Preset.BulkTagsValue("DateFrom", ""))
-                .qdatTo.Value = CDate(Preset.BulkTagsValue("DateTo", ""))
+                If IsDate(Preset.BulkTagsValue("DateFrom", "")) Then .qdatFrom.Value = CDate(Preset.BulkTagsValue("DateFrom", ""))
+                If IsDate(Preset.BulkTagsValue("DateTo", "")) Then .qdatTo.Value = CDate(Preset.BulkTagsValue("DateTo", ""))
                 .qtxtFrom.Text = Preset.BulkTagsValue("From", "")
                 .qtxtTo.Text = Preset.BulkTagsValue("To", "")
             End With
@@ -148,7 +146,7 @@ Partial Public Class frmReport
         If Preset.GetBulkTags(PresetSystem, selTree, "00", "0001") Then
             With APY330
                 .qtxtBxTitle.Text = Preset.BulkTagsValue("Title", "")
-                .qdatePostingDate.Value = CDate(Preset.BulkTagsValue("Date", ""))
+                If IsDate(Preset.BulkTagsValue("Date", "")) Then .qdatePostingDate.Value = CDate(Preset.BulkTagsValue("Date", ""))
                 .qtxtBxFile.Text = Preset.BulkTagsValue("File", "")
                 .qcmbBxRunMode.SelectedValue = Preset.BulkTagsValue("Mode", "")
             End With
@@ -340,8 +338,8 @@ Partial Public Class frmReport
         If Preset.GetBulkTags(PresetSystem, selTree, "00", "0001") Then
             With POBORDSC
                 .qtxtReportTitle.Text = Preset.BulkTagsValue("Title", "")
-                .dtpFrom.Value = CDate(Preset.BulkTagsValue("DateFrom", ""))
-                .dtpTo.Value = CDate(Preset.BulkTagsValue("DateTo", ""))
+                If IsDate(Preset.BulkTagsValue("DateFrom", "")) Then .dtpFrom.Value = CDate(Preset.BulkTagsValue("DateFrom", ""))
+                If IsDate(Preset.BulkTagsValue("DateTo", "")) Then .dtpTo.Value = CDate(Preset.BulkTagsValue("DateTo", ""))
                 ' CInt raises an exception on an empty or non-numeric Sort tag, and the date
                 ' fields above are then already set.
                 .qcboSort.SelectedIndex = CInt(Preset.BulkTagsValue("Sort", ""))
@@ -360,7 +358,7 @@ Partial Public Class frmReport
     End Sub
 
     Public Sub RetrievePOBORDOU()
-        ' Any exception ends the restore without a message, and the fields set before it keep
+        ' Any exception ends the restore and its message is displayed, and the fields set before it keep
         ' their new values.
         Try
             If Preset.GetBulkTags(PresetSystem, "POBORDOU", "00", "0001") Then
@@ -392,6 +390,7 @@ Partial Public Class frmReport
                 End With
             End If
         Catch ex As Exception
+            DisplayMsg(ex.Message)
         End Try
     End Sub
 
@@ -480,10 +479,8 @@ Partial Public Class frmReport
     Private Sub RetrievePQU010()
         If Preset.GetBulkTags(PresetSystem, "PQU010", "00", "0001") Then
             With PQU010
-                ' CDate raises an exception when either saved date is missing, and the sort is
-                ' then not restored.
-                .qdateDateFrom.Value = CDate(Preset.BulkTagsValue("qdateDateFrom", ""))
-                .qdateDateTo.Value = CDate(Preset.BulkTagsValue("qdateDateTo", ""))
+                If IsDate(Preset.BulkTagsValue("qdateDateFrom", "")) Then .qdateDateFrom.Value = CDate(Preset.BulkTagsValue("qdateDateFrom", ""))
+                If IsDate(Preset.BulkTagsValue("qdateDateTo", "")) Then .qdateDateTo.Value = CDate(Preset.BulkTagsValue("qdateDateTo", ""))
                 .qcmbSort.SelectedValue = Preset.BulkTagsValue("qcmbSort", "")
             End With
         End If
@@ -492,7 +489,7 @@ Partial Public Class frmReport
     Private Sub RetrievePQU020()
         If Preset.GetBulkTags(PresetSystem, "PQU020", "00", "0001") Then
             With PQU020
-                .qdateDate.Value = CDate(Preset.BulkTagsValue("qdateDate", ""))
+                If IsDate(Preset.BulkTagsValue("qdateDate", "")) Then .qdateDate.Value = CDate(Preset.BulkTagsValue("qdateDate", ""))
                 ' CBool raises an exception on an empty or non-boolean tag, after the date has
                 ' already been set.
                 .qchkNotReady.Checked = CBool(Preset.BulkTagsValue("qchkNotReady", ""))
