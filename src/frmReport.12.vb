@@ -4,8 +4,8 @@ Partial Public Class frmReport
     Inherits Form
 
     Private Sub RetrieveAPKE00()
-        ' Any error ends the restore silently. Fields already set keep their preset values, and
-        ' the rest keep their current values.
+        ' Any error ends the restore and its message is displayed. Fields already set keep their
+        ' preset values, and the rest keep their current values.
         Try
             If Preset.GetBulkTags(PresetSystem, selTree.ToUpper, "00", "0001") Then
                 With APKE00
@@ -68,6 +68,7 @@ Partial Public Class frmReport
                 End With
             End If
         Catch ex As Exception
+            DisplayMsg(ex.Message)
         End Try
     End Sub
 
@@ -75,10 +76,10 @@ Partial Public Class frmReport
         With GLDAFTMN
             If Preset.GetBulkTags(PresetSystem, selTree.ToUpper, "00", "0001") Then
                 .qtxtBxRpTitle.Text = Preset.BulkTagsValue("Title")
-                ' CDate throws on a missing or unreadable date. With no Try here, the error goes
-                ' to the caller and the later fields stay as they were.
-                .qdateDateFrom.Value = CDate(Preset.BulkTagsValue("DateFrom"))
-                .qdateDateTo.Value = CDate(Preset.BulkTagsValue("DateTo"))
+                ' A missing or unreadable date leaves that field as it was.
+                Dim dtValue As Date
+                If Date.TryParse(Preset.BulkTagsValue("DateFrom"), dtValue) Then .qdateDateFrom.Value = dtValue
+                If Date.TryParse(Preset.BulkTagsValue("DateTo"), dtValue) Then .qdateDateTo.Value = dtValue
             End If
         End With
     End Sub
