@@ -238,7 +238,7 @@ Partial Public Class frmReport
             Submit()
 
         Catch ex As Exception
-
+            DisplayMsg(ex.Message)
         Finally
             ' Resetting in Finally reopens the guard above even when Submit throws; otherwise the
             ' form would ignore every later Submit click.
