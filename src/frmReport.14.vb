@@ -136,7 +136,7 @@ Partial Public Class frmReport
     Protected Overrides Sub WndProc(ByRef m As Message)
         ' This is the system-menu close command (SC_CLOSE). AutoValidate is disabled before the
         ' base WndProc handles it, so a failing validation cannot block the close.
-        If m.WParam.ToInt32() = &HF060& Then
+        If m.Msg = &H112 AndAlso (m.WParam.ToInt32() And &HFFF0) = &HF060 Then
             AutoValidate = System.Windows.Forms.AutoValidate.Disable
             _SkipValidation = True
             _FormIsClosing = True
