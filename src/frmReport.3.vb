@@ -803,16 +803,15 @@ Partial Public Class frmReport
                         Me.Controls.Add(ACN100)
                         FormTitle = "Request Conversion ID Report (ACN100)"
                         ' The access check runs after the panel is added and the title is set. On
-                        ' refusal the form closes, and Exit Sub also skips SetFormTitle,
-                        ' ValidateFormSizing and the ClearMainStatus block, so the main form's
-                        ' status and progress are left as they are.
+                        ' refusal the form closes, and the jump skips SetFormTitle and
+                        ' ValidateFormSizing but still runs the ClearMainStatus block.
                         If ACN010.Allow_Access AndAlso ACN010.Allow_Access_Report Then
 
                         Else
                             MessageBox.Show("You are not authorized to use this program!", "Account Code Conversion", _
                                MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                             Me.Close()
-                            Exit Sub
+                            GoTo ClearMainStatus
                         End If
 
                     Case Is = "ACN200"
@@ -830,7 +829,7 @@ Partial Public Class frmReport
                             MessageBox.Show("You are not authorized to use this program!", "Account Code Conversion", _
                                MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                             Me.Close()
-                            Exit Sub
+                            GoTo ClearMainStatus
                         End If
                     Case Is = "POBORDCS"
                         With POBORDCS
@@ -919,12 +918,12 @@ Partial Public Class frmReport
                         End Try
 
                         ' Unlike the ACN cases, this check runs before the panel is added. A
-                        ' refused user never gets the panel, but Exit Sub still skips status
-                        ' clearing.
+                        ' refused user never gets the panel, and the jump still clears the
+                        ' status.
                         If VE0322Security.Allow_Access = False Then
                             MsgBox("Usersec VE0322 is setup to not allow access to this report.")
                             Me.Close()
-                            Exit Sub
+                            GoTo ClearMainStatus
                         End If
                         With VE0322
                             .Left = 40
@@ -948,7 +947,7 @@ Partial Public Class frmReport
                         If DC0300Security.Allow_Access = False Then
                             MsgBox("Usersec DC0300 is setup to not allow access to this report.")
                             Me.Close()
-                            Exit Sub
+                            GoTo ClearMainStatus
                         End If
                         ' Report code DC0300 shows the DCRMT panel, and the title names DCRMT
                         ' rather than DC0300.
@@ -1100,8 +1099,8 @@ Partial Public Class frmReport
             'only needed for development - ignore it when it errors (screen captures get irrelevent and it errors)
         End Try
 
-' Reached both after normal loading and from the blank-selection jump, so the main form's status
-' is cleared on either path.
+' Reached after normal loading and from the blank-selection and access-refusal jumps, so the main
+' form's status is cleared on every path.
 ClearMainStatus:
         Try
             'clear the mess on the main form
