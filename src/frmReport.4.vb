@@ -41,6 +41,8 @@ Partial Public Class frmReport
 
         Catch ex As Exception
 
+            MessageBox.Show(Me, ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+
 
         Finally
 
