@@ -28,7 +28,7 @@ Partial Public Class frmReport
                 frmJobScript.RichTextBox1.Clear()
 
                 ' selTree is compared upper-cased, so its case does not matter. A null selTree
-                ' throws here and is ended quietly by the Catch below. A value that matches no
+                ' throws here; the Catch below logs the error and shows its message. A value that matches no
                 ' case runs no check and no Send, so SubmitCmd stays "" and still goes to the
                 ' server below.
                 Select Case selTree.ToUpper
@@ -549,7 +549,12 @@ Partial Public Class frmReport
                 Exit Sub
             Catch ex As Exception
                 ' Any exception in the steps above, including from a check, a panel's Send or the
-                ' connection setup, ends the submit without a message. Finally still clears j.
+                ' connection setup, ends the submit; its message is logged and shown. Finally still clears j.
+                Try
+                    TELTANORSystem.TELTANORNetBase.TELTANORGlobal.AddStatus(100, "submit error for " & selTree & " - " & ex.ToString())
+                Catch
+                End Try
+                DisplayMsg(ex.Message)
                 Exit Sub
             Finally
                 ' This runs on every exit from the Try, including each "Exit Sub" after a failed
