@@ -343,8 +343,8 @@ Partial Public Class frmReport
     End Sub
     Sub SaveBTR100()
         With BTR100
-            ' If any line here throws, the tags after it are skipped. The exception is swallowed,
-            ' and the save below still runs with whatever tags were added so far.
+            ' If any line here throws, the tags after it are skipped. The error is shown and the
+            ' save below does not run.
             Try
                 Call Preset.AddBulkTagValue("RepName", .qtxtReportTitle.Text)
                 ' Only the first character of the selected item is stored, so items must keep
@@ -360,10 +360,12 @@ Partial Public Class frmReport
                 ' Same one-character rule as RunMode and TrnsStat.
                 Call Preset.AddBulkTagValue("CreatAs", .qcboCreateBTAs.Items(.qcboCreateBTAs.SelectedIndex).ToString.Substring(0, 1), True)
             Catch ex As Exception
+                Call DisplayMsg(ex.Message)
+                Exit Sub
             End Try
         End With
 
-        ' This runs outside the Try, so it also runs after a partial failure above. The preset is
+        ' This runs only when every tag above was added. The preset is
         ' keyed by the report id passed here.
         Call Preset.SaveBulkTags(PresetSystem, "BTR100", "00", "0001")
     End Sub
