@@ -278,8 +278,8 @@ Partial Public Class frmReport
             End If
 
         Catch ex As Exception
-
-
+            strMessage += ex.Message & "  "
+            CheckAPKE00 = False
         End Try
 
 
@@ -303,8 +303,9 @@ Partial Public Class frmReport
         booServerResponse = False
         socket.SendCommand(New TELTANORSystem.ConstantsAndStructures.TELTANORDataStructures.ServerCommandInfo(socket.TaskInfo, "39", "01", "00", "N",
                            strDistrict.PadLeft(2, "0"c) & strYear.PadLeft(2, "0"c) & GetFixedLengthString(strType, 2, " "c, True) & strNumber))
-        If ServerResponse(booServerResponse) Then
-            RemoveHandler EntryPoint._SocketCallBack.NotifyProcessCommand, AddressOf ProcessGLServerCommands
+        Dim booResponded As Boolean = ServerResponse(booServerResponse)
+        RemoveHandler EntryPoint._SocketCallBack.NotifyProcessCommand, AddressOf ProcessGLServerCommands
+        If booResponded Then
             If Not booValidRecord Then Return True
             strError = strType & " number " & strNumber & " already exists.  "
         Else
