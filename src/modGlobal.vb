@@ -555,7 +555,7 @@ Module modGlobal
     Friend Function GetLongestItem(qdd As TELTANORComboBox) As Integer
         Dim maxwidth As Single
         Dim sz As SizeF
-        Dim g As Graphics = qdd.CreateGraphics
+        Using g As Graphics = qdd.CreateGraphics
         Dim s As String
         For t As Integer = 0 To qdd.Items.Count - 1
             s = qdd.Items(t).ToString
@@ -564,6 +564,7 @@ Module modGlobal
                 maxwidth = sz.Width
             End If
         Next t
+        End Using
         Return CInt(maxwidth)
     End Function
 
@@ -581,7 +582,7 @@ Module modGlobal
             '' get width per datasource
             Dim maxwidth As Single
             Dim sz As SizeF
-            Dim g As Graphics = qdd.CreateGraphics
+            Using g As Graphics = qdd.CreateGraphics
             Dim s As String
             For r As Integer = 0 To tbl.Rows.Count - 1
                 If tbl.Rows(r).Item(ColumnIndex) IsNot Nothing Then
@@ -592,6 +593,7 @@ Module modGlobal
                     End If
                 End If
             Next
+            End Using
             Return CInt(maxwidth)
         Catch ex As Exception
             Return 0
@@ -773,6 +775,7 @@ Module modGlobal
                 Return False
             End If
         End If
+        RemoveHandler _SocketCallBack.NotifyProcessCommand, AddressOf ProcessGLServerCommands
     End Function
 
     ''' <summary>
@@ -808,6 +811,7 @@ Module modGlobal
             RemoveHandler _SocketCallBack.NotifyProcessCommand, AddressOf ProcessGLServerCommands
             Return booValidFile
         End If
+        RemoveHandler _SocketCallBack.NotifyProcessCommand, AddressOf ProcessGLServerCommands
     End Function
 
     ''' <summary>
