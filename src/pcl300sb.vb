@@ -60,12 +60,14 @@ Public Class PCL300SB
     Protected Friend Sub LoadUserSecPCL300SB(ByVal strValues As String)
 
         ' Both presets are reset on every call. A blank string therefore restores the defaults,
-        ' while _all_data keeps its previous value.
+        ' including _all_data and the default flag.
         Try
 
             'reset the values
             _SortByPreset = "1"
             _ExcludeOpenPayables = "Y"
+            _all_data = "1Y"
+            IsDefault = True
 
             If Not BlankStringValue(strValues) Then
                 IsDefault = False
