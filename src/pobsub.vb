@@ -13,7 +13,7 @@ Public Class POBSUB
     ''' </summary>
     Private Shared _all_data As String = ""
     ''' <summary>
-    ''' Cleared on the first non-blank load and never set back.
+    ''' Cleared on a non-blank load and set back on a blank load.
     ''' </summary>
     Private Shared IsDefault As Boolean = True
     ' ---------------------------------------------------------------------------------------
@@ -72,12 +72,15 @@ Public Class POBSUB
 
             If Not BlankStringValue(strValues) Then
                 IsDefault = False
-                ' The raw string and IsDefault are updated before the Substring. A string shorter
-                ' than 30 characters is recorded and labelled non-default while the file name
-                ' keeps its previous value.
+                ' The raw string and IsDefault are updated before the file name is taken. A string
+                ' shorter than 30 characters gives a file name of its full length.
                 _all_data = strValues
                 ' The first 30 characters form the header text file name.
-                _HeaderTextFilename = strValues.Substring(0, 30)
+                _HeaderTextFilename = VB.Left(strValues, 30)
+            Else
+                IsDefault = True
+                _all_data = ""
+                _HeaderTextFilename = ""
             End If
         Catch ex As System.Exception
         End Try
