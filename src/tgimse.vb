@@ -26,9 +26,9 @@ Public Class TGIMSE
     End Sub
     Public Shared Function UsersecString() As String
         If IsDefault = True Then
-            UsersecString = "ARRISE (Default):" & _all_data
+            UsersecString = "TGIMSE (Default):" & _all_data
         Else
-            UsersecString = "ARRISE:" & _all_data
+            UsersecString = "TGIMSE:" & _all_data
         End If
     End Function
 
@@ -54,15 +54,15 @@ Public Class TGIMSE
             ' A blank string leaves every field, including the defaults, as it was.
             If BlankStringValue(strValues) = False Then
                 ' IsDefault and _all_data change before parsing. A string shorter than 31
-                ' characters is stored and labelled non-default, then throws at the title, leaving
-                ' the old title and file name in place.
+                ' characters is padded with spaces, so the title is read from what is present.
+                Dim strPadded As String = strValues.PadRight(31)
                 IsDefault = False
                 _all_data = strValues
-                _RunMode = Trim(strValues.Substring(0, 1))
-                _ReportTitle = Trim(strValues.Substring(1, 30))
+                _RunMode = Trim(strPadded.Substring(0, 1))
+                _ReportTitle = Trim(strPadded.Substring(1, 30))
                 ' The file name has no fixed width. A string of exactly 31 characters gives an
                 ' empty file name.
-                _ImportFile = Trim(strValues.Substring(31))
+                _ImportFile = Trim(strPadded.Substring(31))
 
             End If
 
