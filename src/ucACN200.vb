@@ -132,11 +132,16 @@ Public Class ucACN200
             sReturnString.Append(IIf(.qchkReq.Checked, "Y", "N"))
             sReturnString.Append(Space(4))
 
+            Dim sActivityFile As String = .qtxtActivityFile.Text
+            If _MySocketProxy.ServerDataType <> "QDBI" AndAlso (.qtb1.Text.Trim <> "" OrElse .qtb2.Text.Trim <> "") Then
+                sActivityFile = .qtb1.Text & "." & .qtb2.Text
+            End If
+
             sReturnString.Append("ACA")
-            sReturnString.Append(GetFixedLengthString(.qtxtActivityFile.Text, 14, CChar(" "), True))
+            sReturnString.Append(GetFixedLengthString(sActivityFile, 14, CChar(" "), True))
 
             sReturnString.Append("ACT")
-            sReturnString.Append(GetFixedLengthString(.qtxtActivityFile.Text, 14, CChar(" "), True))
+            sReturnString.Append(GetFixedLengthString(sActivityFile, 14, CChar(" "), True))
 
         End With
 
