@@ -80,8 +80,8 @@ Public Class ucAPFLOAT
     Private Sub qtxtAmount_Validated(sender As Object, e As EventArgs) Handles qtxtAmount.Validated
 
 
-        ' A nonzero length counts as True; empty text is left unformatted.
-        If qtxtAmount.Text.Length Then
+        ' A nonzero length counts as True; empty or non-numeric text is left unformatted.
+        If qtxtAmount.Text.Length AndAlso IsNumeric(qtxtAmount.Text) Then
             qtxtAmount.Text = FormatNumber(qtxtAmount.Text, 2)
         End If
 
