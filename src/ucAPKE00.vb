@@ -128,6 +128,8 @@ Public Class ucAPKE00
             End If
 
         Catch ex As Exception
+            If Not _autoNumberOnBATCH Then rbBatch_UseOdometer.Enabled = False
+            If Not _autoNumberOnPV Then rbPV_UseOdometer.Enabled = False
 
         End Try
 
@@ -160,18 +162,16 @@ Public Class ucAPKE00
 
                 Dim batches As DataTable = TryCast(qcbBatches.DataSource, DataTable)
 
-                If batches Is Nothing Then
-                    Return True
-                End If
-
                 ' The open batches are checked locally first. The server search below also finds
                 ' batches that are no longer open and reports their status.
-                For Each row As DataRow In batches.Rows
-                    If row("Value").ToString = BatchNumber Then
-                        InfoOut &= "Batch number " & BatchNumber & " already exists.  "
-                        Return False
-                    End If
-                Next
+                If batches IsNot Nothing Then
+                    For Each row As DataRow In batches.Rows
+                        If row("Value").ToString = BatchNumber Then
+                            InfoOut &= "Batch number " & BatchNumber & " already exists.  "
+                            Return False
+                        End If
+                    Next
+                End If
 
                 ' Begin and end are the same number, so the search asks for that one batch; the
                 ' other criteria are left blank.
@@ -242,6 +242,8 @@ Public Class ucAPKE00
             End If
 
         Catch ex As Exception
+            InfoOut &= "Batch number could not be checked.  "
+            Return False
 
         End Try
 
@@ -352,7 +354,7 @@ Public Class ucAPKE00
                 Data.Append(CoreRoutines.GetFixedLengthString(Trim(.qtbBatchCreate.Text), 4, "0"c, False))
             End If
 
-            If qcbBatches.SelectedValue Is Nothing Then
+            If qcbBatches.SelectedValue Is Nothing OrElse Trim(qcbBatches.SelectedValue.ToString) = "" Then
                 Data.Append(Space(4))
             Else
                 Data.Append(CoreRoutines.GetFixedLengthString(Trim(qcbBatches.SelectedValue.ToString), 4, "0"c, False))
@@ -540,6 +542,8 @@ Public Class ucAPKE00
             End With
 
         Catch ex As Exception
+            frmReport.DisplayMsg("Import file could not be checked.")
+            Return False
 
         End Try
 
