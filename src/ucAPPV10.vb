@@ -58,7 +58,7 @@ Public Class ucAPPV10
         End If
 
         ' Set Report Type.
-        If _Cmd.Length >= 32 AndAlso Mid(_Cmd, 32, 1) = "Y" Then
+        If _Cmd.Length >= 32 AndAlso (Mid(_Cmd, 32, 1) = "D" OrElse Mid(_Cmd, 32, 1) = "Y") Then
             rdoSummary.Checked = False
             rdoDetail.Checked = True
         Else
@@ -296,6 +296,8 @@ Public Class ucAPPV10
             End With
 
         Catch ex As Exception
+            frmReport.DisplayMsg("Import file could not be checked.")
+            Return False
         End Try
         Return True
     End Function
