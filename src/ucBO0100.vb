@@ -43,7 +43,7 @@ Public Class ucBO0100
     Private Function GetData() As String
         Dim sb As New StringBuilder(2000)
 
-        sb.Append(TELTANORClass.UserDiNo)
+        sb.Append(TELTANORClass.UserDiNo.PadLeft(2, "0"c))
         sb.Append(CoreRoutines.GetFixedLengthString(Trim(frmReport.BO0100.qtbFY.Text), 2, "0"c, False))
         ' One character: "0" for the user's own district, "1" for all districts.
         sb.Append(CoreRoutines.GetFixedLengthString(frmReport.BO0100.qcbReportType.SelectedValue.ToString(), 1, " "c, True))
