@@ -69,6 +69,7 @@ Public Class ucDCRMT
             lblDist.Visible = False
             ' The combo is hidden here but still filled, so ClearField and FindString keep
             ' working.
+            qcboDistrict.Clear()
             For Each oDist In dctDistrict
                 Dim sNo As String = CType(oDist.Value, TELTANORSystem.Databases.GLDSYS.DISTRICT).No
                 Dim sShortTitle As String = CType(oDist.Value, TELTANORSystem.Databases.GLDSYS.DISTRICT).Name
@@ -106,6 +107,7 @@ Public Class ucDCRMT
             _MultiDist = False
             'remove multi-school tab.
             TabControl1.Controls.Remove(TabControl1.TabPages("pageDistricts"))
+            qcboDistrict.Clear()
             For Each builting In dctDistrict
 
                 Dim sNo As String = CType(builting.Value, TELTANORSystem.Databases.GLDSYS.DISTRICT).No
@@ -369,7 +371,7 @@ Public Class ucDCRMT
     Private Sub tabSelections_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         ' The Districts tab exists only in multi-district mode; otherwise
         ' TabPages("pageDistricts") has been removed.
-        If _MultiDist Then
+        If _MultiDist AndAlso TabControl1.TabPages.ContainsKey("pageDistricts") Then
             If UcDistricts1.DefaultsChanged Then
                 TabControl1.TabPages("pageDistricts").Text = "Districts*"
             Else
@@ -384,7 +386,7 @@ Public Class ucDCRMT
         If DC0300Security.LogonDistrictOnly Then
             Return True
         Else
-            If Not AFTSUB.MultiDistrict Then
+            If Not DC0300Security.MultiDistrict Then
                 Return qcboDistrict.SelectedIndex >= 0
             Else
                 ' In multi-district mode, at least one "Y" flag counts as a selection.
