@@ -80,7 +80,7 @@ Public Class ucDistricts
         Try
             'Step down through the string and collect all the 
             'districts that are supposed to be selected...
-            For X = 1 To 98
+            For X = 1 To 99
                 ' Mid returns an empty string past the end of the input, so a short string just
                 ' selects fewer districts.
                 If Mid(DistStr, X, 1) = "Y" Then
