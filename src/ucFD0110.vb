@@ -284,9 +284,10 @@ Public Class ucFD0110
 
 
                         ' Each ticked row adds its two-digit position, e.g. "07", then its year
-                        ' text. A blank year adds nothing, so rows are not always 4 characters.
+                        ' text as two characters. A blank year adds two spaces, so rows are always 4 characters.
                         strRow.Append(Format(Val(CStr(i)), "00"))                                                                                                    '1-2 Sequence number
-                        strRow.Append(CType(.grpFields.Controls("qtxtYear" & Format(Val(CStr(i)), "00")), TELTANORSystem.GUI.Controls.TELTANORTextBox).Text)                     '3-4 Field Year
+                        Dim strYear As String = CType(.grpFields.Controls("qtxtYear" & Format(Val(CStr(i)), "00")), TELTANORSystem.GUI.Controls.TELTANORTextBox).Text
+                        strRow.Append(strYear.PadLeft(2, If(strYear.Trim() = "", " "c, "0"c)))                     '3-4 Field Year
 
 
                     End If
@@ -296,7 +297,7 @@ Public Class ucFD0110
         End With
 
         ' 16 rows of 4 characters fill 64. Example: rows 1 and 3 ticked with years "24" and ""
-        ' give "012403", which is then filled with "0" to 64.
+        ' give "012403  ", which is then filled with "0" to 64.
         Return TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(strRow.ToString, 64, "0", True)
 
     End Function

@@ -246,7 +246,7 @@ Public Class ExportAndPayablesJobTests
             .chkIncl02.Checked = False
             .qtxtYear03.Text = "25"
         End With
-        Assert.Equal("CHART OF ACCOUNTS".PadRight(30) & "01" & "0325" & "04" & "05" & "06" & "07" & "08" & New String("0"c, 48),
+        Assert.Equal("CHART OF ACCOUNTS".PadRight(30) & "01  " & "0325" & "04  " & "05  " & "06  " & "07  " & "08  " & New String("0"c, 36),
                      SubmitAndGetData(screen, "FD0110ST.!PJSCH.!PACT"))
     End Sub
 
