@@ -33,7 +33,7 @@ Public Class ucGLD330
         If (DivPos = CStr("")) OrElse (DivPos = CStr("0")) Then
             DivPos = objDistrict.Program.ToString
         End If
-        If (DivPos = CStr("")) Then
+        If (DivPos = CStr("")) OrElse (DivPos = CStr("0")) Then
             _ColFieldPos = "0"
         Else
             _ColFieldPos = DivPos
@@ -469,7 +469,11 @@ Public Class ucGLD330
 
             ' With a period present, the result is at most 7 characters, which fits the
             ' 8-character rate field in GetData.
-            qtxtIntRate.Text = FormatNumber(CStr((P2)), 4, TriState.True, TriState.False, TriState.False)
+            Try
+                qtxtIntRate.Text = FormatNumber(CStr((P2)), 4, TriState.True, TriState.False, TriState.False)
+            Catch ex As Exception
+
+            End Try
 
         End If
 
