@@ -111,6 +111,7 @@ Public Class ucGLDSB45
                 qcboDistrict.Visible = False
                 lblDist.Visible = False
 
+                qcboDistrict.Clear()
                 For Each pair As KeyValuePair(Of String, TELTANORSystem.TELTANORNetBase.IMasterfileRetriever) In dctDistrict
                     Dim dstNo As String = DirectCast(pair.Value, DISTRICT).No
                     Dim dstName As String = DirectCast(pair.Value, DISTRICT).Name
@@ -131,6 +132,7 @@ Public Class ucGLDSB45
                 qcboDistrict.Enabled = True
                 Me._MultiDist = False
                 tabSelections.Controls.Remove(tabSelections.TabPages("pageDistricts"))
+                qcboDistrict.Clear()
                 For Each pair As KeyValuePair(Of String, TELTANORSystem.TELTANORNetBase.IMasterfileRetriever) In dctDistrict
                     Dim dstNo As String = DirectCast(pair.Value, DISTRICT).No
                     Dim dstName As String = DirectCast(pair.Value, DISTRICT).Name
