@@ -75,7 +75,7 @@ Public Class ucGLIA00
         If Mid(_UserSec, 2, 1) = "1" Then
             _DistrictSelection = True
             qcboDistrict.Enabled = True
-            
+            qcboDistrict.Clear()
             For Each dis As KeyValuePair(Of String, TELTANORSystem.TELTANORNetBase.IMasterfileRetriever) In dctDistrict
                 Dim thisDistrictNo As String = CType(dis.Value, DISTRICT).No
                 Dim thisDistrictName As String = CType(dis.Value, DISTRICT).Name
@@ -529,7 +529,11 @@ Public Class ucGLIA00
         If Trim(qtxtAmount.Text) <> "" Then
             ' Reformats the amount as currency for display. GetData strips "$" and "," again
             ' before sending.
-            qtxtAmount.Text = Format(CDec(qtxtAmount.Text), "c")
+            Try
+                qtxtAmount.Text = Format(CDec(qtxtAmount.Text), "c")
+            Catch ex As Exception
+
+            End Try
         End If
 
     End Sub
