@@ -209,6 +209,7 @@ Public Class ucMFConversionID
     ''' </summary>
     Private Sub btnPayCodeSelections_Click(sender As System.Object, e As System.EventArgs) Handles btnPayCodeSelections.Click
         Try
+            If _SelectorForm IsNot Nothing Then _SelectorForm.Dispose()
             _SelectorForm = New frmMFSelect("useevents", "conversion id", Me.CurrDataTable, True, "Header", "Name", "HeaderDesc", "NameDesc")
             _SelectorForm.ShowDialog()
         Catch ex As Exception
