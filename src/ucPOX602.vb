@@ -276,7 +276,11 @@ Public Class ucPOX602
             ' The threshold only changes the two labels. The request carries just "1", "2" or "3".
             Dim userSecBoard As String = "1000"
             'Get at USERSEC field 1,70
-            Dim sRet As String = TELTANORClass.ProcessRequestForUSERSEC("POX602", 1, 70).PadRight(60)
+            Dim sRet As String = Space(60)
+            Try
+                sRet = TELTANORClass.ProcessRequestForUSERSEC("POX602", 1, 70).PadRight(60)
+            Catch ex As Exception
+            End Try
             Dim sUserSec As Integer
             ' IsNumeric accepts text such as decimals or currency that Integer.TryParse rejects,
             ' so the value is used only when both pass. Otherwise the label keeps 1000.
