@@ -232,6 +232,8 @@ Public Class ucPOX805
                 End If
             End With
         Catch ex As Exception
+            MsgBox("Error launching Job! " & ex.Message, vbCritical, "Launch Job")
+            EntryPoint._frmMain.DisplayStatus("Error launching Job!")
         End Try
     End Sub
 
@@ -260,6 +262,7 @@ Public Class ucPOX805
                 End If
             End With
         Catch ex As Exception
+            frmReport.DisplayMsg(ex.Message)
         End Try
     End Sub
 
