@@ -152,7 +152,7 @@ Partial Public Class ucRFQ300
         With frmReport.RFQ300
             sbData.Append(GetFixedLengthString(.qtxtRequisition.Text, 6, " "c, True))
             sbData.Append(GetFixedLengthString(.qtxtYear.Text, 2, " "c, True))
-            sbData.Append(GetFixedLengthString(.qtxtRFQFmtMain.Text, 2, " "c, True))
+            sbData.Append(GetFixedLengthString(.qtxtRFQFormat.Text, 2, " "c, True))
             sbData.Append(GetFixedLengthString(.qtxtRFQID.Text, 20, " "c, True))
             ' Pairs go vendor then address, 0 through 19. The order must match the layout the back
             ' office expects, so reordering these lines shifts every later field.
