@@ -69,8 +69,8 @@ Partial Public Class ucRFQ300
         ' "000123". Longer values are left as they are. Writing the padded value back raises
         ' qtxtPOMain_TextChanged again.
         qtxtPOMain.Text = qtxtPOMain.Text.PadLeft(6, "0")
-        myReq = GlobalServerCalls.GetRequisition(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo, TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear, qtxtPOMain.Text)
         Try
+            myReq = GlobalServerCalls.GetRequisition(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo, TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear, qtxtPOMain.Text)
             ' When no requisition is returned, qtxtReqMain keeps its current value.
             If Not myReq Is Nothing Then
                 qtxtReqMain.Text = myReq.RequisitionNumber.ToString()
@@ -169,8 +169,9 @@ Partial Public Class ucRFQ300
             ' during the dialog, the box is cleared instead of getting a number from an earlier
             ' lookup.
             _ReqNumber = ""
-            Dim myForm As New TalnoLio.frmReqLookkup
-            myForm.ShowDialog()
+            Using myForm As New TalnoLio.frmReqLookkup
+                myForm.ShowDialog()
+            End Using
             ' Setting the text raises qtxtReqMain_TextChanged, which runs CheckPOREQVals and
             ' copies the value into qtxtRequisition.
             qtxtReqMain.Text = _ReqNumber
