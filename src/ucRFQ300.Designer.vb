@@ -2000,7 +2000,7 @@ Partial Class ucRFQ300
         Me.qtxtVendAdd10.MoneyPrecision = 2
         Me.qtxtVendAdd10.Name = "qtxtVendAdd10"
         Me.qtxtVendAdd10.Size = New System.Drawing.Size(36, 20)
-        Me.qtxtVendAdd10.TabIndex = 16527
+        Me.qtxtVendAdd10.TabIndex = 27
         '
         'qtxtVendor10
         '
