@@ -20,7 +20,7 @@ Public Class ucSortsRollups
     End Property
     Public Property FundRangesVisible() As Boolean
         Get
-            Return grdSortsandRollups.Columns("colPage").Visible
+            Return qtxtFundFrom1.Visible
         End Get
         Set(ByVal value As Boolean)
             qtxtFundFrom1.Visible = value
@@ -362,9 +362,9 @@ Public Class ucSortsRollups
 
                                 If grdSortsandRollups("colExpense", z).Value.ToString = grdSortsandRollups("colIncome", y).Value.ToString Then
                                     row = New DataGridViewComboBoxCell()
-                                    row = grdSortsandRollups("colExpense", x)
+                                    row = grdSortsandRollups("colExpense", z)
                                     ' bug#14201
-                                    drowv = row.Items(CInt(grdSortsandRollups("colExpense", x).Value.ToString) - 1)
+                                    drowv = row.Items(CInt(grdSortsandRollups("colExpense", z).Value.ToString) - 1)
                                     ' end bug#14201
 
                                     frmReport.DisplayMsg("Expense Sort value " & CStr(drowv.Item("FieldMnemonic").ToString) & " is already used as an Income Sort.")
@@ -380,8 +380,8 @@ Public Class ucSortsRollups
 
                         If CInt(grdSortsandRollups("colExpense", y).Value.ToString) - 1 = CInt(grdSortsandRollups("colSort", x).Value.ToString) Then
                             row = New DataGridViewComboBoxCell()
-                            row = grdSortsandRollups("colExpense", x)
-                            drowv = row.Items(CInt(grdSortsandRollups("colExpense", x).Value.ToString) - 1)
+                            row = grdSortsandRollups("colExpense", y)
+                            drowv = row.Items(CInt(grdSortsandRollups("colExpense", y).Value.ToString) - 1)
                             frmReport.DisplayMsg("Expense Sort value " & CStr(drowv.Item("FieldMnemonic").ToString) & " is already used as a Sort.")
                             grdSortsandRollups.GotoCell(x, 5, True)
                             Return False
