@@ -181,6 +181,8 @@ Public Class ucTFIMSE
         frmReport.DisplayMsg("")
       End With
     Catch ex As Exception
+      frmReport.DisplayMsg(ex.Message)
+      Return False
     End Try
 
     Return True
