@@ -242,8 +242,7 @@ Public Class ucUTRCOA
         Dim xlSht, xRow, xlColumn As Integer
         'Input parameter from GUI
         Dim records As New List(Of String)
-        ' Any exception while reading ends the loops, and the records gathered up to that point
-        ' are returned.
+        ' Any exception while reading ends the loops, and an empty list is returned.
         Try
             'Open excel file
             Dim xlApp As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.Application()
@@ -437,6 +436,7 @@ Public Class ucUTRCOA
                 Next
             Next
         Catch ex As Exception
+            records.Clear()
         End Try
 
         ' Close sits in its own Try so that a workbook that never opened does not throw here.
@@ -580,6 +580,7 @@ Public Class ucUTRCOA
 
     End Sub
     Dim token As CancellationToken = (New CancellationTokenSource).Token
+    Private uploadFY As String
 
     Private Sub btnUpload_Click(sender As Object, e As EventArgs) Handles btnUpload.Click
         On Error Resume Next
@@ -598,6 +599,7 @@ Public Class ucUTRCOA
             Exit Sub
         End If
 
+        uploadFY = fy
         OpenFileDialog1.Title = "Select a file"
         OpenFileDialog1.ShowDialog()
         Dim fileName As String = OpenFileDialog1.FileName
@@ -658,9 +660,9 @@ Public Class ucUTRCOA
         'Wait for the task to return and store the result
         Dim fileContents = fileConversionTask.Result
 
-        ' This status update runs as its own task, so it may finish before or after the upload
-        ' below starts.
-        Task.Factory.StartNew(Sub()
+        ' This status update runs as its own task and is waited on before the upload below
+        ' starts.
+        Dim statusTask = Task.Factory.StartNew(Sub()
                                   If fileContents Is Nothing OrElse fileContents.Count <= 0 Then
                                       'Reset button state
                                       btnUpload.Invoke(Sub()
@@ -686,9 +688,11 @@ Public Class ucUTRCOA
                                                             End Sub, ct, TaskCreationOptions.None, context)
                                   End If
                               End Sub)
+        statusTask.Wait()
+        If fileContents Is Nothing OrElse fileContents.Count <= 0 Then Exit Sub
 
         'Start task for uploading file
-        Dim fileUPloadResultTask = Task(Of GlobalServerCalls.FileInfoRequestResult).Factory.StartNew(Function() GlobalServerCalls.UploadUTRCOAFile(New GlobalServerCalls.FileUploadOrInfoRequest With {.FY = qtxtBxYr.Text, .FileData = String.Empty, .NoOfRecordsSent = 0, .UpdateMode = GlobalServerCalls.FileUpdateMode.Y}, fileContents.ToArray))
+        Dim fileUPloadResultTask = Task(Of GlobalServerCalls.FileInfoRequestResult).Factory.StartNew(Function() GlobalServerCalls.UploadUTRCOAFile(New GlobalServerCalls.FileUploadOrInfoRequest With {.FY = uploadFY, .FileData = String.Empty, .NoOfRecordsSent = 0, .UpdateMode = GlobalServerCalls.FileUpdateMode.Y}, fileContents.ToArray))
 
         'Wait for task to complete and retrieve result
         Dim fileUploadResult = fileUPloadResultTask.Result
