@@ -20,7 +20,7 @@ Public Class ucVendorCategory
   Private _Count As Integer = 5
 
   <System.ComponentModel.Browsable(True)>
-  <System.ComponentModel.DefaultValue(10)>
+  <System.ComponentModel.DefaultValue(5)>
   <System.ComponentModel.Category("Custom")>
   Public Property Count As Integer
     Get
@@ -107,9 +107,9 @@ Public Class ucVendorCategory
       Dim tbName = $"qtbCode{i.ToString}"
       If Me.Controls.ContainsKey(tbName) Then
         Dim qtb As TELTANORTextBox = CType(Me.Controls.Item(tbName), TELTANORTextBox)
-        ' Each box is padded to its MaxLength of 4. For example, Count 2 with "AB" and "CDEF"
+        ' With padvalues, each box is padded to its MaxLength of 4. For example, Count 2 with "AB" and "CDEF"
         ' gives "AB  CDEF".
-        sb.Append(qtb.Text.PadRight(qtb.MaxLength, " "c))
+        sb.Append(If(padvalues, qtb.Text.PadRight(qtb.MaxLength, " "c), qtb.Text))
       End If
     Next
     Return sb.ToString
