@@ -58,8 +58,8 @@ Public Class ucAPCL00
             End If
         End If
 
-        ' Only "Y" at position 32 selects Detail.
-        If result.Length >= 32 AndAlso Mid(result, 32, 1) = "Y" Then
+        ' "D" (as GetData writes it) or "Y" at position 32 selects Detail.
+        If result.Length >= 32 AndAlso (Mid(result, 32, 1) = "D" OrElse Mid(result, 32, 1) = "Y") Then
             rdoSummary.Checked = False
             rdoDetail.Checked = True
         Else
@@ -294,6 +294,8 @@ Public Class ucAPCL00
             SetSpecs(Specs)
             frmReport.DisplayMsg("")
         Catch ex As Exception
+            frmReport.DisplayMsg("Import file could not be checked.")
+            Return False
         End Try
         Return True
     End Function
