@@ -57,9 +57,9 @@ Public Class ucAPPV15
             End If
         End If
 
-        ' Only "Y" at position 32 selects Detail. A missing or other flag turns ClearField's
-        ' Detail default into Summary.
-        If result.Length >= 32 AndAlso Mid(result, 32, 1) = "Y" Then
+        ' "D" (as GetData writes it) or "Y" at position 32 selects Detail. A missing or other
+        ' flag turns ClearField's Detail default into Summary.
+        If result.Length >= 32 AndAlso (Mid(result, 32, 1) = "D" OrElse Mid(result, 32, 1) = "Y") Then
             rdoSummary.Checked = False
             rdoDetail.Checked = True
         Else
@@ -308,8 +308,9 @@ Public Class ucAPPV15
             SetSpecs(Specs)
             frmReport.DisplayMsg("")
         Catch ex As Exception
+            frmReport.DisplayMsg("Import file could not be checked.")
+            Return False
         End Try
-        ' Also reached after a caught exception, so True does not prove the file was found.
         Return True
     End Function
 
