@@ -208,9 +208,9 @@ Public Class ucARRISE
                 frmReport.DisplayMsg("")
             End With
         Catch ex As Exception
-            'ignore
+            frmReport.DisplayMsg("Import file could not be checked.")
+            Return False
         End Try
-        ' An exception caught above also ends here and returns True.
         Return True
     End Function
 
