@@ -173,6 +173,8 @@ Public Class ucTGIMSE
                 frmReport.DisplayMsg("")
             End With
         Catch ex As Exception
+            frmReport.DisplayMsg("Import file could not be checked.")
+            Return False
         End Try
         Return True
     End Function
