@@ -61,10 +61,10 @@ Public Class SFTREQ
             If Not BlankStringValue(strValues) Then
                 _all_data = strValues
                 If strValues.Substring(0, 1).ToUpper = "Y" Then _Allow_Update = True
-                ' A string shorter than 61 characters throws partway through. Example: with 40
-                ' characters the title is taken and the file name keeps its previous value.
-                _Report_Title = strValues.Substring(1, 30)
-                _File_Name = strValues.Substring(31, 30)
+                ' A string shorter than 61 characters fills only the part that is present. Example:
+                ' with 40 characters the title is taken and the file name gets the remaining 9.
+                _Report_Title = Mid(strValues, 2, 30)
+                _File_Name = Mid(strValues, 32, 30)
             End If
         Catch
         End Try
