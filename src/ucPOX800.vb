@@ -429,8 +429,8 @@ Public Class ucPOX800
 #Region "Site Selection"
     Private _SelForm As frmSiteSel
     ''' <summary>
-    ''' Each click opens a new non-modal dialog and replaces _SelForm, so the handlers below act on
-    ''' the latest dialog.
+    ''' Each click opens a new non-modal dialog and replaces _SelForm. SelFormReturn reads the latest
+    ''' dialog; SelFormClosed unhooks the one that closed.
     ''' </summary>
     Private Sub qbtnSiteSelect_Click(sender As System.Object, e As System.EventArgs) Handles qbtnSiteSelect.Click
         _SelForm = New frmSiteSel
@@ -464,12 +464,13 @@ Public Class ucPOX800
     ''' This drops both subscriptions when the dialog closes, whether or not data was returned.
     ''' </summary>
     Private Sub SelFormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs)
+        Dim lfrmClosed As frmSiteSel = CType(sender, frmSiteSel)
         Try
-            RemoveHandler _SelForm.DataReturned, AddressOf SelFormReturn
+            RemoveHandler lfrmClosed.DataReturned, AddressOf SelFormReturn
         Catch ex As Exception
         End Try
         Try
-            RemoveHandler _SelForm.FormClosed, AddressOf SelFormClosed
+            RemoveHandler lfrmClosed.FormClosed, AddressOf SelFormClosed
         Catch ex As Exception
         End Try
     End Sub
