@@ -236,7 +236,8 @@ Public Class ucPOX705
             End With
 
         Catch ex As Exception
-
+            MsgBox("Error launching Job! " & ex.Message, MsgBoxStyle.Critical, "Launch Job")
+            Call _frmMain.DisplayStatus("Error launching Job!")
         End Try
 
     End Sub
@@ -274,7 +275,7 @@ Public Class ucPOX705
 
             End With
         Catch ex As Exception
-
+            Call frmReport.DisplayMsg(ex.Message)
         End Try
 
     End Sub
