@@ -243,7 +243,8 @@ Public Class ucPOX905
             End With
 
         Catch ex As Exception
-
+            MsgBox("Error launching Job! " & ex.Message, MsgBoxStyle.Critical, "Launch Job")
+            EntryPoint._frmMain.DisplayStatus("Error launching Job!")
         End Try
 
     End Sub
@@ -274,7 +275,7 @@ Public Class ucPOX905
             End With
 
         Catch ex As Exception
-
+            frmReport.DisplayMsg(ex.Message)
         End Try
 
     End Sub
