@@ -427,6 +427,25 @@ Public Class ExportAndPayablesChecksJobTests
         Assert.Equal(before, ProgramRun.JobQueue().Length)
     End Sub
 
+    ''' <summary>An amount or rate box left holding no number keeps the text as typed, and Submit stops it.</summary>
+    <Theory>
+    <InlineData("apfloat", "qtxtAmount", "Interest Amount must be numeric.")>
+    <InlineData("glia00", "qtxtAmount", "Interest Amount must be numeric.")>
+    <InlineData("gld330", "qtxtIntRate", "Interest Rate must be numeric.")>
+    Public Sub NonNumericAmountLeftInItsBoxIsStoppedAtSubmit(ByVal code As String, ByVal box As String, ByVal message As String)
+        ProgramRun.Run(Of frmReport)("input-file=" & code, AddressOf LeaveNonNumericAndSubmit, code, box, message)
+    End Sub
+
+    Private Shared Sub LeaveNonNumericAndSubmit(ByVal screen As frmReport, ByVal values As String())
+        If values(0) = "apfloat" Then ImportAndControlJobTests.FillPanel(screen, values(0))
+        Dim box As Control = Find(screen, values(1))
+        box.Focus()
+        box.Text = "1.2.3"
+        box.Parent.SelectNextControl(box, True, True, True, True)
+        Assert.Equal("1.2.3", box.Text)
+        SubmitWrongInput(screen, New String() {"", values(2)})
+    End Sub
+
     ''' <summary>GLD330 sends the template of the chosen control file: with none on file, Submit stops.</summary>
     <Fact>
     Public Sub Gld330WithoutControlFilesIsStopped()
