@@ -38,17 +38,17 @@ Partial Public Class frmACN010
 
                 ' Only rows that are changed and not flagged for deletion are checked. Unchanged
                 ' rows and rows being deleted skip every per-row rule.
-                If CType(grdAccountFrom.Item("Record Changed", intCount).Value.ToString, String) <> "" AndAlso _
-                    CType(grdAccountFrom.Item("Record Changed", intCount).Value.ToString, String) <> "Delete" Then
+                If grdAccountFrom.Item("Record Changed", intCount).Value.ToString <> "" AndAlso _
+                    grdAccountFrom.Item("Record Changed", intCount).Value.ToString <> "Delete" Then
 
                     booEntered = False
 
                     'Account From
-                    If CType(grdAccountFrom.Item("Account", intCount).Value.ToString, String) <> "" AndAlso _
-                        CType(grdAccountFrom.Item("Account", intCount).Value.ToString, String) <> _strDefaultAcct AndAlso _
-                        CType(grdAccountFrom.Item("Account", intCount).Value.ToString, String) <> _strDefaultAcctSpaces Then
+                    If grdAccountFrom.Item("Account", intCount).Value.ToString <> "" AndAlso _
+                        grdAccountFrom.Item("Account", intCount).Value.ToString <> _strDefaultAcct AndAlso _
+                        grdAccountFrom.Item("Account", intCount).Value.ToString <> _strDefaultAcctSpaces Then
 
-                        internalAcctControl.Text = CType(grdAccountFrom.Item("Account", intCount).Value.ToString, String)
+                        internalAcctControl.Text = grdAccountFrom.Item("Account", intCount).Value.ToString
 
                         ' The length of _strDefaultAcct is taken as the full account length. Any
                         ' blank position in the clip text makes the count come up short, so
@@ -73,21 +73,21 @@ Partial Public Class frmACN010
                         End If
                     End If
 
-                    If CType(grdAccountFrom.Item("Action", intCount).Value.ToString, String) = "" Then
+                    If grdAccountFrom.Item("Action", intCount).Value.ToString = "" Then
                         DisplayMsg("Action is required")
                         .GotoCell(intCount, 1, True)
                         Return False
                     End If
 
-                    If CType(grdAccountFrom.Item("Rule", intCount).Value.ToString, String) = "" Then
+                    If grdAccountFrom.Item("Rule", intCount).Value.ToString = "" Then
                         DisplayMsg("Rule is required")
                         .GotoCell(intCount, 1, True)
                         Return False
                     End If
 
                     ' Under rule K the action must also be K.
-                    If CType(grdAccountFrom.Item("Rule", intCount).Value.ToString, String) = "K" Then
-                        If CType(grdAccountFrom.Item("Action", intCount).Value.ToString, String) <> "K" Then
+                    If grdAccountFrom.Item("Rule", intCount).Value.ToString = "K" Then
+                        If grdAccountFrom.Item("Action", intCount).Value.ToString <> "K" Then
                             DisplayMsg("Cannot keep amounts in replaced From Account")
                             .GotoCell(intCount, 1, True)
                             Return False
@@ -99,9 +99,9 @@ Partial Public Class frmACN010
                     decPercent = 0D
                     For intCount2 = 1 To 6
 
-                        If CType(grdAccountFrom.Item("Percent" & intCount2, intCount).Value.ToString, String) <> "" Then
+                        If grdAccountFrom.Item("Percent" & intCount2, intCount).Value.ToString <> "" Then
 
-                            internalAcctControl.Text = CType(grdAccountFrom.Item("AccountTo" & intCount2, intCount).Value.ToString, String)
+                            internalAcctControl.Text = grdAccountFrom.Item("AccountTo" & intCount2, intCount).Value.ToString
 
                             If internalAcctControl.ClipText = "" Then
                                 DisplayMsg("Account is required when percent is entered")
@@ -122,7 +122,7 @@ Partial Public Class frmACN010
 
                         End If
 
-                        If CType(grdAccountFrom.Item("AccountTo" & intCount2, intCount).Value.ToString, String).Trim = CType(grdAccountFrom.Item("Account", intCount).Value.ToString, String).Trim Then
+                        If grdAccountFrom.Item("AccountTo" & intCount2, intCount).Value.ToString.Trim = grdAccountFrom.Item("Account", intCount).Value.ToString.Trim Then
                             DisplayMsg("To account must be different than from account")
                             .GotoCell(intCount, 1, True)
                             grdAccountTo.Focus()
@@ -135,9 +135,9 @@ Partial Public Class frmACN010
                         ' starts at intCount2 and so compares each pair of slots once.
                         For intCount3 = intCount2 To 6
 
-                            internalAcctControl.Text = CType(grdAccountFrom.Item("AccountTo" & intCount2, intCount).Value.ToString, String)
+                            internalAcctControl.Text = grdAccountFrom.Item("AccountTo" & intCount2, intCount).Value.ToString
 
-                            If CType(grdAccountFrom.Item("AccountTo" & intCount2, intCount).Value.ToString, String) <> "" AndAlso _
+                            If grdAccountFrom.Item("AccountTo" & intCount2, intCount).Value.ToString <> "" AndAlso _
                                 internalAcctControl.ClipText <> _strDefaultAcctSpaces AndAlso _
                                 internalAcctControl.ClipText <> "" Then
 
@@ -165,10 +165,10 @@ Partial Public Class frmACN010
 
                                 If intCount3 <> intCount2 Then
 
-                                    internalAcctControl.Text = CType(grdAccountFrom.Item("AccountTo" & intCount2, intCount).Value.ToString, String)
+                                    internalAcctControl.Text = grdAccountFrom.Item("AccountTo" & intCount2, intCount).Value.ToString
                                     strAccount = internalAcctControl.ClipText
 
-                                    internalAcctControl.Text = CType(grdAccountFrom.Item("AccountTo" & intCount3, intCount).Value.ToString, String)
+                                    internalAcctControl.Text = grdAccountFrom.Item("AccountTo" & intCount3, intCount).Value.ToString
                                     strAccount2 = internalAcctControl.ClipText
 
                                     ' Blank and default-mask values are left out of the
@@ -187,8 +187,8 @@ Partial Public Class frmACN010
 
                                 ' Under rule P, each slot that holds an account also needs its own
                                 ' percent.
-                                If CType(grdAccountFrom.Item("Rule", intCount).Value.ToString, String) = "P" AndAlso _
-                                     CType(grdAccountFrom.Item("Percent" & intCount2, intCount).Value.ToString, String) = "" Then
+                                If grdAccountFrom.Item("Rule", intCount).Value.ToString = "P" AndAlso _
+                                     grdAccountFrom.Item("Percent" & intCount2, intCount).Value.ToString = "" Then
 
                                     DisplayMsg("Percent is required.")
                                     .GotoCell(intCount, 1, True)
@@ -202,7 +202,7 @@ Partial Public Class frmACN010
 
                     ' This is an exact comparison against 100. For example, 60 and 40 pass, but 60
                     ' and 30 fail.
-                    If CType(grdAccountFrom.Item("Rule", intCount).Value.ToString, String) = "P" AndAlso decPercent <> 100 Then
+                    If grdAccountFrom.Item("Rule", intCount).Value.ToString = "P" AndAlso decPercent <> 100 Then
                         DisplayMsg("Total percent must equal 100.")
                         .GotoCell(intCount, 1, True)
                         grdAccountTo.Focus()
@@ -242,13 +242,13 @@ Partial Public Class frmACN010
             For intCount = 0 To .RowCount - 1
                 ' The Conversion ID and the Name must both be filled or both be blank. A row with
                 ' neither passes.
-                If Not .Item(0, intCount).Value Is Nothing AndAlso CType(.Item(0, intCount).Value.ToString, String) <> "" Then
-                    If .Item(1, intCount).Value Is Nothing OrElse CType(.Item(1, intCount).Value.ToString, String) = "" Then
+                If Not .Item(0, intCount).Value Is Nothing AndAlso .Item(0, intCount).Value.ToString <> "" Then
+                    If .Item(1, intCount).Value Is Nothing OrElse .Item(1, intCount).Value.ToString = "" Then
                         DisplayMsg("Name is required")
                         .GotoCell(intCount, 1, True)
                         Return False
                     End If
-                ElseIf Not .Item(1, intCount).Value Is Nothing AndAlso CType(.Item(1, intCount).Value.ToString, String) <> "" Then
+                ElseIf Not .Item(1, intCount).Value Is Nothing AndAlso .Item(1, intCount).Value.ToString <> "" Then
                     DisplayMsg("Conversion ID is required")
                     .GotoCell(intCount, 0, True)
                     Return False
