@@ -2,7 +2,7 @@ Partial Public Class frmReport
     Inherits System.Windows.Forms.Form
 
 #Region "Validate Methods"
-    ' Each Check<X> below runs before the Send of its panel (see Submit in frmReport.5.vb). Every
+    ' Each Check<X> below runs before the Send of its panel (see Submit in frmReport.Submit.vb). Every
     ' check stops at the first failing field: it shows the reason with DisplayMsg, moves focus to
     ' that field and returns False. True lets the report go to the job server.
 

@@ -1,8 +1,8 @@
 Partial Public Class frmReport
     Inherits System.Windows.Forms.Form
 
-    ' The Retrieve<X> routines that the Retrieve Preset handler (frmReport.13.vb) and
-    ' RetrieveReportParms (frmReport.9.vb) call. Each reads back the tags that its Save<X> twin
+    ' The Retrieve<X> routines that the Retrieve Preset handler (frmReport.MenuHandlers.vb) and
+    ' RetrieveReportParms (frmReport.RetrieveReportParms.vb) call. Each reads back the tags that its Save<X> twin
     ' stores, under the same report id, into the same fields. When GetBulkTags returns False no
     ' preset exists and every field keeps its current value. Dates are put back through
     ' DateOnScreen, which also ticks the check box of a picker that shows one; a blank date
@@ -10,7 +10,7 @@ Partial Public Class frmReport
     ' while enabled, so a preset never moves a user off the district or options the panel allows.
 
     ''' <summary>
-    ''' Reads back what SaveBTR100 (frmReport.8.vb) stores. The three combos were stored as the
+    ''' Reads back what SaveBTR100 (frmReport.SaveReportParms.vb) stores. The three combos were stored as the
     ''' first character of their item, so the item that starts with it is selected; the dates were
     ''' stored as the pickers' text.
     ''' </summary>

@@ -1,7 +1,7 @@
 Partial Public Class frmReport
     Inherits System.Windows.Forms.Form
 
-    ' The Save<X> routines that SaveReportParms (frmReport.8.vb) calls. Each one stores its panel's
+    ' The Save<X> routines that SaveReportParms (frmReport.SaveReportParms.vb) calls. Each one stores its panel's
     ' input fields under the tag names that its Retrieve<X> twin reads back, in the value form the
     ' twin expects, and saves them under the report id the twin reads.
 

@@ -3,7 +3,7 @@ Partial Public Class frmReport
   Inherits System.Windows.Forms.Form
 
   ''' <summary>
-  ''' Backing fields of the panel properties in frmReport.2.vb.
+  ''' Backing fields of the panel properties in frmReport.Panels.vb.
   ''' </summary>
   Private _BTR100 As ucBTR100
   Private _PV0100 As ucPV0100
