@@ -108,11 +108,11 @@ Public Class ucDCRMT
             'remove multi-school tab.
             TabControl1.Controls.Remove(TabControl1.TabPages("pageDistricts"))
             qcboDistrict.Clear()
-            For Each builting In dctDistrict
+            For Each oDist In dctDistrict
 
-                Dim sNo As String = CType(builting.Value, TELTANORSystem.Databases.GLDSYS.DISTRICT).No
-                Dim sShortTitle As String = CType(builting.Value, TELTANORSystem.Databases.GLDSYS.DISTRICT).Name
-                Dim sYear As String = CType(builting.Value, TELTANORSystem.Databases.GLDSYS.DISTRICT).YrNo
+                Dim sNo As String = CType(oDist.Value, TELTANORSystem.Databases.GLDSYS.DISTRICT).No
+                Dim sShortTitle As String = CType(oDist.Value, TELTANORSystem.Databases.GLDSYS.DISTRICT).Name
+                Dim sYear As String = CType(oDist.Value, TELTANORSystem.Databases.GLDSYS.DISTRICT).YrNo
 
 
                 Try
