@@ -77,9 +77,8 @@ Partial Public Class frmReport
             If Preset.GetBulkTags(PresetSystem, selTree.ToUpper, "00", "0001") Then
                 .qtxtBxRpTitle.Text = Preset.BulkTagsValue("Title")
                 ' A missing or unreadable date leaves that field as it was.
-                Dim dtValue As Date
-                If Date.TryParse(Preset.BulkTagsValue("DateFrom"), dtValue) Then .qdateDateFrom.Value = dtValue
-                If Date.TryParse(Preset.BulkTagsValue("DateTo"), dtValue) Then .qdateDateTo.Value = dtValue
+                If IsDate(Preset.BulkTagsValue("DateFrom")) Then .qdateDateFrom.Value = CDate(Preset.BulkTagsValue("DateFrom"))
+                If IsDate(Preset.BulkTagsValue("DateTo")) Then .qdateDateTo.Value = CDate(Preset.BulkTagsValue("DateTo"))
             End If
         End With
     End Sub
