@@ -527,10 +527,9 @@ Module modGlobal
             ' c is the 1-based Mid start position and restarts for each buffer.
             c = 1
             If RecordBuffers(m) IsNot Nothing Then
-                ' CInt rounds the record count, with halves going to even. A 250-character buffer
-                ' with RecordLen 100 gives 2 records. A 350-character buffer gives 4, and the last
-                ' holds the 50 leftover characters.
-                For n As Integer = 0 To CInt((RecordBuffers(m).Length / RecordLen)) - 1
+                ' The record count rounds up, so a 250-character buffer with RecordLen 100 gives 3
+                ' records, and the last holds the 50 leftover characters.
+                For n As Integer = 0 To CInt(Math.Ceiling(RecordBuffers(m).Length / RecordLen)) - 1
                     If RecordBuffers(m) IsNot Nothing Then
                         If RecordBuffers(m).Trim <> "" Then
                             i += 1
