@@ -23,6 +23,9 @@ Partial Public Class frmReport
         ' and the fields keep whatever they already hold.
         Select Case selTree.ToUpper
 
+            Case "BTR100"
+                RetrieveBTR100()
+
             Case "ZAPEPLN"
                 RetrieveZAPEPLN()
 
