@@ -77,7 +77,7 @@ Public Class ucACN100
         Dim strDivision As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim Site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim Yr As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim strUserPermissionHdr As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strUserPermissionHdr As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strParmData As String = frmReport.ACN100.GetData
         Dim strMsgLen As String = GetFixedLengthString(strParmData.Length, 4, "0"c, False)
 

@@ -154,7 +154,7 @@ Public Class ucACN200
         Dim di As String = TELTANORClass.UserDiNo.PadLeft(2, CChar("0"))
         Dim ste As String = TELTANORClass.UserSite.PadLeft(4, CChar("0"))
         Dim fy As String = TELTANORClass.UserYear.PadLeft(2, CChar("0"))
-        Dim dp As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim dp As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim DT As String = frmReport.ACN200.GetData()
         ' Body length as 4 zero-padded digits, e.g. a 120-character body gives "0120".
         Dim MsgLength As String = GetFixedLengthString(DT.Length, 4, CChar("0"), False)

@@ -192,7 +192,7 @@ Public Class ucAFTSUBMD
         Dim pDCOSC As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim pSchNo As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim pDCYR As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim pPREPID As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim pPREPID As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim pData As String = frmReport.AFTSUBMD.GetData()
         ' 277 characters of data give "0277".
         Dim pLength As String = GetFixedLengthString(pData.Length, 4, "0"c, False)

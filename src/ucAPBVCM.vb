@@ -79,7 +79,7 @@ Public Class ucAPBVCM
         Dim pusrYear As String = QSSSystem.QSSNetBase.QSSClass.UserYear.PadLeft(2, "0"c)
         '---------- BUILD MESSAGE PRELOG
 
-        Dim msgPrelog As String = ("USERNAMEPASSWORDACCOUNT1PP")
+        Dim msgPrelog As String = (QSSXDSProxy.SettingValue("COMMS", "SIGNON", ""))
         '---------- BUILD OUTPUT FILE DATA
         Dim msgData As String = frmReport.APBVCM.GetData
         ' Four-character zero-filled length of the data record, so the back end knows where it

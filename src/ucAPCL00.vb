@@ -111,7 +111,7 @@ Public Class ucAPCL00
         Dim DiNo As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim Site As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim FY As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim Sec As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim Sec As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim sdata As String = frmReport.APCL00.GetData
         Dim length As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(sdata.Length, 4, "0"c, False)
         ' Program code, 8 spaces, district (2), site (4), year (2), security block, a 4-digit data

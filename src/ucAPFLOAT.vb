@@ -56,7 +56,7 @@ Public Class ucAPFLOAT
         Dim _site As String = UserSite.PadLeft(4, "0")
 
         Dim _pgmID As String = "apfloatst.!pjsch.!pact        "
-        Dim _Terminal As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim _Terminal As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
 
         ' Send is Shared, so it reaches the panel through frmReport.APFLOAT rather than Me.

@@ -395,7 +395,7 @@ Public Class ucAPKE00
 
         Dim Accountyear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
 
-        Dim UserNamePassword As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim UserNamePassword As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         Dim Data As String = frmReport.APKE00.GetData()
 

@@ -143,7 +143,7 @@ Public Class ucAPPV10
         Dim strUserDiNo As String = QSSClass.UserDiNo.PadLeft(2, "0")
         Dim strUserSite As String = QSSClass.UserSite.PadLeft(4, "0")
         Dim strUserYear As String = QSSClass.UserYear.PadLeft(2, "0")
-        Dim strUserSignOn As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strUserSignOn As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         Dim strData As String = frmReport.APPV10.GetData()
         ' The data length goes into a 4-character zero-filled field, so 62 characters give "0062".

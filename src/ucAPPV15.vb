@@ -114,7 +114,7 @@ Public Class ucAPPV15
         Dim DiNo As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim Site As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim FY As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim Sec As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim Sec As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim sdata As String = frmReport.APPV15.GetData
         Dim length As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(sdata.Length, 4, "0"c, False)
         ' Header fields are fixed-width in this order: program code, 8 spaces, division (2), site

@@ -44,7 +44,7 @@ Public Class ucAPVSUB
         userYear = TELTANORClass.UserYear.PadLeft(2, "0"c)
         userSite = TELTANORClass.UserSite.PadLeft(4, "0"c)
         userTrx = "apv100st.!pjsch.!pact         "
-        userPass = "USERNAMEPASSWORDACCOUNT1PP"
+        userPass = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         ' Send is Shared, so it reads the dates from the instance held by frmReport.APVSUB.
         Dim strArrayData = frmReport.APVSUB.GetData()
         Dim strSize As String = CoreRoutines.GetFixedLengthString(strArrayData.Length, 4, "0"c, False)

@@ -29,7 +29,7 @@ Public Class ucAPY105
         userDiNo = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         userSite = TELTANORClass.UserSite.PadLeft(4, "0"c)
         userYear = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        userPass = "USERNAMEPASSWORDACCOUNT1PP"
+        userPass = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         ' Send is Shared, so the date comes from the instance held by frmReport.APY105.
         Dim strArrayData = frmReport.APY105.GetData()
         Dim strSize As String = CoreRoutines.GetFixedLengthString(strArrayData.Length, 4, "0"c, False)

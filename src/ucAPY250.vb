@@ -92,7 +92,7 @@ Public Class ucAPY250
         Dim sUserDiNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim sSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim sYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim sPassword As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim sPassword As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim sMsg As String = frmReport.APY250.GetData()
         ' Four-character, zero-filled body length: 67 becomes "0067".
         Dim sLen As String = CoreRoutines.GetFixedLengthString(sMsg.Length, 4, "0"c, False)

@@ -103,7 +103,7 @@ Public Class ucAPY250OU
         Dim DiNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim Site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim Year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim UserName As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim UserName As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         Dim Data As String = panel.GetData
         ' Body length as 4 zero-filled digits: 68 gives "0068".

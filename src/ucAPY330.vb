@@ -106,7 +106,7 @@ Public Class ucAPY330
         sUserDiNo = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         sSite = TELTANORClass.UserSite.PadLeft(4, "0"c)
         sYear = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        sPassword = "USERNAMEPASSWORDACCOUNT1PP"
+        sPassword = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         sMsg = frmReport.APY330.GetData()
         ' Four-character, zero-filled body length, sent ahead of the body.
         sLen = GetFixedLengthString(sMsg.Length, 4, "0"c, False)

@@ -58,7 +58,7 @@ Public Class ucAPY485
         Dim userDiNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim userSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim userYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim userMgmt As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim userMgmt As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim Prompts As String = frmReport.APY485.GetData
         ' Prompt length goes in a four-character field; prefix "AP" plus an 8-digit date gives 10.
         Dim vrtPrompts As String = CoreRoutines.GetFixedLengthString(Prompts.Length, 4, "0"c, False)

@@ -118,7 +118,7 @@ Public Class ucAPY900
         Dim sDiNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim sSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim sYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim sAppPass As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim sAppPass As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim sData As String = frmReport.APY900.GetData
         ' Body length as four digits, e.g. 67 gives "0067".
         Dim sRecLen As String = CoreRoutines.GetFixedLengthString(sData.Length, 4, "0"c, False)

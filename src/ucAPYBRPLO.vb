@@ -108,7 +108,7 @@ Public Class ucAPYBRPLO
         UserDiNo = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         UserSite = TELTANORClass.UserSite.PadLeft(4, "0"c)
         UserYear = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        SignOn = "USERNAMEPASSWORDACCOUNT1PP"
+        SignOn = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         TrnsComplete = frmReport.APYBRPLO.GetData
         MessageLength = GetFixedLengthString(TrnsComplete.Length, 4, "0"c, False)
 

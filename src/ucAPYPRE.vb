@@ -114,7 +114,7 @@ Public Class ucAPYPRE
         Dim sDiNo As String = UserDiNo.PadLeft(2, "0"c)
         Dim sInsti As String = UserSite.PadLeft(4, "0"c)
         Dim sYear As String = UserYear.PadLeft(2, "0"c)
-        Dim sAppPass As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim sAppPass As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim sData As String = frmReport.APYBRP.GetData
         ' Body length as four digits, e.g. 42 gives "0042".
         Dim sRecLen As String = GetFixedLengthString(sData.Length, 4, "0", False)

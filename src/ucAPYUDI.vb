@@ -84,7 +84,7 @@ Public Class ucAPYUDI
         Dim sDiNo As String = UserDiNo.PadLeft(2, "0"c)
         Dim sInsti As String = UserSite.PadLeft(4, "0"c)
         Dim sYear As String = UserYear.PadLeft(2, "0"c)
-        Dim sAppPass As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim sAppPass As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim sData As String = frmReport.APYUDI.GetData
         Dim sRecLen As String = GetFixedLengthString(sData.Length, 4, "0", False)
 

@@ -39,7 +39,7 @@ Public Class ucAPYUPD
         Dim sUserDiNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim sUserSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim sUserYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim sIdField As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim sIdField As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         ' Reads the date from the shared frmReport.APYUPD panel, not from the instance Send might
         ' be called through.
         Dim sData As String = frmReport.APYUPD.GetData()

@@ -77,7 +77,7 @@ Public Class ucARRISE
         DiNo = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         SiteNo = TELTANORClass.UserSite.PadLeft(4, "0"c)
         YearNo = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Creds = "USERNAMEPASSWORDACCOUNT1PP"
+        Creds = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         DataSend = frmReport.ARRISE.GetData
         ' Zero-padded to 4 digits. With widths of 1 + 28 + 120 + 30, the data is 179 characters
         ' and is sent as "0179".

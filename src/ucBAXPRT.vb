@@ -129,7 +129,7 @@ Public Class ucBAXPRT
         Dim DINumber As String = TELTANORClass.UserDiNo.PadLeft(2, CChar("0"))
         Dim Site As String = TELTANORClass.UserSite.PadLeft(4, CChar("0"))
         Dim IFY As String = TELTANORClass.UserYear.PadLeft(2, CChar("0"))
-        Dim UserInfo As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim UserInfo As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim Data As String = frmReport.BAXPRT.GetData
         ' The length of Data in 4 characters filled with "0".
         Dim DataLen As String = CoreRoutines.GetFixedLengthString(Data.Length, 4, CChar("0"), False)

@@ -26,7 +26,7 @@ Public Class ucBO0100
 
         Dim msgTransId As String = "BO0100ST.!PJSCH.!PACT         "
 
-        Dim msgAccess As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim msgAccess As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         ' Send is Shared, so it reads the panel through frmReport.BO0100 rather than through an
         ' instance.

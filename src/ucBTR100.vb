@@ -36,7 +36,7 @@ Public Class ucBTR100
         Dim strYear As String
         Dim strSite As String
         Dim strProgram As String = "BTR100ST.!PJSCH.!PACT         "
-        Dim strUser As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strUser As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strData As String
         Dim strLen As String
         ' PadLeft only widens. A value longer than 2 or 4 characters goes in whole and shifts

@@ -78,7 +78,7 @@ Public Class ucCBT100
         Dim UserYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim UserSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim Command As String = "cbt100st.!pjsch.!pact         "
-        Dim UserIdPassword As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim UserIdPassword As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strMessage As String = frmReport.CBT100.GetData
         ' Four zero-padded digits, e.g. 81 becomes "0081".
         Dim strMessageLength As String = CoreRoutines.GetFixedLengthString(strMessage.Length, 4, "0"c, False)

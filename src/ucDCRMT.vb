@@ -306,7 +306,7 @@ Public Class ucDCRMT
         Dim pDCOSC As String = UserDiNo.PadLeft(2, "0"c)
         Dim pSchNo As String = UserSite.PadLeft(4, "0"c)
         Dim pDCYR As String = UserYear.PadLeft(2, "0"c)
-        Dim pPREPID As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim pPREPID As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim pData As String = frmReport.DCRMT.GetData()
         Dim pLength As String = GetFixedLengthString(pData.Length, 4, "0"c, False)
 

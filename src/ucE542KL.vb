@@ -32,7 +32,7 @@ Public Class ucE542KL
 
         UserProgramID = "E542KLST.!PJSCH.!PACT         "       ' spaces at the end here, are significant, DO NOT DELETE
 
-        UserSignon = "USERNAMEPASSWORDACCOUNT1PP"
+        UserSignon = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         appData = TalnoLio.frmReport.E542KL.GetData()
         appDataLength = GetFixedLengthString(appData.Length, 4, "0"c, False)

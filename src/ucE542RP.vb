@@ -24,7 +24,7 @@ Public Class ucE542RP
         sUserYear = UserYear.PadLeft(2, "0"c)
         sUserSite = UserSite.PadLeft(4, "0"c)
         sTransactionMask = "E542RPST.!PJSCH.!PACT         "
-        sTelexRefNo = "USERNAMEPASSWORDACCOUNT1PP"
+        sTelexRefNo = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         sAcntng = frmReport.E542RP.GetData
 
         ' Zero-filled 4-character data length, 33 here: the 30-character title plus three codes.

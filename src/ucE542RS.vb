@@ -17,7 +17,7 @@ Public Class ucE542RS
         sUserSite = UserSite.PadLeft(4, "0"c)
         ' Same header layout as the request screen; only the transaction mask differs.
         sTransactionMask = "E542RSST.!PJSCH.!PACT         "
-        sTelexRefNo = "USERNAMEPASSWORDACCOUNT1PP"
+        sTelexRefNo = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         sAcntng = frmReport.E542RS.GetData
 
         sRecLeng = GetFixedLengthString(sAcntng.Length, 4, "0"c, False)

@@ -33,7 +33,7 @@ Public Class ucE542SB
         Dim UserYear As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim UserSite As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim Header As String = "E542SBST.!PJSCH.!PACT         "
-        Dim Password = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim Password = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim Data As String = frmReport.E542SB.GetData()
         ' Data is 52 characters when each combo value is one character, which makes this "0052".
         Dim Length As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(Data.Length, 4, "0"c, False)

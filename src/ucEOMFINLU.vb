@@ -17,10 +17,11 @@ Public Class ucEOMFINLU
         DEST = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, CChar("0"))
         SL = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, CChar("0"))
         DI = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, CChar("0"))
-        USERNAME = "USERNAME"
-        PASSWORD = "PASSWORD"
-        ACCOUNT = "ACCOUNT1"
-        IV = "PP"
+        Dim SIGNON As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
+        USERNAME = Mid(SIGNON, 1, 8)
+        PASSWORD = Mid(SIGNON, 9, 8)
+        ACCOUNT = Mid(SIGNON, 17, 8)
+        IV = Mid(SIGNON, 25, 2)
 
         DATA = frmReport.EOMFINLU.GetData()
         ' Length of DATA as four characters padded with zeros.

@@ -40,7 +40,7 @@ Public Class ucFAS070
         strUserYear = UserYear.PadLeft(2, "0")
         strUserSite = UserSite.PadLeft(4, "0")
         strStartProgID = "FAS070.!PJFAS.!PACT" & Space(11) ' Change starting point of the report
-        strReqParameters = "USERNAMEPASSWORDACCOUNT1PP"
+        strReqParameters = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         ' Call the function to fill out data to be sent.
         Dim OutgoingData As String
         ' Send is Shared, so it reads the panel held by frmReport.FAS070, not any other instance.

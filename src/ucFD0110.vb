@@ -47,8 +47,9 @@ Public Class ucFD0110
         Dim DiNo As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0")
         Dim SiteNo As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0")
         Dim Year As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0")
-        Dim Task As String = "USERNAMEPASSWORDACCOUNT"
-        Dim CRC As String = "1PP"
+        Dim SignOn As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
+        Dim Task As String = Mid(SignOn, 1, 23)
+        Dim CRC As String = Mid(SignOn, 24, 3)
         ' Send is Shared, so it reads the panel through frmReport.FD0110 rather than Me.
         Dim strData As String = frmReport.FD0110.GetData
         ' If the title and row block come back at their requested widths of 30 and 64, this is 94,

@@ -262,10 +262,11 @@ Public Class ucGLD330
         Dim YrNo As String = UserYear.PadLeft(2, "0")
         Dim Site As String = UserSite.PadLeft(4, "0")
         Dim Prog As String = "GLD330ST.!PJSCH.!PACT         "
-        Dim User As String = "USERNAME"
-        Dim Password As String = "PASSWORD"
-        Dim Account As String = "ACCOUNT1"
-        Dim ReportNo As String = "PP"
+        Dim SignOn As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
+        Dim User As String = Mid(SignOn, 1, 8)
+        Dim Password As String = Mid(SignOn, 9, 8)
+        Dim Account As String = Mid(SignOn, 17, 8)
+        Dim ReportNo As String = Mid(SignOn, 25, 2)
 
         ' This is a Shared method, so it reads the body through the frmReport.GLD330 instance
         ' rather than Me.

@@ -42,7 +42,7 @@ Public Class ucGLDAFTMN
         Dim sSite As String = QSSSystem.QSSNetBase.QSSClass.UserSite.PadLeft(4, "0"c)
         ' The trailing spaces pad this field to 30 characters and must stay.
         Dim sProgramID As String = "gldaftmn.!pjsch.!pact         "
-        Dim sUsernamePassword As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim sUsernamePassword As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         '' Create the message text
         Dim sMsgText As String = frmReport.GLDAFTMN.GetData()

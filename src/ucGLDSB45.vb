@@ -263,7 +263,7 @@ Public Class ucGLDSB45
         Dim strProgId As String = TELTANORClass.UserDiNo.PadLeft(2, "0")  'DI NO AND SITE NO
         Dim strSiteNo As String = TELTANORClass.UserSite.PadLeft(4, "0")  'DI NO AND SITE NO
         Dim strYear As String = TELTANORClass.UserYear.PadLeft(2, "0")
-        Dim strProgIdName As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strProgIdName As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strData As String = ""
         Dim strMsgLen As String
 

@@ -317,7 +317,7 @@ Public Class ucGLIA00
         tempyear = TELTANORClass.UserYear.PadLeft(2, "0"c)
         tempsite = TELTANORClass.UserSite.PadLeft(4, "0"c)
         tempprogid = "GLIA10ST.!PJSCH.!PACT         "
-        tempcommand = "USERNAMEPASSWORDACCOUNT1PP"
+        tempcommand = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         str = frmReport.GLIA00.GetData()
         tempDataLength = GetFixedLengthString(str.Length, 4, "0", False)

@@ -173,7 +173,7 @@ Public Class ucGLIC00
         Dim strGLIC00ST_diNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim strGLIC00ST_site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim strGLIC00ST_userYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim strGLIC00ST_temp As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strGLIC00ST_temp As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strGLIC00ST_data As String = frmReport.GLIC00.GetData()
         ' 194 characters of data give "0194".
         Dim strGLIC00ST_dataLen As String = CoreRoutines.GetFixedLengthString(strGLIC00ST_data.Length, 4, "0"c, False)

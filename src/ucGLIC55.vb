@@ -101,7 +101,7 @@ Public Class ucGLIC55
         Dim strGLO10ST_diNo As String = QSSClass.UserDiNo.PadLeft(2, "0"c)
         Dim strGLO10ST_site As String = QSSClass.UserSite.PadLeft(4, "0"c)
         Dim strGLO10ST_userYear As String = QSSClass.UserYear.PadLeft(2, "0"c)
-        Dim strGLO10ST_temp As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strGLO10ST_temp As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strGLO10ST_data As String = frmReport.GLIC55.GetData()
         ' If each field comes out at its set width, the data is 30 + 5 × 8 = 70 characters, so
         ' this field reads "0070".

@@ -147,7 +147,7 @@ Public Class ucGLXPRT
         Dim tmpDiNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim tmpUserSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim tmpFiscalYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim tmpUserNamePwdAcct As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim tmpUserNamePwdAcct As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim tmpdata As String = frmReport.GLXPRT.GetData
         Dim tmpDataLength As String = CoreRoutines.GetFixedLengthString(tmpdata.Length, 4, "0"c, False)
         ' The job reads the header by position, so the order of these fields and the 8-space gap

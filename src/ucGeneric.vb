@@ -22,7 +22,7 @@ Public Class ucGeneric
         Dim strSite As String = UserSite.PadLeft(4, "0"c)
 
         Dim Target As String = "GenericST.!PJSCH.!PACT        "
-        Dim AppHdr As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim AppHdr As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         If CmdLineDictionary.ContainsKey("target") Then
             Target = CmdLineDictionary("target")
         End If

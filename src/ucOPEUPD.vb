@@ -48,7 +48,7 @@ Public Class ucOPEUPD
         Dim DINo As String = UserDiNo.PadLeft(2, "0")
         Dim SiteId As String = UserSite.PadLeft(4, "0")
         Dim Yr As String = UserYear.PadLeft(2, "0")
-        Dim sPsswd As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim sPsswd As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim sginfo As String = frmReport.OPEUPD.GetData
         ' The length header counts only the title and file-name payload. For example, a
         ' 30-character title plus "OP1234" gives 36.

@@ -95,7 +95,7 @@ Public Class ucPC0100
         year = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         siteID = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         pgm = "PC0100ST.!PJSCH.!PACT         "
-        acct = "USERNAMEPASSWORDACCOUNT1PP"
+        acct = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         ' Send is Shared, so it reads the panel through frmReport.PC0100.
         data = frmReport.PC0100.GetData
         ' The data length goes out as four zero-filled digits, so 64 characters gives 0064.

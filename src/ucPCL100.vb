@@ -32,7 +32,7 @@ Public Class ucPCL100
         Dim strMessage As String
         Dim strLen As String
         Dim strTrans As String = "PCL100ST.!PJSCH.!PACT         "
-        Dim strUser As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strUser As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         ' PadLeft only widens. A value longer than 2 or 4 characters goes in whole and shifts
         ' every later header field.
         strUserID = TELTANORClass.UserDiNo.PadLeft(2, CChar("0"))

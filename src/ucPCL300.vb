@@ -27,7 +27,7 @@ Public Class ucPCL300
         Dim strYr As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim strSite As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim strProgramName As String = "PCL300ST.!PJSCH.!PACT         "
-        Dim strUser As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strUser As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strData As String = frmReport.PCL300.GetData()
         ' The length field is 4 characters wide, so data longer than 9999 characters cannot be
         ' stated in it.

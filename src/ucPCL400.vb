@@ -38,7 +38,7 @@ Public Class ucPCL400
         lyr = TELTANORClass.UserYear.PadLeft(2, "0")
         mco = TELTANORClass.UserSite.PadLeft(4, "0")
         msgCode = "PCL400ST.!PJSCH.!PACT         "
-        userData = "USERNAMEPASSWORDACCOUNT1PP"
+        userData = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         strRpt = frmReport.PCL400.GetData
         ' This is the length of the report record, sent as a 4-character field padded with "0".

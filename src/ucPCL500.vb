@@ -44,13 +44,14 @@ Public Class ucPCL500
         Dim strSiteYear As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim strSite As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim strUID As String = "PCL500ST.!PJSCH.!PACT         "
-        Dim strUserName As String = "USERNAME"
-        Dim strPassWord As String = "PASSWORD"
-        Dim strParm As String = "ACCOUNT1"
+        Dim strSignOn As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
+        Dim strUserName As String = Mid(strSignOn, 1, 8)
+        Dim strPassWord As String = Mid(strSignOn, 9, 8)
+        Dim strParm As String = Mid(strSignOn, 17, 8)
 
         Dim strData As String
         Dim strDataLen As String
-        Dim strToSite As String = "PP"
+        Dim strToSite As String = Mid(strSignOn, 25, 2)
 
         strData = frmReport.PCL500.GetData()
         ' The length is sent as four characters, so the data block must stay under 10000

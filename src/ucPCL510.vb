@@ -26,7 +26,7 @@ Public Class ucPCL510
         Dim strYr As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim strSite As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim strProgramName As String = "PCL510ST.!PJSCH.!PACT         "
-        Dim strUser As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strUser As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strData As String = frmReport.PCL510.GetData()
         ' The body is 6+6+30+1+6+6+400+216 = 671 characters, so the length field reads "0671".
         Dim strDatalen As String = CoreRoutines.GetFixedLengthString(strData.Length(), 4, "0"c, False)

@@ -24,7 +24,7 @@ Public Class ucPCL920
         Dim strYr As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim strSite As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim strProgramName As String = "PCL920ST.!PJSCH.!PACT         "
-        Dim strUser As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strUser As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strData As String = frmReport.PCL920.GetData()
         ' The body is 30+6+6+400+216 = 658 characters, so the length field reads "0658".
         Dim strDatalen As String = CoreRoutines.GetFixedLengthString(strData.Length(), 4, "0"c, False)

@@ -68,10 +68,11 @@ Public Class ucPMTEST
         Dim strPrcsLoc As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim strYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim strCIL As String = ""
-        Dim strUsername As String = "USERNAME"
-        Dim strPassword As String = "PASSWORD"
-        Dim strAccnt As String = "ACCOUNT1"
-        Dim strFLoc As String = "PP"
+        Dim strSignOn As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
+        Dim strUsername As String = Mid(strSignOn, 1, 8)
+        Dim strPassword As String = Mid(strSignOn, 9, 8)
+        Dim strAccnt As String = Mid(strSignOn, 17, 8)
+        Dim strFLoc As String = Mid(strSignOn, 25, 2)
         Dim strBankNo As String = ""
 
         Dim strQry As String = My.Forms.frmReport.PMTEST.GetData()

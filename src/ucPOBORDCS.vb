@@ -36,7 +36,7 @@ Public Class ucPOBORDCS
         Dim idmDate As String = Space(8)
         Dim idmCredentials As String
 
-        idmCredentials = "USERNAMEPASSWORDACCOUNT1PP"
+        idmCredentials = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strData As String = frmReport.POBORDCS.GetData
         ' The data length is zero-padded to 4 digits, e.g. 236 becomes "0236".
         Dim strLength As String = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)

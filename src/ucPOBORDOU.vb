@@ -41,8 +41,9 @@ Public Class ucPOBORDOU
         strProgName = "POBORDST.!PJSCH.!PACT         "
         strUserCode = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0")
         strWSid = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0") & TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0")
-        strPass = "USERNAMEPASSWORDACCOUNT1"
-        strPRTID = "PP"
+        Dim strSignOn As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
+        strPass = Mid(strSignOn, 1, 24)
+        strPRTID = Mid(strSignOn, 25, 2)
 
         ' The data comes from the form's POBORDOU instance, not from any instance this shared
         ' method might be called through.

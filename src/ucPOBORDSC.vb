@@ -36,7 +36,7 @@ Public Class ucPOBORDSC
         ' 02 char.s = Account Level 1 code (The Access Codes)
         ' 02 char.s = Account Level 2 code (The Access Codes)
 
-        Dim stUser As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim stUser As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         'period
         Dim stPeriod As String = frmReport.POBORDSC.GetData()

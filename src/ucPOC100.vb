@@ -26,7 +26,7 @@ Public Class ucPOC100
         MsgSubject = "POC100ST.!PJSCH.!PACT         "
 
         'Message body: the user block.
-        Dim stUser As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim stUser As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         'period
         Dim stPeriod As String = frmReport.POC100.GetData()

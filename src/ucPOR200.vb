@@ -192,7 +192,7 @@ Public Class ucPOR200
         diNo = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0")
         site = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0")
         fiscalYear = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0")
-        acctID = "USERNAMEPASSWORDACCOUNT1PP"
+        acctID = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         msgText = frmReport.POR200.GetData
         ' The body length is sent as a zero-filled 4-character count.
         msgLen = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(msgText.Length, 4, "0", False)

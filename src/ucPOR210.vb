@@ -110,11 +110,12 @@ Public Class ucPOR210
         Dim sDiNo As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim sSite As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim sYear As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Const sUser As String = "USERNAME"
-        Const sPass As String = "PASSWORD"
-        Const sAcct As String = "ACCOUNT"
-        Const sActNo As String = "1"
-        Const sEvent As String = "PP"
+        Dim sSignOn As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
+        Dim sUser As String = Mid(sSignOn, 1, 8)
+        Dim sPass As String = Mid(sSignOn, 9, 8)
+        Dim sAcct As String = Mid(sSignOn, 17, 7)
+        Dim sActNo As String = Mid(sSignOn, 24, 1)
+        Dim sEvent As String = Mid(sSignOn, 25, 2)
 
         Dim sData As String = frmReport.POR210.GetData()
         ' This is the 4-character "text length" field; it must be taken from the finished body,

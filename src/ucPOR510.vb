@@ -94,7 +94,7 @@ Public Class ucPOR510
     Dim userYear As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
     Dim userSite As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
     Dim msgHead As String = "POR510ST.!PJSCH.!PACT         "
-    Dim msgTail As String = "USERNAMEPASSWORDACCOUNT1PP"
+    Dim msgTail As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
     Dim msgData As String = frmReport.POR510.GetData
     ' The length is zero-filled to 4 digits, so a 652-character block gives "0652".
     Dim lengthData As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(msgData.Length, 4, "0"c, False)

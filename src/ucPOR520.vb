@@ -107,7 +107,7 @@ Public Class ucPOR520
         Dim re As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
 
         Dim EntryCommand As String = "POR520ST.!PJSCH.!PACT         "
-        Dim Security As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim Security As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim strData As String
         strData = frmReport.POR520.GetData()
         Dim strlength As String

@@ -138,7 +138,7 @@ Public Class ucPOX086
         Dim di As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Const signonaccount As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim signonaccount As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim temp1 As String = frmReport.POX086.GetData()
         Dim length As String = GetFixedLengthString(temp1.Length, 4, "0"c)
 

@@ -166,7 +166,7 @@ Public Class ucPOX600
         userOldSite = TELTANORClass.UserSite.PadLeft(4, "0"c)
         userYr = TELTANORClass.UserYear.PadLeft(2, "0"c)
 
-        Dim UserAccount = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim UserAccount = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim Message = frmReport.POX600.GetData
         ' The length goes out as four zero-filled digits, so a 164-character body is sent as
         ' "0164".

@@ -154,7 +154,7 @@ Public Class ucPOX602
         Dim sDINO As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim sSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim sUserYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim sSecurityCode As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim sSecurityCode As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim sMsg As String = TalnoLio.frmReport.POX602.GetData()
         ' Body length as four zero-filled digits, e.g. a 165-character body gives "0165".
         Dim sMsgLen As String = CoreRoutines.GetFixedLengthString(sMsg.Length, 4, ChrW(48), False)

@@ -305,7 +305,7 @@ Public Class ucPOX700
         Dim lstrDINumber As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
         Dim lstrSiteID As String = TELTANORClass.UserSite.PadLeft(4, "0")
         Dim lstrYearID As String = TELTANORClass.UserYear.PadLeft(2, "0")
-        Dim lstrLoginID As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim lstrLoginID As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim lstrData As String = frmReport.POX700.GetData()
         ' The length is zero-filled to four characters, so the 230-character data body is sent as
         ' "0230".

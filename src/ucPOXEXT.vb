@@ -87,10 +87,11 @@ Public Class ucPOXEXT
     Dim UserYear As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0")
     Dim UserSite As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0")
     Dim transID As String = "poxextst.!pjsch.!pact         "
-    Dim user As String = "USERNAME"
-    Dim password As String = "PASSWORD"
-    Dim account As String = "ACCOUNT1"
-    Dim security As String = "PP"
+    Dim signOn As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
+    Dim user As String = Mid(signOn, 1, 8)
+    Dim password As String = Mid(signOn, 9, 8)
+    Dim account As String = Mid(signOn, 17, 8)
+    Dim security As String = Mid(signOn, 25, 2)
 
     Dim msgX As String = frmReport.POXEXT.GetData
     Dim datalengthAofields As String

@@ -60,7 +60,7 @@ Public Class ucPQU010
         Dim sDI As String = TELTANORSystem.QSSNETBase.TELTANORClass.UserDiNo.PadLeft(2, "0")
         Dim sSite As String = TELTANORSystem.QSSNETBase.TELTANORClass.UserSite.PadLeft(4, "0")
         Dim sYear As String = TELTANORSystem.QSSNETBase.TELTANORClass.UserYear.PadLeft(2, "0")
-        Dim sUser As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim sUser As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim sData As String = frmReport.PQU010.GetData()
         Dim sDataLen As Integer = sData.Length()
         Dim sSize As String = TELTANORSystem.QSSNETBase.CoreRoutines.GetFixedLengthString(sDataLen, 4, "0", False)

@@ -101,7 +101,7 @@ Public Class ucPYXPRT
         ' field.
         Dim Site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim Year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim strUserPWAcct1 As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strUserPWAcct1 As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim rptData As String = frmReport.PYXPRT.GetData()
         ' With 8-character dates the body is 87 long, sent as "0087".
         Dim strDataLen As String = CoreRoutines.GetFixedLengthString(rptData.Length, 4, "0"c, False)

@@ -228,7 +228,7 @@ Partial Public Class ucRFQ300
         Dim site As String = UserSite.PadLeft(4, "0"c)
         ' The trailing spaces belong to this fixed-width header field and must be kept.
         Dim transaction As String = "RFQ300ST.!PJSCH.!PACT         "
-        Dim account As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim account As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim dataToSend As String = frmReport.RFQ300.GetData
         ' Body length as four zero-filled digits, e.g. a 470-character body gives "0470".
         Dim dataToSendLength As String = GetFixedLengthString(dataToSend.Length, 4, "0"c, False)

@@ -127,7 +127,7 @@ Public Class ucRQR930
         strUserDi = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         strUserSite = TELTANORClass.UserSite.PadLeft(4, "0"c)
         strUserYear = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        strLogon = "USERNAME" & "PASSWORD" & "ACCOUNT1" & "PP"
+        strLogon = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         strData = frmReport.RQR930.GetData()
         ' Four digits, zero-padded, e.g. 34 becomes "0034".
         strDataLen = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)

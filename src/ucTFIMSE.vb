@@ -58,7 +58,7 @@ Public Class ucTFIMSE
     Dim sDino = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
     Dim sSiteId = TELTANORClass.UserSite.PadLeft(4, "0"c)
     Dim sYear = TELTANORClass.UserYear.PadLeft(2, "0"c)
-    Dim sUserID = "USERNAMEPASSWORDACCOUNT1PP"
+    Dim sUserID = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
     Dim sData = frmReport.TFIMSE.GetData
     ' Four digits, zero-padded on the left, for example 179 becomes "0179".

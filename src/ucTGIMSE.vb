@@ -53,7 +53,7 @@ Public Class ucTGIMSE
         Dim diNo As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim siteid As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim Year As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim trailer As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim trailer As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim data As String = frmReport.TGIMSE.GetData
         ' The length comes from the actual data, so it stays correct if GetData's layout changes.
         ' With the current fields it is 179.

@@ -42,7 +42,7 @@ Public Class ucTN0100
 
         ProgramName = "TN0100ST.!PJSCH.!PACT         "
 
-        UserName = "USERNAMEPASSWORDACCOUNT1PP"
+        UserName = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         ' Send is Shared, so it reads the open panel through frmReport.TN0100 rather than Me.
         InputStr = frmReport.TN0100.GetData

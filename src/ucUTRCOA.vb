@@ -552,7 +552,7 @@ Public Class ucUTRCOA
         Dim uSiteString As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
 
         Dim uRCodeString As String = "utrcoast.!pjsch.!pact         "
-        Dim uPassword As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim uPassword As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         ' A Shared method has no Me, so the content is taken from the panel at frmReport.UTRCOA.
         Dim uContentString As String = frmReport.UTRCOA.GetData
 

@@ -139,7 +139,7 @@ Public Class ucUTRPY
         Dim Site As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0")
 
         Dim TCP As String = "utrpyst.!pjsch.!pact          "
-        Dim SecurityMsg As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim SecurityMsg As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim cmd As String = frmReport.UTRPY.GetData()
         ' The length counts only the command, e.g. 30+4+4+4+1 = 43, sent as a 4-character field
         ' filled with "0".

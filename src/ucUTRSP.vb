@@ -158,7 +158,7 @@ Public Class ucUTRSP
         Dim _Year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim _Site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim _RunID As String = "utrspst.!pjsch.!pact          "
-        Dim _Filler As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim _Filler As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim _Data As String = frmReport.UTRSP.GetData
         ' The body length is zero-padded to 4 digits, so a 51-char body gives "0051".
         Dim _RecordLength As String = CoreRoutines.GetFixedLengthString(_Data.Length, 4, "0"c, False)

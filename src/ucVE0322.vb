@@ -243,7 +243,7 @@ Public Class ucVE0322
         ' Site is zero-padded to 4 and district and year to 2, so the header keeps fixed offsets.
         Dim strUserSiteNo As String = TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim strUserYear As String = TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim strGlUserid As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim strGlUserid As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         ' Variables used for this report for populate user selections
         Dim strVariableData As String

@@ -104,7 +104,7 @@ Public Class ucVE0900
         _year = TELTANORClass.UserYear.PadLeft(2, "0"c)
 
         '--FORMAT CREDENTIALS VALUE
-        _credentials = "USERNAMEPASSWORDACCOUNT1PP"
+        _credentials = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         '---FORMAT DATA
         _data = frmReport.VE0900.GetData

@@ -83,7 +83,7 @@ Public Class ucVEXPRT
         strUserDiNo = UserDiNo.PadLeft(2, "0"c)
         strSite = UserSite.PadLeft(4, "0"c)
         strYear = UserYear.PadLeft(2, "0"c)
-        strUserCreds = "USERNAMEPASSWORDACCOUNT1PP"
+        strUserCreds = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         strMsgData = frmReport.VEXPRT.GetData
         ' Body length as four zero-filled digits, e.g. 42 characters becomes "0042".

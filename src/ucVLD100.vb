@@ -113,7 +113,7 @@ Partial Public Class ucVLD100
         Dim diNo As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim site As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim calYear As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim s8 As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim s8 As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         'data must be kept before get fixed length string
         Dim tmpData As String = frmReport.VLD100.GetData

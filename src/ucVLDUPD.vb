@@ -35,7 +35,7 @@ Public Class ucVLDUPD
         Dim diNo As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim site As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim calYear As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim s8 As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim s8 As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         'data must be kept before get fixed length string
         Dim tmpData As String = frmReport.VLDUPD.GetData
         ' The count covers only the date string returned by GetData.

@@ -135,7 +135,7 @@ Public Class ucWARBRDOU
         Dim DiNo As String = TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim Site As String = TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim Year As String = TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim UserName As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim UserName As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
 
         Dim Data As String = frmReport.WARBRDOU.GetData
         ' Body length as 4 zero-filled digits, e.g. 119 gives "0119".

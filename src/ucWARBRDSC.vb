@@ -92,7 +92,7 @@ Public Class ucWARBRDSC
         Dim SiteNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim DeptNo As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
         Dim UserNo As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim Ident As String = "USERNAME" & "PASSWORD" & "ACCOUNT1" & "PP"
+        Dim Ident As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim SendData As String = frmReport.WARBRDSC.GetData
         ' Four-digit zero-filled body length: 68 becomes "0068".
         Dim DataLen As String = CoreRoutines.GetFixedLengthString(SendData.Length, 4, "0"c, False)

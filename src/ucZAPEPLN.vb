@@ -24,7 +24,7 @@ Public Class ucZAPEPLN
         Dim SiteYR As String = TELTANORClass.UserYear.PadLeft(2, "0")
         Dim md As String = "ZAPEPLN.!PJSCH.!PACT      "
         Dim lr As String = "0017"
-        Dim user As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim user As String = QSSXDSProxy.SettingValue("COMMS", "SIGNON", "")
         Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0")
 
         ' Fixed width: 30-char mode, 8 spaces, district, site, year, user, length, "NN", district,

@@ -370,6 +370,24 @@ Public Class ImportAndControlJobTests
     End Sub
 
     <Fact>
+    Public Sub PayVoucherBoardRequestCarriesTheSignOnOfTheSettings()
+        ProgramRun.Run(Of frmReport)("input-file=apvsub", AddressOf SubmitAPVSUBUnderAnotherSignOn)
+    End Sub
+
+    Private Shared Sub SubmitAPVSUBUnderAnotherSignOn(ByVal screen As frmReport)
+        TELTANORSystem.TELTANORNetBase.QSSXDSProxy.AddSettingsUpdate("COMMS", "SIGNON", "OTHERUSROTHERPWDACCOUNT2PP", "", True)
+        TELTANORSystem.TELTANORNetBase.QSSXDSProxy.UpdateSettings()
+        Try
+            FillPanel(screen, "apvsub")
+            SubmitQueues(screen, "apv100st.!pjsch.!pact")
+            Assert.Equal("OTHERUSROTHERPWDACCOUNT2PP", ProgramRun.JobQueue().Last().Substring(46, 26))
+        Finally
+            TELTANORSystem.TELTANORNetBase.QSSXDSProxy.AddSettingsUpdate("COMMS", "SIGNON", "USERNAMEPASSWORDACCOUNT1PP", "", True)
+            TELTANORSystem.TELTANORNetBase.QSSXDSProxy.UpdateSettings()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FoodServiceTransactionImportIsQueued()
         ProgramRun.Run(Of frmReport)("input-file=apke00", AddressOf SubmitAPKE00)
     End Sub
